@@ -1,0 +1,377 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmSalesReturnAddSelectSales
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmSalesReturnAddSelectSales))
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
+        Me.txtItemType = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel()
+        Me.txtManufacturer = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel()
+        Me.txtItemNo = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel()
+        Me.txtItemName = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStrip4 = New System.Windows.Forms.ToolStrip()
+        Me.btnClose = New System.Windows.Forms.ToolStripButton()
+        Me.btnSelect = New System.Windows.Forms.ToolStripButton()
+        Me.dgrdItems = New System.Windows.Forms.DataGridView()
+        Me.SalesNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SalesDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PeriodDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CustomerDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CustomerNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SoldByDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AmountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TaxDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AdditionalTaxDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DiscountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TotalAmountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SalesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PharmacyPro12DataSet = New BrabeDex.PharmacyPro12DataSet()
+        Me.SalesTableAdapter = New BrabeDex.PharmacyPro12DataSetTableAdapters.SalesTableAdapter()
+        Me.ToolStrip1.SuspendLayout()
+        Me.ToolStrip3.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.ToolStrip4.SuspendLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SalesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel3})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(515, 25)
+        Me.ToolStrip1.TabIndex = 9
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'ToolStripLabel3
+        '
+        Me.ToolStripLabel3.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripLabel3.Name = "ToolStripLabel3"
+        Me.ToolStripLabel3.Size = New System.Drawing.Size(164, 22)
+        Me.ToolStripLabel3.Text = "Select Sale Invoice"
+        '
+        'ToolStrip3
+        '
+        Me.ToolStrip3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel2, Me.txtItemType, Me.ToolStripSeparator2, Me.ToolStripLabel5, Me.txtManufacturer})
+        Me.ToolStrip3.Location = New System.Drawing.Point(0, 50)
+        Me.ToolStrip3.Name = "ToolStrip3"
+        Me.ToolStrip3.Size = New System.Drawing.Size(515, 25)
+        Me.ToolStrip3.TabIndex = 15
+        Me.ToolStrip3.Text = "ToolStrip3"
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Size = New System.Drawing.Size(85, 22)
+        Me.ToolStripLabel2.Text = "Sales Month :"
+        '
+        'txtItemType
+        '
+        Me.txtItemType.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemType.Name = "txtItemType"
+        Me.txtItemType.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripLabel5
+        '
+        Me.ToolStripLabel5.Name = "ToolStripLabel5"
+        Me.ToolStripLabel5.Size = New System.Drawing.Size(113, 22)
+        Me.ToolStripLabel5.Text = "Customer Name : "
+        '
+        'txtManufacturer
+        '
+        Me.txtManufacturer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtManufacturer.Name = "txtManufacturer"
+        Me.txtManufacturer.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.txtItemNo, Me.ToolStripSeparator1, Me.ToolStripLabel4, Me.txtItemName})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 25)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(515, 25)
+        Me.ToolStrip2.TabIndex = 14
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(66, 22)
+        Me.ToolStripLabel1.Text = "Sales No :"
+        '
+        'txtItemNo
+        '
+        Me.txtItemNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemNo.Name = "txtItemNo"
+        Me.txtItemNo.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripLabel4
+        '
+        Me.ToolStripLabel4.Name = "ToolStripLabel4"
+        Me.ToolStripLabel4.Size = New System.Drawing.Size(78, 22)
+        Me.ToolStripLabel4.Text = "Sales Date :"
+        '
+        'txtItemName
+        '
+        Me.txtItemName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStrip4
+        '
+        Me.ToolStrip4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ToolStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnClose, Me.btnSelect})
+        Me.ToolStrip4.Location = New System.Drawing.Point(0, 446)
+        Me.ToolStrip4.Name = "ToolStrip4"
+        Me.ToolStrip4.Size = New System.Drawing.Size(515, 37)
+        Me.ToolStrip4.TabIndex = 16
+        Me.ToolStrip4.Text = "ToolStrip4"
+        '
+        'btnClose
+        '
+        Me.btnClose.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnClose.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
+        Me.btnClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(113, 34)
+        Me.btnClose.Text = "&Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'btnSelect
+        '
+        Me.btnSelect.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnSelect.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSelect.ForeColor = System.Drawing.Color.White
+        Me.btnSelect.Image = CType(resources.GetObject("btnSelect.Image"), System.Drawing.Image)
+        Me.btnSelect.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnSelect.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(113, 34)
+        Me.btnSelect.Text = "&Select"
+        Me.btnSelect.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AllowUserToDeleteRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.SalesNoDataGridViewTextBoxColumn, Me.SalesDateDataGridViewTextBoxColumn, Me.PeriodDataGridViewTextBoxColumn, Me.CustomerDataGridViewTextBoxColumn, Me.CustomerNameDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.SoldByDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn, Me.TaxDataGridViewTextBoxColumn, Me.AdditionalTaxDataGridViewTextBoxColumn, Me.DiscountDataGridViewTextBoxColumn, Me.TotalAmountDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.SalesBindingSource
+        Me.dgrdItems.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdItems.Location = New System.Drawing.Point(0, 75)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        Me.dgrdItems.Size = New System.Drawing.Size(515, 371)
+        Me.dgrdItems.TabIndex = 17
+        '
+        'SalesNoDataGridViewTextBoxColumn
+        '
+        Me.SalesNoDataGridViewTextBoxColumn.DataPropertyName = "SalesNo"
+        Me.SalesNoDataGridViewTextBoxColumn.HeaderText = "SalesNo"
+        Me.SalesNoDataGridViewTextBoxColumn.Name = "SalesNoDataGridViewTextBoxColumn"
+        Me.SalesNoDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'SalesDateDataGridViewTextBoxColumn
+        '
+        Me.SalesDateDataGridViewTextBoxColumn.DataPropertyName = "SalesDate"
+        Me.SalesDateDataGridViewTextBoxColumn.HeaderText = "SalesDate"
+        Me.SalesDateDataGridViewTextBoxColumn.Name = "SalesDateDataGridViewTextBoxColumn"
+        Me.SalesDateDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'PeriodDataGridViewTextBoxColumn
+        '
+        Me.PeriodDataGridViewTextBoxColumn.DataPropertyName = "Period"
+        Me.PeriodDataGridViewTextBoxColumn.HeaderText = "Period"
+        Me.PeriodDataGridViewTextBoxColumn.Name = "PeriodDataGridViewTextBoxColumn"
+        Me.PeriodDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'CustomerDataGridViewTextBoxColumn
+        '
+        Me.CustomerDataGridViewTextBoxColumn.DataPropertyName = "Customer"
+        Me.CustomerDataGridViewTextBoxColumn.HeaderText = "Customer"
+        Me.CustomerDataGridViewTextBoxColumn.Name = "CustomerDataGridViewTextBoxColumn"
+        Me.CustomerDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'CustomerNameDataGridViewTextBoxColumn
+        '
+        Me.CustomerNameDataGridViewTextBoxColumn.DataPropertyName = "CustomerName"
+        Me.CustomerNameDataGridViewTextBoxColumn.HeaderText = "CustomerName"
+        Me.CustomerNameDataGridViewTextBoxColumn.Name = "CustomerNameDataGridViewTextBoxColumn"
+        Me.CustomerNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AddressDataGridViewTextBoxColumn
+        '
+        Me.AddressDataGridViewTextBoxColumn.DataPropertyName = "Address"
+        Me.AddressDataGridViewTextBoxColumn.HeaderText = "Address"
+        Me.AddressDataGridViewTextBoxColumn.Name = "AddressDataGridViewTextBoxColumn"
+        Me.AddressDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'SoldByDataGridViewTextBoxColumn
+        '
+        Me.SoldByDataGridViewTextBoxColumn.DataPropertyName = "SoldBy"
+        Me.SoldByDataGridViewTextBoxColumn.HeaderText = "SoldBy"
+        Me.SoldByDataGridViewTextBoxColumn.Name = "SoldByDataGridViewTextBoxColumn"
+        Me.SoldByDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AmountDataGridViewTextBoxColumn
+        '
+        Me.AmountDataGridViewTextBoxColumn.DataPropertyName = "Amount"
+        Me.AmountDataGridViewTextBoxColumn.HeaderText = "Amount"
+        Me.AmountDataGridViewTextBoxColumn.Name = "AmountDataGridViewTextBoxColumn"
+        Me.AmountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'TaxDataGridViewTextBoxColumn
+        '
+        Me.TaxDataGridViewTextBoxColumn.DataPropertyName = "Tax"
+        Me.TaxDataGridViewTextBoxColumn.HeaderText = "Tax"
+        Me.TaxDataGridViewTextBoxColumn.Name = "TaxDataGridViewTextBoxColumn"
+        Me.TaxDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AdditionalTaxDataGridViewTextBoxColumn
+        '
+        Me.AdditionalTaxDataGridViewTextBoxColumn.DataPropertyName = "AdditionalTax"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.HeaderText = "AdditionalTax"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.Name = "AdditionalTaxDataGridViewTextBoxColumn"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'DiscountDataGridViewTextBoxColumn
+        '
+        Me.DiscountDataGridViewTextBoxColumn.DataPropertyName = "Discount"
+        Me.DiscountDataGridViewTextBoxColumn.HeaderText = "Discount"
+        Me.DiscountDataGridViewTextBoxColumn.Name = "DiscountDataGridViewTextBoxColumn"
+        Me.DiscountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'TotalAmountDataGridViewTextBoxColumn
+        '
+        Me.TotalAmountDataGridViewTextBoxColumn.DataPropertyName = "TotalAmount"
+        Me.TotalAmountDataGridViewTextBoxColumn.HeaderText = "TotalAmount"
+        Me.TotalAmountDataGridViewTextBoxColumn.Name = "TotalAmountDataGridViewTextBoxColumn"
+        Me.TotalAmountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'SalesBindingSource
+        '
+        Me.SalesBindingSource.DataMember = "Sales"
+        Me.SalesBindingSource.DataSource = Me.PharmacyPro12DataSet
+        '
+        'PharmacyPro12DataSet
+        '
+        Me.PharmacyPro12DataSet.DataSetName = "PharmacyPro12DataSet"
+        Me.PharmacyPro12DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'SalesTableAdapter
+        '
+        Me.SalesTableAdapter.ClearBeforeFill = True
+        '
+        'frmSalesReturnAddSelectSales
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(515, 483)
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.ToolStrip4)
+        Me.Controls.Add(Me.ToolStrip3)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "frmSalesReturnAddSelectSales"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Select Sale Invoice"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ToolStrip3.ResumeLayout(False)
+        Me.ToolStrip3.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.ToolStrip4.ResumeLayout(False)
+        Me.ToolStrip4.PerformLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SalesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemType As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtManufacturer As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemNo As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemName As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSelect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents PharmacyPro12DataSet As BrabeDex.PharmacyPro12DataSet
+    Friend WithEvents SalesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SalesTableAdapter As BrabeDex.PharmacyPro12DataSetTableAdapters.SalesTableAdapter
+    Friend WithEvents SalesNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SalesDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PeriodDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AddressDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SoldByDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AdditionalTaxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DiscountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalAmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
