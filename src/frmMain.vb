@@ -119,4 +119,31 @@ Partial Public Class frmMain
     ''' </summary>
     Private m_ChildFormNumber As Integer
 
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Try
+            conn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+            ' The header shows the store row; reports and Company Information find that row by
+            ' lblCompanyName.
+            str = "Select * from StoreInfo"
+            Dim da As OleDbDataAdapter = New OleDbDataAdapter(str, conn)
+            Dim dt As New DataTable
+            da.Fill(dt)
+            If dt.Rows.Count > 0 Then
+                lblCompanyName.Text = dt.Rows(0).Item("StoreName")
+                lblAddress.Text = dt.Rows(0).Item("Address") & ", " & dt.Rows(0).Item("City")
+            End If
+        Catch exp As System.Exception
+            MsgBox(exp.Message)
+        End Try
+        frmQuickLaunch.MdiParent = Me
+        frmQuickLaunch.Show()
+        frmQuickLaunch.Activate()
+    End Sub
+
+    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' The login form is the program's main form, hidden while this window is open; closing
+        ' it ends the program.
+        frmLogin.Close()
+    End Sub
+
 End Class

@@ -1,0 +1,9 @@
+''' <summary>
+''' Placeholder with only the members its callers use; its own issue completes the screen.
+''' </summary>
+Public Class frmAccountsMaster
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PharmacyPro12DataSet As New BrabeDex.PharmacyPro12DataSet
+    Friend WithEvents AccountMasterTableAdapter As New BrabeDex.PharmacyPro12DataSetTableAdapters.AccountMasterTableAdapter
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Placeholder with only the members its callers use; its own issue completes the screen.
+''' </summary>
+Public Class frmActivate
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,87 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs a test's steps as the program runs them: on one UI thread of its own (the default form
+''' instances of My.Forms belong to the thread), over a fresh database made from the schema, and
+''' answers the modal message boxes and dialogs that the steps raise.
+''' </summary>
+Public Class Ui
+    Private ReadOnly answers As New Queue(Of String)
+    ''' <summary>The text of every message box answered, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>What to do with a modal form other than a message box (its type name is given).</summary>
+    Public OnDialog As Action(Of Form)
+
+    ''' <summary>Points DataDirectory at a new empty folder: the first connection makes the database there.</summary>
+    Public Shared Function NewDatabase() As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brabedex-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(dir)
+        AppDomain.CurrentDomain.SetData("DataDirectory", dir)
+        Return IO.Path.Combine(dir, "PharmacyPro12.mdb")
+    End Function
+
+    ''' <summary>The button texts to press, in order, on the next message boxes ("Yes", "No", "OK").</summary>
+    Public Sub Answer(ByVal ParamArray buttons As String())
+        For Each b In buttons
+            answers.Enqueue(b)
+        Next
+    End Sub
+
+    ''' <summary>Runs the steps on a new UI thread and waits; an exception in them fails the test.</summary>
+    Public Sub Run(ByVal steps As Action)
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf AnswerModal
+                                timer.Start()
+                                Try
+                                    steps()
+                                Catch ex As Exception
+                                    failure = ex
+                                Finally
+                                    timer.Stop()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        f.Dispose()
+                                    Next
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI steps did not finish.")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Private Sub AnswerModal(ByVal sender As Object, ByVal e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+                Dim wanted As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
+                Dim buttons = f.Controls.OfType(Of Button)().ToList()
+                Dim pick = buttons.FirstOrDefault(Function(b) wanted IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted)
+                If pick Is Nothing Then pick = buttons.FirstOrDefault()
+                pick.PerformClick()
+            ElseIf OnDialog IsNot Nothing Then
+                OnDialog(f)
+            Else
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Raises Click on any control, as a mouse click does.</summary>
+    Public Shared Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the UI thread handle what is queued (timers, painting) for a moment.</summary>
+    Public Shared Sub Pump(Optional ByVal ms As Integer = 100)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While DateTime.Now < until
+    End Sub
+End Class
