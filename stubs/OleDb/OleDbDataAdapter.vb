@@ -1,0 +1,58 @@
+' Stand-in for the Jet OLE DB provider (System.Data.OleDb): a data adapter whose Fill and
+' Update are those of System.Data.Common.DbDataAdapter over OleDbCommands (see README).
+Imports System.Data.Common
+
+Namespace Global.System.Data.OleDb
+
+    Public NotInheritable Class OleDbDataAdapter
+        Inherits DbDataAdapter
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(ByVal selectCommand As OleDbCommand)
+            Me.SelectCommand = selectCommand
+        End Sub
+
+        Public Sub New(ByVal selectCommandText As String, ByVal selectConnection As OleDbConnection)
+            Me.New(New OleDbCommand(selectCommandText, selectConnection))
+        End Sub
+
+        Public Shadows Property SelectCommand() As OleDbCommand
+            Get
+                Return CType(MyBase.SelectCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.SelectCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property InsertCommand() As OleDbCommand
+            Get
+                Return CType(MyBase.InsertCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.InsertCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property UpdateCommand() As OleDbCommand
+            Get
+                Return CType(MyBase.UpdateCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.UpdateCommand = value
+            End Set
+        End Property
+
+        Public Shadows Property DeleteCommand() As OleDbCommand
+            Get
+                Return CType(MyBase.DeleteCommand, OleDbCommand)
+            End Get
+            Set(ByVal value As OleDbCommand)
+                MyBase.DeleteCommand = value
+            End Set
+        End Property
+    End Class
+
+End Namespace
