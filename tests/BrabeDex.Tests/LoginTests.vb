@@ -1,37 +1,33 @@
 ''' <summary>The start: log in and reach the main window.</summary>
 Public Class LoginTests
-    Private ReadOnly ui As New Ui
-
-    Public Sub New()
-        Ui.NewDatabase()
-    End Sub
+    Inherits Ui
 
     <Fact>
     Public Sub AdministratorReachesMainWindowWithQuickLaunch()
-        ui.Run(Sub()
-                   frmLogin.Show()
-                   frmLogin.txtUserName.Text = "admin"
-                   frmLogin.txtPassword.Text = "admin"
-                   Ui.Click(frmLogin.btnLogin)
-                   Assert.True(frmMain.Visible)
-                   Assert.Equal("admin", frmLogin.admin)
-                   Assert.Contains(frmQuickLaunch, frmMain.MdiChildren)
-                   Assert.Equal("Administrator (Administrator)", frmQuickLaunch.lblUserName.Text)
-                   Assert.NotEqual("Demo", frmMain.lblCompanyName.Text)
+        Run(Sub()
+                   Forms.frmLogin.Show()
+                   Forms.frmLogin.txtUserName.Text = "admin"
+                   Forms.frmLogin.txtPassword.Text = "admin"
+                   Ui.Click(Forms.frmLogin.btnLogin)
+                   Assert.True(Forms.frmMain.Visible)
+                   Assert.Equal("admin", Forms.frmLogin.admin)
+                   Assert.Contains(Forms.frmQuickLaunch, Forms.frmMain.MdiChildren)
+                   Assert.Equal("Store Administrator (Administrator)", Forms.frmQuickLaunch.lblUserName.Text)
+                   Assert.NotEqual("Demo", Forms.frmMain.lblCompanyName.Text)
                End Sub)
-        Assert.Empty(ui.Messages)
+        Assert.Empty(Messages)
     End Sub
 
     <Fact>
     Public Sub WrongPasswordIsRefused()
-        ui.Run(Sub()
-                   frmLogin.Show()
-                   frmLogin.txtUserName.Text = "admin"
-                   frmLogin.txtPassword.Text = "wrong"
-                   Ui.Click(frmLogin.btnLogin)
-                   Assert.False(frmMain.Visible)
-                   Assert.True(frmLogin.Visible)
+        Run(Sub()
+                   Forms.frmLogin.Show()
+                   Forms.frmLogin.txtUserName.Text = "admin"
+                   Forms.frmLogin.txtPassword.Text = "wrong"
+                   Ui.Click(Forms.frmLogin.btnLogin)
+                   Assert.False(Forms.frmMain.Visible)
+                   Assert.True(Forms.frmLogin.Visible)
                End Sub)
-        Assert.Equal({"Invalid User Name or Password!"}, ui.Messages)
+        Assert.Equal({"Invalid User Name or Password!"}, Messages)
     End Sub
 End Class

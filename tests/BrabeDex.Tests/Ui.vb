@@ -1,25 +1,38 @@
 Imports System.Reflection
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs a test's steps as the program runs them: on one UI thread of its own (the default form
 ''' instances of My.Forms belong to the thread), over a fresh database made from the schema, and
-''' answers the modal message boxes and dialogs that the steps raise.
+''' answers the modal message boxes and dialogs that the steps raise. Each test class inherits it;
+''' xunit makes a new instance, and so a new database, for every test.
 ''' </summary>
-Public Class Ui
+Public MustInherit Class Ui
+    ''' <summary>The program's default form instances (My.Forms) on the running thread.</summary>
+    Friend Shared ReadOnly Property Forms As My.MyProject.MyForms
+        Get
+            Return My.MyProject.Forms
+        End Get
+    End Property
+
     Private ReadOnly answers As New Queue(Of String)
     ''' <summary>The text of every message box answered, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>What to do with a modal form other than a message box (its type name is given).</summary>
     Public OnDialog As Action(Of Form)
 
-    ''' <summary>Points DataDirectory at a new empty folder: the first connection makes the database there.</summary>
-    Public Shared Function NewDatabase() As String
+    ''' <summary>The database file; the first connection makes it from the schema.</summary>
+    Protected ReadOnly Database As String
+
+    ''' <summary>Points DataDirectory at a new empty folder.</summary>
+    Protected Sub New()
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "brabedex-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
         AppDomain.CurrentDomain.SetData("DataDirectory", dir)
-        Return IO.Path.Combine(dir, "PharmacyPro12.mdb")
-    End Function
+        Database = IO.Path.Combine(dir, "PharmacyPro12.mdb")
+    End Sub
 
     ''' <summary>The button texts to press, in order, on the next message boxes ("Yes", "No", "OK").</summary>
     Public Sub Answer(ByVal ParamArray buttons As String())
