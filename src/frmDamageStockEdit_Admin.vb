@@ -121,7 +121,7 @@ Public Class frmDamageStockEdit_Admin
     ''' box is the way in.
     ''' </summary>
     Private Sub txtItemNo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemNo.Click
-        frmDamageStockAddSelectItem.ShowDialog()
+        frmDamageStockEdit_AdminSelectItem.ShowDialog()
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
@@ -194,15 +194,8 @@ Public Class frmDamageStockEdit_Admin
                 comm1.ExecuteNonQuery()
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
 
-                Dim rowpocket As Integer
-                rowpocket = dgrdItems.Rows.Add()
-                Dim rowpocket1 As Integer
-                rowpocket1 = rowpocket.ToString()
-                dgrdItems(0, rowpocket1).Value = txtItemNo.Text
-                dgrdItems(1, rowpocket1).Value = txtMEdicineName.Text
-                dgrdItems(2, rowpocket1).Value = txtCOstPrice.Text
-                dgrdItems(3, rowpocket1).Value = txtDamageQty.Text
-                dgrdItems(4, rowpocket1).Value = txtAmount.Text
+                ' The grid is bound to the items read at Load, so the new row goes into that table.
+                CType(dgrdItems.DataSource, DataTable).Rows.Add(txtAdjustmentId.Text, txtItemNo.Text, txtMEdicineName.Text, txtCOstPrice.Text, txtDamageQty.Text, txtAmount.Text, txtReason.Text)
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtDamageQty.Clear()
@@ -414,6 +407,6 @@ Public Class frmDamageStockEdit_Admin
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        frmDamageStockAddSelectItem.ShowDialog()
+        frmDamageStockEdit_AdminSelectItem.ShowDialog()
     End Sub
 End Class

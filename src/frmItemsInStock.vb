@@ -1,9 +1,135 @@
-''' <summary>
-''' Placeholder with only the members its callers use; its own issue completes the screen.
-''' </summary>
+Imports System.Data.OleDb
 Public Class frmItemsInStock
-    Inherits System.Windows.Forms.Form
+    Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
+    Dim str As String
+    Dim Flag As Boolean
 
-    Friend WithEvents PharmacyPro12DataSet As New BrabeDex.PharmacyPro12DataSet
-    Friend WithEvents ItemsTableAdapter As New BrabeDex.PharmacyPro12DataSetTableAdapters.ItemsTableAdapter
+    Private Sub frmItemsInStock_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        ' KeyPreview is on: Ctrl+N repeats Add New and Ctrl+C repeats Close.
+        If e.KeyCode = Keys.N And e.Modifiers = Keys.Control Then btnAddNew_Click(sender, e)
+        If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then btnClose_Click(sender, e)
+    End Sub
+
+    Private Sub frmItemsInStock_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
+        ' Delete is offered only to an Administrator.
+        btnDelete.Visible = (frmMain.txtdesig.Text = "Administrator")
+    End Sub
+
+    ''' <summary>
+    ''' The same trial check as the item pickers: an unregistered copy adds only while Items holds
+    ''' fewer than 6 rows; at 6 or more the activation window opens instead.
+    ''' </summary>
+    Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
+        Try
+            If conn.State = ConnectionState.Closed Then
+                conn.Open()
+            End If
+            str = "Select * from Items"
+            Dim da As New OleDbDataAdapter(str, conn)
+            Dim dt As New DataTable
+            da.Fill(dt)
+            If SL.isRegistered = True Or dt.Rows.Count < 6 Then
+                frmItemsInStockAdd.ShowDialog()
+            Else
+                MsgBox("You Cannot Add More Than 5 Items in Trial. Please Activate..", MsgBoxStyle.Critical)
+                frmActivate.ShowDialog()
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        If MsgBox("" + frmQuickLaunch.lblUserName.Text + ", Are You Sure To Close " + Me.Text + " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub dgrdItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
+        Flag = True
+    End Sub
+
+    ''' <summary>
+    ''' Grid columns are read by position in designer order: ItemNo, ItemTypes, ManufacturerName,
+    ''' MedicineName, BatchNo, MedicineLocation, CostPrice, SellPrice, QtyAvailable, ExpiryDate,
+    ''' StockValue, AdditionalNotes. The edit form picks the type and manufacturer from the current
+    ''' row itself, once its lists are filled.
+    ''' </summary>
+    Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
+        Try
+            Dim index As Integer = dgrdItems.CurrentRow.Index
+            frmItemsInStockEdit.txtItemNo.Text = dgrdItems.Item(0, index).Value
+            frmItemsInStockEdit.txtMEdicineName.Text = dgrdItems.Item(3, index).Value
+            frmItemsInStockEdit.txtBatchNo.Text = dgrdItems.Item(4, index).Value
+            frmItemsInStockEdit.txtLocation.Text = dgrdItems.Item(5, index).Value
+            frmItemsInStockEdit.txtCostPrice.Text = dgrdItems.Item(6, index).Value
+            frmItemsInStockEdit.txtSellingPrice.Text = dgrdItems.Item(7, index).Value
+            frmItemsInStockEdit.txtQtyAvailable.Text = dgrdItems.Item(8, index).Value
+            frmItemsInStockEdit.dtpExpiry.Text = dgrdItems.Item(9, index).Value
+            frmItemsInStockEdit.txtStockValue.Text = dgrdItems.Item(10, index).Value
+            frmItemsInStockEdit.txtAdditionalNotes.Text = dgrdItems.Item(11, index).Value
+            frmItemsInStockEdit.ShowDialog()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        Try
+            If Flag = True Then
+                If MsgBox("Are You Sure To Delete Selected Record?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+                    If conn.State = ConnectionState.Closed Then
+                        conn.Open()
+                    End If
+                    Dim index As Integer = dgrdItems.CurrentRow.Index
+                    str = "Delete From Items Where ItemNo=?"
+                    Dim cmd As New OleDbCommand(str, conn)
+                    cmd.Parameters.AddWithValue("?", Convert.ToString(dgrdItems.Item(0, index).Value))
+                    cmd.ExecuteNonQuery()
+                    conn.Close()
+                    MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
+                    Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
+                Else
+                    MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
+                End If
+                Flag = False
+            Else
+                MsgBox("No Record Selected", MsgBoxStyle.Critical)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Each search box replaces the grid's rows with its own result; Show All binds the grid to
+    ''' the whole Items table again.
+    ''' </summary>
+    Private Sub Search(ByVal column As String, ByVal text As String)
+        Try
+            If conn.State = ConnectionState.Closed Then
+                conn.Open()
+            End If
+            Dim adp As New OleDbDataAdapter("Select * from Items where " & column & " LIKE ?", conn)
+            adp.SelectCommand.Parameters.AddWithValue("?", "%" + text + "%")
+            Dim ds As New DataSet
+            adp.Fill(ds, "Items")
+            dgrdItems.DataSource = ds.Tables(0)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub txtMedicineName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMedicineName.TextChanged
+        Search("MedicineName", txtMedicineName.Text)
+    End Sub
+
+    Private Sub txtItemType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemType.TextChanged
+        Search("ItemTypes", txtItemType.Text)
+    End Sub
+
+    Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
+        dgrdItems.DataSource = ItemsBindingSource
+        Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
+    End Sub
 End Class

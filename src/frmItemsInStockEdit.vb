@@ -159,7 +159,9 @@ Public Class frmItemsInStockEdit
     Private Sub frmItemsInStockEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.ItemTypesTableAdapter.Fill(Me.PharmacyPro12DataSet.ItemTypes)
         Me.ManufacturerTableAdapter.Fill(Me.PharmacyPro12DataSet.Manufacturer)
-
+        ' The two lists have their rows only now, so the row's type and manufacturer are chosen here.
+        cmbItemTypes.Text = frmItemsInStock.dgrdItems.CurrentRow.Cells(1).Value
+        cmbManufacturer.Text = frmItemsInStock.dgrdItems.CurrentRow.Cells(2).Value
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
