@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Items in stock, the trial limit, and damaged stock.</summary>
+''' <summary>Items in stock, the trial limit, damaged stock, purchase orders and vendor payments.</summary>
 Public Class InventoryTests
     Inherits Ui
 
@@ -255,5 +255,88 @@ Public Class InventoryTests
         Assert.Equal(2, rows)
         Assert.Equal("17", Sql("Select QtyAvailable From Items Where ItemNo='ASPRIN'").Rows(0)(0))
         Assert.Equal({"Records Saved Successfully!"}, Messages.Where(Function(m) Not m.StartsWith("Are You Sure")).ToArray())
+    End Sub
+    <Fact>
+    Public Sub OrderIsAddedForPickedVendorAndItem()
+        Sql("Insert Into Vendor Values ('10001','Acme','1 Road','Town','555',0)")
+        AddItem("PANDOL", "PANADOL", 10, 2)
+        Dialogs(OnForm("frmPurchaseOrderAdd", Sub(f)
+                                                  Dim a = Forms.frmPurchaseOrderAdd
+                                                  Ui.Click(a.txtVendorNo)
+                                                  Ui.Click(a.txtItemNo)
+                                                  a.txtOrderQty.Text = "20"
+                                                  Answer("Yes")
+                                                  Ui.Click(a.btnAdd)
+                                                  Answer("Yes")
+                                                  Ui.Click(a.btnSave)
+                                              End Sub),
+                OnForm("frmPurchaseOrderAddSelectVendor", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectVendor.dgrdItems, 0)),
+                OnForm("frmPurchaseOrderAddSelectItem", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectItem.dgrdItems, 0)))
+        Run(Sub()
+                Forms.frmPurchaseOrder.Show()
+                Forms.frmPurchaseOrder.btnAddNew.PerformClick()
+                Assert.Equal("Acme", Forms.frmPurchaseOrder.dgrdPurchaseOrder.Item(4, 0).Value)
+            End Sub)
+        Dim order = Sql("Select * From PurchaseOrder").Rows(0)
+        Assert.Equal({"10001", "10001", "Acme", "1 Road, Town"}, {order("OrderNo"), order("VendorNo"), order("VendorName"), order("Address")})
+        Dim item = Sql("Select * From PurchaseOrderItem").Rows(0)
+        Assert.Equal({"10001", "PANDOL", "PANADOL", "20"}, item.ItemArray)
+    End Sub
+
+    <Fact>
+    Public Sub OrderIsViewedWithItsItems()
+        Sql("Insert Into PurchaseOrder Values ('10001','2024/05/01','2024/May','10001','Acme','1 Road, Town','Monthly')")
+        Sql("Insert Into PurchaseOrderItem Values ('10001','PANDOL','PANADOL','20')")
+        Dim shown As String = Nothing
+        Dialogs(OnForm("frmPurchaseOrderEdit", Sub(f)
+                                                   Dim v = Forms.frmPurchaseOrderEdit
+                                                   shown = v.txtPurchaseOrderNo.Text & "|" & v.dtpMonth.Text & "|" & v.txtVendorName.Text & "|" & v.dgrdItems.Rows.Count
+                                               End Sub))
+        Run(Sub()
+                Forms.frmPurchaseOrder.Show()
+                DoubleClick(Forms.frmPurchaseOrder.dgrdPurchaseOrder, 0)
+            End Sub)
+        Assert.Equal("10001|2024/May|Acme|1", shown)
+    End Sub
+
+    <Fact>
+    Public Sub VendorPaymentSetsBalanceAndEntersTheRegister()
+        Sql("Insert Into Vendor Values ('10001','Acme','1 Road','Town','555',500)")
+        Dialogs(OnForm("frmVendorsPaymentAdd", Sub(f)
+                                                   Dim a = Forms.frmVendorsPaymentAdd
+                                                   Ui.Click(a.txtVendorNo)
+                                                   a.txtAmountPaid.Text = "120"
+                                                   a.cmbPaymentMode.Text = "Cash"
+                                                   Answer("Yes")
+                                                   Ui.Click(a.btnSave)
+                                               End Sub),
+                OnForm("frmVendorsPaymentAddSelectVendor", Sub(f) DoubleClick(Forms.frmVendorsPaymentAddSelectVendor.dgrdItems, 0)))
+        Run(Sub()
+                Forms.frmVendorsPayment.Show()
+                Forms.frmVendorsPayment.btnAddNew.PerformClick()
+                Assert.Equal("10001", Forms.frmVendorsPayment.dgrdVendorsPayment.Item(0, 0).Value)
+            End Sub)
+        Dim pay = Sql("Select * From VendorPayment").Rows(0)
+        Assert.Equal({"10001", "Acme", "Cash", "N/A"}, {pay("VendorNo"), pay("VendorName"), pay("PaymentMode"), pay("ChequeNo")})
+        Assert.Equal(380D, CDec(pay("BalanceAmount")))
+        Assert.Equal(380D, CDec(Sql("Select Amount From Vendor").Rows(0)(0)))
+        Dim entry = Sql("Select * From AccountRegister").Rows(0)
+        Assert.Equal({"100001", "10001", "Vendor Payment To Acme"}, {entry("VoucherNo"), entry("AccountNo"), entry("Particular")})
+        Assert.Equal({120D, -120D}, {CDec(entry("Expenses")), CDec(entry("ClosingBal"))})
+    End Sub
+
+    <Fact>
+    Public Sub VendorPaymentIsViewed()
+        Sql("Insert Into VendorPayment Values ('10001','2024/05/01','2024/May','10001','Acme','1 Road, Town',500,120,380,'Cash','N/A','--')")
+        Dim shown As String = Nothing
+        Dialogs(OnForm("frmVendorsPaymentEdit", Sub(f)
+                                                    Dim v = Forms.frmVendorsPaymentEdit
+                                                    shown = v.txtPaymentId.Text & "|" & v.txtVendorName.Text & "|" & v.txtAmountPaid.Text & "|" & v.txtBalanceAmount.Text & "|" & v.cmbPaymentMode.Text
+                                                End Sub))
+        Run(Sub()
+                Forms.frmVendorsPayment.Show()
+                DoubleClick(Forms.frmVendorsPayment.dgrdVendorsPayment, 0)
+            End Sub)
+        Assert.Equal("10001|Acme|120|380|Cash", shown)
     End Sub
 End Class
