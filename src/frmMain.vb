@@ -138,6 +138,188 @@ Partial Public Class frmMain
         frmQuickLaunch.MdiParent = Me
         frmQuickLaunch.Show()
         frmQuickLaunch.Activate()
+        Timer2.Start()
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
+        ToolStripStatusLabel1.Text = Format(Now, "MMMM dd, yyyy, hh:mm:ss tt")
+    End Sub
+
+    Private Sub CompanyInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyInformationToolStripMenuItem.Click
+        frmStoreInfo.MdiParent = Me
+        frmStoreInfo.Show()
+        frmStoreInfo.Activate()
+    End Sub
+
+    Private Sub PurchaseOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrderToolStripMenuItem.Click
+        frmPurchaseOrder.MdiParent = Me
+        frmPurchaseOrder.Show()
+        frmPurchaseOrder.Activate()
+    End Sub
+
+    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseInvoiceToolStripMenuItem.Click
+        frmPurchaseInvoice.MdiParent = Me
+        frmPurchaseInvoice.Show()
+        frmPurchaseInvoice.Activate()
+    End Sub
+
+    Private Sub PurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnToolStripMenuItem.Click
+        frmPurchaseReturn.MdiParent = Me
+        frmPurchaseReturn.Show()
+        frmPurchaseReturn.Activate()
+    End Sub
+
+    Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click
+        frmVendors.MdiParent = Me
+        frmVendors.Show()
+        frmVendors.Activate()
+    End Sub
+
+    Private Sub VendorPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorPaymentToolStripMenuItem.Click
+        frmVendorsPayment.MdiParent = Me
+        frmVendorsPayment.Show()
+        frmVendorsPayment.Activate()
+    End Sub
+
+    Private Sub ItemsInStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InventoryToolStripMenuItem.Click, ItemsInStockToolStripMenuItem.Click
+        frmItemsInStock.MdiParent = Me
+        frmItemsInStock.Show()
+        frmItemsInStock.Activate()
+    End Sub
+
+    Private Sub ItemTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemTypesToolStripMenuItem.Click
+        frmItemTypes.MdiParent = Me
+        frmItemTypes.Show()
+        frmItemTypes.Activate()
+    End Sub
+
+    Private Sub DamageSTockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageSTockToolStripMenuItem.Click
+        frmDamageStock.MdiParent = Me
+        frmDamageStock.Show()
+        frmDamageStock.Activate()
+    End Sub
+
+    Private Sub ManufactureCompanyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManufactureCompanyToolStripMenuItem.Click
+        frmManufacturer.MdiParent = Me
+        frmManufacturer.Show()
+        frmManufacturer.Activate()
+    End Sub
+
+    Private Sub AccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountsToolStripMenuItem.Click
+        frmAccountsMaster.MdiParent = Me
+        frmAccountsMaster.Show()
+        frmAccountsMaster.Activate()
+    End Sub
+
+    Private Sub AccountsRegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountsRegisterToolStripMenuItem.Click
+        frmAccountRegister.MdiParent = Me
+        frmAccountRegister.Show()
+        frmAccountRegister.Activate()
+    End Sub
+
+    Private Sub UserAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserAccountToolStripMenuItem.Click
+        frmUserInfo.MdiParent = Me
+        frmUserInfo.Show()
+        frmUserInfo.Activate()
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        frmTaxGroups.MdiParent = Me
+        frmTaxGroups.Show()
+        frmTaxGroups.Activate()
+    End Sub
+
+    ''' <summary>
+    ''' Copies the database file, which the connection's Data Source names, to the file the user
+    ''' picks.
+    ''' </summary>
+    Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupToolStripMenuItem.Click
+        Dim dlgSave As New SaveFileDialog
+        dlgSave.Filter = "Database Backup (*.mdb)|*.mdb"
+        dlgSave.FileName = "PharmacyPro12 " & Format(Now, "yyyy-MM-dd") & ".mdb"
+        If dlgSave.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Try
+                IO.File.Copy(conn.DataSource, dlgSave.FileName, True)
+                MsgBox("Backup Created Successfully!", MsgBoxStyle.Information)
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            End Try
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Copies a backup the user picks over the database file; all data entered since that backup
+    ''' is lost.
+    ''' </summary>
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+        If MsgBox("Restoring A Backup Replaces All Current Records. Are You Sure To Restore ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Dim dlgOpen As New OpenFileDialog
+            dlgOpen.Filter = "Database Backup (*.mdb)|*.mdb"
+            If dlgOpen.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Try
+                    IO.File.Copy(dlgOpen.FileName, conn.DataSource, True)
+                    MsgBox("Database Restored Successfully!", MsgBoxStyle.Information)
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                End Try
+            End If
+        End If
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
+        If AutomaticUpdater1.ForceCheckForUpdate() Then
+            MsgBox("A New Version Is Available!", MsgBoxStyle.Information)
+        Else
+            MsgBox("No Updates Available. You Have The Latest Version.", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    Private Sub SalesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesToolStripMenuItem2.Click
+        frmReportsSales.MdiParent = Me
+        frmReportsSales.Show()
+        frmReportsSales.Activate()
+    End Sub
+
+    Private Sub SalesReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReturnToolStripMenuItem1.Click
+        frmReportsSalesReturn.MdiParent = Me
+        frmReportsSalesReturn.Show()
+        frmReportsSalesReturn.Activate()
+    End Sub
+
+    Private Sub PurchaseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseToolStripMenuItem2.Click
+        frmReportsPurchase.MdiParent = Me
+        frmReportsPurchase.Show()
+        frmReportsPurchase.Activate()
+    End Sub
+
+    Private Sub PurchaseReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnToolStripMenuItem1.Click
+        frmReportsPurchaseReturn.MdiParent = Me
+        frmReportsPurchaseReturn.Show()
+        frmReportsPurchaseReturn.Activate()
+    End Sub
+
+    Private Sub StockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockToolStripMenuItem.Click
+        frmReportsItemsInStock.MdiParent = Me
+        frmReportsItemsInStock.Show()
+        frmReportsItemsInStock.Activate()
+    End Sub
+
+    Private Sub DamageStockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem1.Click
+        frmReportsDamageStock.MdiParent = Me
+        frmReportsDamageStock.Show()
+        frmReportsDamageStock.Activate()
+    End Sub
+
+    Private Sub VendorsPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsPaymentToolStripMenuItem.Click
+        frmReportsVendorPayment.MdiParent = Me
+        frmReportsVendorPayment.Show()
+        frmReportsVendorPayment.Activate()
+    End Sub
+
+    Private Sub ProfitAndLossAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitAndLossAccountToolStripMenuItem.Click
+        frmReportsAccountsRegister.MdiParent = Me
+        frmReportsAccountsRegister.Show()
+        frmReportsAccountsRegister.Activate()
     End Sub
 
     Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
