@@ -1,9 +1,10 @@
 ''' <summary>
-''' Placeholder with only the members its callers use; its own issue completes the screen.
+''' An expense voucher: frmAccountRegisterAddIncome's screen with the amount under Expenses and
+''' the account picked with frmAccountRegisterAddExpensesSelectAccount.
 ''' </summary>
 Public Class frmAccountRegisterAddExpenses
-    Inherits System.Windows.Forms.Form
 
-    Friend WithEvents txtAccountNo As New System.Windows.Forms.TextBox
-    Friend WithEvents txtAccountName As New System.Windows.Forms.TextBox
+    Protected Overrides Sub btnSelectAccount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        frmAccountRegisterAddExpensesSelectAccount.ShowDialog()
+    End Sub
 End Class
