@@ -98,7 +98,7 @@ Partial Class frmUserInfo
         Me.Expando1.Location = New System.Drawing.Point(12, 12)
         Me.Expando1.Margin = New System.Windows.Forms.Padding(0)
         Me.Expando1.Name = "Expando1"
-        Me.Expando1.Size = New System.Drawing.Size(675, 23)
+        Me.Expando1.Size = New System.Drawing.Size(675, 60)
         Me.Expando1.TabIndex = 0
         Me.Expando1.Text = "Expando1"
         '
