@@ -107,7 +107,9 @@ Public Class frmSalesReturnAdd
                 End If
                 ' The parameters are positional, so their order must match the question marks.
                 ' QtyAvailable receives txtQtyLeft as prepared by txtPurchaseQty_TextChanged, so
-                ' the stock goes up by the returned quantity.
+                ' the stock goes up by the returned quantity. The select dialogs and the item
+                ' lookup fill the quantity before the stock, so it is prepared again here.
+                txtPurchaseQty_TextChanged(sender, e)
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
                 cmd = New OleDbCommand(str, conn)
                 cmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)

@@ -106,6 +106,10 @@ Public Class frmSalesReturnAddSelectItem
         End Try
     End Sub
 
+    Private Sub dgrdItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
+        Flag = True
+    End Sub
+
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         If Flag = True Then
             Try
