@@ -30,6 +30,7 @@ Namespace Global.CrystalDecisions.Windows.Forms
                     grid.ReadOnly = True
                     grid.AllowUserToAddRows = False
                     grid.AllowUserToDeleteRows = False
+                    grid.BindingContext = New BindingContext()
                     grid.DataSource = table
                     Dim page As New TabPage(table.TableName)
                     page.Controls.Add(grid)
