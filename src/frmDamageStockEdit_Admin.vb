@@ -194,8 +194,15 @@ Public Class frmDamageStockEdit_Admin
                 comm1.ExecuteNonQuery()
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
 
-                ' The grid is bound to the items read at Load, so the new row goes into that table.
-                CType(dgrdItems.DataSource, DataTable).Rows.Add(txtAdjustmentId.Text, txtItemNo.Text, txtMEdicineName.Text, txtCOstPrice.Text, txtDamageQty.Text, txtAmount.Text, txtReason.Text)
+                Dim rowpocket As Integer
+                rowpocket = dgrdItems.Rows.Add()
+                Dim rowpocket1 As Integer
+                rowpocket1 = rowpocket.ToString()
+                dgrdItems(0, rowpocket1).Value = txtItemNo.Text
+                dgrdItems(1, rowpocket1).Value = txtMEdicineName.Text
+                dgrdItems(2, rowpocket1).Value = txtCOstPrice.Text
+                dgrdItems(3, rowpocket1).Value = txtDamageQty.Text
+                dgrdItems(4, rowpocket1).Value = txtAmount.Text
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtDamageQty.Clear()

@@ -14,20 +14,18 @@ Public Class InventoryTests
 
     ''' <summary>
     ''' Handles each modal form once, by its name. The steps run after the answering timer's tick
-    ''' returns, so the message boxes they raise are answered too; a form still open after them
-    ''' is closed.
+    ''' returns, so the message boxes they raise are answered too; a form still open after them,
+    ''' or one no handler names, is closed.
     ''' </summary>
     Private Sub Dialogs(ByVal ParamArray handlers() As KeyValuePair(Of String, Action(Of Form)))
         Dim seen As New HashSet(Of Form)
         OnDialog = Sub(f)
                        If Not seen.Add(f) Then Return
-                       For Each h In handlers
-                           If h.Key <> f.Name Then Continue For
-                           f.BeginInvoke(Sub()
-                                             h.Value.Invoke(f)
-                                             If f.Visible Then f.Close()
-                                         End Sub)
-                       Next
+                       Dim steps = handlers.FirstOrDefault(Function(h) h.Key = f.Name).Value
+                       f.BeginInvoke(Sub()
+                                         If steps IsNot Nothing Then steps.Invoke(f)
+                                         If f.Visible Then f.Close()
+                                     End Sub)
                    End Sub
     End Sub
 
@@ -205,19 +203,23 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
-    Public Sub AdministratorAddsDamageToASavedAdjustment()
-        AddItem("PANDOL", "PANADOL", 50, 2)
+    Public Sub AdministratorRemovesADamagedItemAndSavesTheAdjustment()
+        AddItem("PANDOL", "PANADOL", 46, 2)
         AddItem("ASPRIN", "ASPIRIN", 20, 1)
-        Exec("Insert Into DamageStock Values ('10001','2024/05/01','Shelf fell','Clerk',4)")
-        Exec("Insert Into DamageStockItem Values ('10001','PANDOL','PANADOL',2,'2',4,'Broken')")
-        Dim rows As Integer
+        Exec("Insert Into DamageStock Values ('10001','2024/05/01','Shelf fell','Clerk',8)")
+        Exec("Insert Into DamageStockItem Values ('10001','PANDOL','PANADOL',2,'4',8,'Broken')")
+        Dim picked As String = Nothing, rows As Integer
         Dialogs(OnForm("frmDamageStockEdit_Admin", Sub(f)
                                                        Dim ed = Forms.frmDamageStockEdit_Admin
+                                                       ' Its own item picker fills this form.
                                                        Ui.Click(ed.txtItemNo)
-                                                       ed.txtDamageQty.Text = "3"
+                                                       picked = ed.txtMEdicineName.Text
+                                                       ed.dgrdItems.CurrentCell = ed.dgrdItems.Rows(0).Cells(1)
+                                                       Ui.Click(ed.dgrdItems)
                                                        Answer("Yes")
-                                                       Ui.Click(ed.btnAdd)
+                                                       Ui.Click(ed.btnRemove)
                                                        rows = ed.dgrdItems.Rows.Count
+                                                       ed.txtDescription.Text = "Counted again"
                                                        Answer("Yes")
                                                        Ui.Click(ed.btnSave)
                                                    End Sub),
@@ -228,10 +230,12 @@ Public Class InventoryTests
                 Assert.True(Forms.frmDamageStock.btnEdit.Visible)
                 Forms.frmDamageStock.btnEdit.PerformClick()
             End Sub)
-        Assert.Equal(7D, CDec(Scalar("Select TotalAmount From DamageStock")))
-        Assert.Equal(2, Query("Select * From DamageStockItem").Rows.Count)
-        Assert.Equal(2, rows)
-        Assert.Equal("17", Scalar("Select QtyAvailable From Items Where ItemNo='ASPRIN'"))
+        Assert.Equal("ASPIRIN", picked)
+        Assert.Equal(0, rows)
+        Assert.Empty(Query("Select * From DamageStockItem").Rows)
+        Assert.Equal("50", Scalar("Select QtyAvailable From Items Where ItemNo='PANDOL'"))
+        Dim head = Query("Select * From DamageStock").Rows(0)
+        Assert.Equal({"Counted again", "0"}, {head("Description"), CDec(head("TotalAmount")).ToString()})
         Assert.Equal({"Records Saved Successfully!"}, Messages.Where(Function(m) Not m.StartsWith("Are You Sure")).ToArray())
     End Sub
 
