@@ -141,6 +141,23 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub AdministratorDeletesTheClickedItem()
+        AddItem("PANDOL", "PANADOL", 10, 2)
+        AddItem("ASPRIN", "ASPIRIN", 10, 2)
+        Run(Sub()
+                Dim list = Forms.frmItemsInStock
+                Open(list)
+                list.dgrdItems.CurrentCell = list.dgrdItems.Rows(1).Cells(0)
+                Ui.Click(list.dgrdItems)
+                Answer("Yes")
+                list.btnDelete.PerformClick()
+                Assert.Equal(1, list.dgrdItems.Rows.Count)
+            End Sub)
+        Assert.Equal("PANDOL", Scalar("Select ItemNo From Items"))
+        Assert.Contains("Selected Record Deleted Successfully!", Messages)
+    End Sub
+
+    <Fact>
     Public Sub DamageIsAddedFromPickedItemAndTakenFromStock()
         AddItem("PANDOL", "PANADOL", 50, 2.5D)
         Dialogs(OnForm("frmDamageStockAdd", Sub(f)
