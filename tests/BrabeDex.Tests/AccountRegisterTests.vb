@@ -27,14 +27,8 @@ Public Class AccountRegisterTests
 
     ''' <summary>The register's rows: voucher, account, opening, income, expenses, closing.</summary>
     Private Function Register() As String()
-        Using conn As Common.DbConnection = New PharmacyPro12DataSetTableAdapters.AccountRegisterTableAdapter().Connection
-            conn.Open()
-            Dim cmd = conn.CreateCommand()
-            cmd.CommandText = "Select VoucherNo, AccountNo, OpeningBal, Income, Expenses, ClosingBal From AccountRegister Order By VoucherNo"
-            Dim rows As New DataTable
-            rows.Load(cmd.ExecuteReader())
-            Return rows.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
-        End Using
+        Dim rows = Query("Select VoucherNo, AccountNo, OpeningBal, Income, Expenses, ClosingBal From AccountRegister Order By VoucherNo")
+        Return rows.Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
     End Function
 
     <Fact>

@@ -3,12 +3,6 @@
 Public Class MainMenuTests
     Inherits Ui
 
-    Private Shared Sub LogIn()
-        Forms.frmLogin.Show()
-        Forms.frmLogin.txtUserName.Text = "admin"
-        Forms.frmLogin.txtPassword.Text = "admin"
-        Ui.Click(Forms.frmLogin.btnLogin)
-    End Sub
 
     ''' <summary>Clicks the menu item and checks that the screen it names is showing inside the main window.</summary>
     Private Shared Sub Opens(ByVal item As ToolStripMenuItem, ByVal screen As Func(Of Form))

@@ -1,78 +1,6 @@
-Imports System.Reflection
-
-''' <summary>
-''' What the master-data tests share: the administrator's log-in, rows put in and read back
-''' through the program's own connection, and the modal Add/Edit dialog filled once.
-''' </summary>
-Public MustInherit Class MasterDataUi
-    Inherits Ui
-
-    ''' <summary>Logs in as the administrator and opens the screen inside the main window.</summary>
-    Protected Shared Sub Open(ByVal screen As Form)
-        Forms.frmLogin.Show()
-        Forms.frmLogin.txtUserName.Text = "admin"
-        Forms.frmLogin.txtPassword.Text = "admin"
-        Ui.Click(Forms.frmLogin.btnLogin)
-        screen.MdiParent = Forms.frmMain
-        screen.Show()
-    End Sub
-
-    Protected Shared Sub Exec(ByVal sql As String)
-        Dim conn As Common.DbConnection = New PharmacyPro12DataSetTableAdapters.UserAccountTableAdapter().Connection
-        conn.Open()
-        Dim cmd = conn.CreateCommand()
-        cmd.CommandText = sql
-        cmd.ExecuteNonQuery()
-        conn.Close()
-    End Sub
-
-    Protected Shared Function Query(ByVal sql As String) As DataTable
-        Dim conn As Common.DbConnection = New PharmacyPro12DataSetTableAdapters.UserAccountTableAdapter().Connection
-        conn.Open()
-        Dim cmd = conn.CreateCommand()
-        cmd.CommandText = sql
-        Dim t As New DataTable
-        t.Load(cmd.ExecuteReader())
-        conn.Close()
-        Return t
-    End Function
-
-    ''' <summary>
-    ''' Fills the next modal dialog of type T once, then leaves it to close itself. The steps run
-    ''' from the dialog's own message loop, outside the harness timer's tick, so the message boxes
-    ''' they raise are answered too.
-    ''' </summary>
-    Protected Sub Dialog(Of T As Form)(ByVal steps As Action(Of T))
-        Dim done As Boolean = False
-        OnDialog = Sub(f)
-                       If done OrElse Not TypeOf f Is T Then Return
-                       done = True
-                       f.BeginInvoke(Sub() steps(DirectCast(f, T)))
-                   End Sub
-    End Sub
-
-    ''' <summary>Makes the row whose first cell is key current, as a mouse click on it does.</summary>
-    Protected Shared Sub Pick(ByVal grid As DataGridView, ByVal key As String)
-        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = key).Cells(0)
-    End Sub
-
-    Protected Shared Sub DoubleClick(ByVal c As Control)
-        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
-    Protected Shared Sub Press(ByVal c As Control, ByVal key As Char)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {New KeyPressEventArgs(key)})
-    End Sub
-
-    Protected Shared Function Scalar(ByVal sql As String) As String
-        Dim t = Query(sql)
-        Return If(t.Rows.Count = 0, Nothing, CStr(t.Rows(0)(0)))
-    End Function
-End Class
-
 ''' <summary>Company Information: the store row loaded, its tax picked from the tax groups, saved.</summary>
 Public Class StoreInfoTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub StoreDetailsAreSaved()
@@ -122,7 +50,7 @@ End Class
 
 ''' <summary>Item types: add with the next id, edit and delete from the list.</summary>
 Public Class ItemTypesTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub ItemTypeIsAddedWithTheNextId()
@@ -175,7 +103,7 @@ End Class
 
 ''' <summary>Vendors: add, edit, delete, search, a vendor's purchases and orders, the vendor report.</summary>
 Public Class VendorsTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub FirstVendorIsAddedAs10001()
@@ -282,7 +210,7 @@ End Class
 
 ''' <summary>Customers: add, edit, delete and a customer's sales on click.</summary>
 Public Class CustomersTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub CustomerIsAddedWithTheNextNumber()
@@ -371,7 +299,7 @@ End Class
 
 ''' <summary>Tax groups: add with the next code, edit and delete.</summary>
 Public Class TaxGroupsTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub TaxGroupIsAddedWithTheNextCode()
@@ -426,7 +354,7 @@ End Class
 
 ''' <summary>Users: add with a free user name, a taken name refused, edit.</summary>
 Public Class UsersTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub UserIsAdded()
@@ -486,7 +414,7 @@ End Class
 
 ''' <summary>Accounts master: add with the next account number, edit.</summary>
 Public Class AccountsMasterTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     <Fact>
     Public Sub AccountIsAddedWithTheNextNumber()

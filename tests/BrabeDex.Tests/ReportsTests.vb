@@ -21,15 +21,6 @@ Public Class ReportsTests
         End Using
     End Sub
 
-    ''' <summary>Logs in as the administrator and opens the report screen inside the main window.</summary>
-    Private Shared Sub Open(ByVal screen As Form)
-        Forms.frmLogin.Show()
-        Forms.frmLogin.txtUserName.Text = "admin"
-        Forms.frmLogin.txtPassword.Text = "admin"
-        Ui.Click(Forms.frmLogin.btnLogin)
-        screen.MdiParent = Forms.frmMain
-        screen.Show()
-    End Sub
 
     ''' <summary>The first cell of each row that the viewer's grid for this table shows.</summary>
     Private Shared Function Shown(ByVal table As String) As String()

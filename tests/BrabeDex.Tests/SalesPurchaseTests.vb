@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Sales invoices, purchase invoices, purchase returns and sales returns, entered as a user
 ''' enters them after logging in: numbers typed and looked up with Enter, items added, saved.
@@ -8,38 +6,17 @@ Public Class SalesPurchaseTests
     Inherits Ui
 
     Public Sub New()
-        Sql("Insert Into Items Values ('10001','Tablet','Acme','Paracetamol','B1','A1','2.5','3','40','2030/01/01',100,NULL,'--')")
-        Sql("Insert Into Customer Values ('10001','John Smith','5 Elm Street','Springfield','555-0101')")
-        Sql("Insert Into Vendor Values ('10001','MedSupply','1 Dock Road','Springfield','555-0102',100)")
+        Query("Insert Into Items Values ('10001','Tablet','Acme','Paracetamol','B1','A1','2.5','3','40','2030/01/01',100,NULL,'--')")
+        Query("Insert Into Customer Values ('10001','John Smith','5 Elm Street','Springfield','555-0101')")
+        Query("Insert Into Vendor Values ('10001','MedSupply','1 Dock Road','Springfield','555-0102',100)")
     End Sub
 
-    ''' <summary>Runs SQL on the test's database; a Select returns its rows.</summary>
-    Private Function Sql(ByVal text As String) As DataTable
-        Using conn As Common.DbConnection = New BrabeDex.PharmacyPro12DataSetTableAdapters.ItemsTableAdapter().Connection
-            conn.Open()
-            Dim cmd = conn.CreateCommand()
-            cmd.CommandText = text
-            Dim rows As New DataTable
-            If text.StartsWith("Select") Then rows.Load(cmd.ExecuteReader()) Else cmd.ExecuteNonQuery()
-            Return rows
-        End Using
-    End Function
-
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
 
     Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Raise(box, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
     End Sub
 
-    Private Shared Sub LogIn()
-        Forms.frmLogin.Show()
-        Forms.frmLogin.txtUserName.Text = "admin"
-        Forms.frmLogin.txtPassword.Text = "admin"
-        Ui.Click(Forms.frmLogin.btnLogin)
-    End Sub
 
     ''' <summary>Sells 5 of item 10001 (stock 40, price 3) to customer 10001 and saves.</summary>
     Private Sub SellFive()
@@ -60,13 +37,13 @@ Public Class SalesPurchaseTests
                 LogIn()
                 SellFive()
             End Sub)
-        Dim sale = Sql("Select SalesNo, Customer, CustomerName, SoldBy, Amount, Tax, TotalAmount From Sales").Rows(0)
+        Dim sale = Query("Select SalesNo, Customer, CustomerName, SoldBy, Amount, Tax, TotalAmount From Sales").Rows(0)
         ' 5 x 3 = 15, VAT 5% = 0.75, total rounded to 16.
         Assert.Equal({"10001", "10001", "John Smith", "admin", "15", "0.75"}, sale.ItemArray.Take(6).Select(Function(v) CStr(v)))
         Assert.Equal(16D, CDec(sale(6)))
-        Dim line = Sql("Select ItemSalesNo, ItemNo, ManufacturerName, Qty, Price, ItemAmount From SalesItem").Rows(0)
+        Dim line = Query("Select ItemSalesNo, ItemNo, ManufacturerName, Qty, Price, ItemAmount From SalesItem").Rows(0)
         Assert.Equal({"10001", "10001", "Acme", "5", "3", "15"}, line.ItemArray.Select(Function(v) CStr(v)))
-        Dim item = Sql("Select QtyAvailable, StockValue From Items").Rows(0)
+        Dim item = Query("Select QtyAvailable, StockValue From Items").Rows(0)
         Assert.Equal("35", CStr(item(0)))
         Assert.Equal(87.5D, CDec(item(1)))
     End Sub
@@ -84,8 +61,8 @@ Public Class SalesPurchaseTests
                 Assert.Equal(0, sale.dgrdItems.Rows.Count)
             End Sub)
         Assert.Equal({"Sales Qty Cannot Be More Than Qty Available!", "Sales Qty Cannot Be Zero!"}, Messages)
-        Assert.Equal(0, Sql("Select * From SalesItem").Rows.Count)
-        Assert.Equal("40", CStr(Sql("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal(0, Query("Select * From SalesItem").Rows.Count)
+        Assert.Equal("40", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
     End Sub
 
     <Fact>
@@ -97,7 +74,7 @@ Public Class SalesPurchaseTests
                 Assert.True(Forms.frmSalesInvoice.Visible)
             End Sub)
         Assert.Equal({"Please Select Customer First!"}, Messages)
-        Assert.Equal(0, Sql("Select * From Sales").Rows.Count)
+        Assert.Equal(0, Query("Select * From Sales").Rows.Count)
     End Sub
 
     <Fact>
@@ -114,18 +91,18 @@ Public Class SalesPurchaseTests
                 Ui.Click(purchase.btnSave)
             End Sub)
         ' 10 x 2.5 = 25, VAT 1.25, total 26.25 kept whole as 26.
-        Dim row = Sql("Select PurchaseNo, Vendor, VendorName, Amount, TotalAmount From Purchase").Rows(0)
+        Dim row = Query("Select PurchaseNo, Vendor, VendorName, Amount, TotalAmount From Purchase").Rows(0)
         Assert.Equal({"10001", "10001", "MedSupply"}, row.ItemArray.Take(3).Select(Function(v) CStr(v)))
         Assert.Equal({25D, 26D}, {CDec(row(3)), CDec(row(4))})
-        Assert.Equal({"10001", "10001", "10", "2.5"}, Sql("Select ItemPurchaseNo, ItemNo, Qty, Price From PurchaseItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("50", CStr(Sql("Select QtyAvailable From Items").Rows(0)(0)))
-        Assert.Equal(126D, CDec(Sql("Select Amount From Vendor").Rows(0)(0)))
+        Assert.Equal({"10001", "10001", "10", "2.5"}, Query("Select ItemPurchaseNo, ItemNo, Qty, Price From PurchaseItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal("50", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal(126D, CDec(Query("Select Amount From Vendor").Rows(0)(0)))
     End Sub
 
     <Fact>
     Public Sub PurchaseReturnLeavesStockAndComesOffVendorBalance()
-        Sql("Insert Into Purchase Values ('10001','2024/05/02','2024/May','10001','MedSupply','1 Dock Road, Springfield',25,1.25,0,0,26)")
-        Sql("Insert Into PurchaseItem Values ('10001','10001','Paracetamol','10','2.5',25)")
+        Query("Insert Into Purchase Values ('10001','2024/05/02','2024/May','10001','MedSupply','1 Dock Road, Springfield',25,1.25,0,0,26)")
+        Query("Insert Into PurchaseItem Values ('10001','10001','Paracetamol','10','2.5',25)")
         Run(Sub()
                 LogIn()
                 Dim ret = Forms.frmPurchaseReturn
@@ -139,11 +116,11 @@ Public Class SalesPurchaseTests
                 Ui.Click(ret.btnSave)
             End Sub)
         ' 4 x 2.5 = 10, VAT 0.5, total 10.5 kept whole as 10.
-        Dim row = Sql("Select PurchaseReturnNo, PurchaseNo, PurchaseDate, VendorNo, AmountReturn, TotalAmountReturn, Notes From PurchaseReturn").Rows(0)
+        Dim row = Query("Select PurchaseReturnNo, PurchaseNo, PurchaseDate, VendorNo, AmountReturn, TotalAmountReturn, Notes From PurchaseReturn").Rows(0)
         Assert.Equal({"10001", "10001", "2024/05/02", "10001", "10", "10", "--"}, row.ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal({"10001", "10001", "4", "10"}, Sql("Select PurchaseReturnItemNo, ItemNo, Qty, ItemAmount From PurchaseReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("36", CStr(Sql("Select QtyAvailable From Items").Rows(0)(0)))
-        Assert.Equal(90D, CDec(Sql("Select Amount From Vendor").Rows(0)(0)))
+        Assert.Equal({"10001", "10001", "4", "10"}, Query("Select PurchaseReturnItemNo, ItemNo, Qty, ItemAmount From PurchaseReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal("36", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal(90D, CDec(Query("Select Amount From Vendor").Rows(0)(0)))
     End Sub
 
     ''' <summary>
@@ -183,16 +160,16 @@ Public Class SalesPurchaseTests
         ' The sale's and the return's two questions and saved message each, and nothing else.
         Assert.Equal(6, Messages.Count)
         Assert.Equal("Records Saved Successfully!", Messages(5))
-        Dim row = Sql("Select SalesReturnNo, SalesNo, CustomerNo, CustomerName, AmountReturn, TotalAmountReturn From SalesReturn").Rows(0)
+        Dim row = Query("Select SalesReturnNo, SalesNo, CustomerNo, CustomerName, AmountReturn, TotalAmountReturn From SalesReturn").Rows(0)
         Assert.Equal({"10001", "10001", "10001", "John Smith", "15", "16"}, row.ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal({"10001", "10001", "5", "15"}, Sql("Select ItemReturnNo, ItemNo, Qty, Amount From SalesReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("40", CStr(Sql("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal({"10001", "10001", "5", "15"}, Query("Select ItemReturnNo, ItemNo, Qty, Amount From SalesReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
+        Assert.Equal("40", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
     End Sub
 
     <Fact>
     Public Sub SalesReturnListOpensReturnWithItsItems()
-        Sql("Insert Into SalesReturn Values ('10001','2024/05/03','10001','2024/05/02','2024/May','10001','John Smith','5 Elm Street, Springfield','--',15,0.75,0,16,'Damaged box')")
-        Sql("Insert Into SalesReturnItem Values ('10001','10001','Acme','Paracetamol','5','3','15')")
+        Query("Insert Into SalesReturn Values ('10001','2024/05/03','10001','2024/05/02','2024/May','10001','John Smith','5 Elm Street, Springfield','--',15,0.75,0,16,'Damaged box')")
+        Query("Insert Into SalesReturnItem Values ('10001','10001','Acme','Paracetamol','5','3','15')")
         Dim shown As String() = Nothing
         OnDialog = Sub(f)
                        Dim edit = Forms.frmSalesReturnEdit

@@ -84,9 +84,78 @@ Public MustInherit Class Ui
         Next
     End Sub
 
+    ''' <summary>Raises an event of a control through its On... method, as the mouse or keyboard does.</summary>
+    Public Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
+    End Sub
+
     ''' <summary>Raises Click on any control, as a mouse click does.</summary>
     Public Shared Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Protected Shared Sub DoubleClick(ByVal c As Control)
+        Raise(c, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
+    Protected Shared Sub Press(ByVal c As Control, ByVal key As Char)
+        Raise(c, "OnKeyPress", New KeyPressEventArgs(key))
+    End Sub
+
+    ''' <summary>Logs in as the administrator: the main window opens.</summary>
+    Protected Shared Sub LogIn()
+        Forms.frmLogin.Show()
+        Forms.frmLogin.txtUserName.Text = "admin"
+        Forms.frmLogin.txtPassword.Text = "admin"
+        Click(Forms.frmLogin.btnLogin)
+    End Sub
+
+    ''' <summary>Logs in and opens the screen inside the main window.</summary>
+    Protected Shared Sub Open(ByVal screen As Form)
+        LogIn()
+        screen.MdiParent = Forms.frmMain
+        screen.Show()
+    End Sub
+
+    ''' <summary>Runs SQL on the test's database through the program's own connection.</summary>
+    Protected Shared Sub Exec(ByVal sql As String)
+        Query(sql)
+    End Sub
+
+    ''' <summary>Runs SQL on the test's database; a Select returns its rows.</summary>
+    Protected Shared Function Query(ByVal sql As String) As DataTable
+        Using conn As Common.DbConnection = New PharmacyPro12DataSetTableAdapters.UserAccountTableAdapter().Connection
+            conn.Open()
+            Dim cmd = conn.CreateCommand()
+            cmd.CommandText = sql
+            Dim rows As New DataTable
+            If sql.StartsWith("Select", StringComparison.OrdinalIgnoreCase) Then rows.Load(cmd.ExecuteReader()) Else cmd.ExecuteNonQuery()
+            Return rows
+        End Using
+    End Function
+
+    Protected Shared Function Scalar(ByVal sql As String) As String
+        Dim t = Query(sql)
+        Return If(t.Rows.Count = 0, Nothing, CStr(t.Rows(0)(0)))
+    End Function
+
+    ''' <summary>
+    ''' Fills the next modal dialog of type T once, then leaves it to close itself. The steps run
+    ''' from the dialog's own message loop, outside the harness timer's tick, so the message boxes
+    ''' they raise are answered too.
+    ''' </summary>
+    Protected Sub Dialog(Of T As Form)(ByVal steps As Action(Of T))
+        Dim done As Boolean = False
+        OnDialog = Sub(f)
+                       If done OrElse Not TypeOf f Is T Then Return
+                       done = True
+                       f.BeginInvoke(Sub() steps(DirectCast(f, T)))
+                   End Sub
+    End Sub
+
+    ''' <summary>Makes the row whose first cell is key current, as a mouse click on it does.</summary>
+    Protected Shared Sub Pick(ByVal grid As DataGridView, ByVal key As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = key).Cells(0)
     End Sub
 
     ''' <summary>Lets the UI thread handle what is queued (timers, painting) for a moment.</summary>
