@@ -1,14 +1,14 @@
 ''' <summary>Items in stock, the trial limit, damaged stock, purchase orders and vendor payments.</summary>
 Public Class InventoryTests
-    Inherits MasterDataUi
+    Inherits Ui
 
     Private Shared Sub AddItem(ByVal itemNo As String, ByVal name As String, ByVal qty As Integer, ByVal cost As Decimal)
         Exec(String.Format("Insert Into Items Values ('{0}','Tablet','--','{1}','B1','0','{2}','9','{3}','2030/01/01',{4},NULL,'--')", itemNo, name, cost, qty, qty * cost))
     End Sub
 
-    ''' <summary>Double-clicks a grid row as the user does.</summary>
-    Private Overloads Shared Sub DoubleClick(ByVal grid As DataGridView, ByVal row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
+    ''' <summary>Double-clicks the row whose first cell is key, as the user does.</summary>
+    Private Overloads Shared Sub DoubleClick(ByVal grid As DataGridView, ByVal key As String)
+        Pick(grid, key)
         DoubleClick(grid)
     End Sub
 
@@ -114,7 +114,7 @@ Public Class InventoryTests
                                               End Sub))
         Run(Sub()
                 Open(Forms.frmItemsInStock)
-                DoubleClick(Forms.frmItemsInStock.dgrdItems, 0)
+                DoubleClick(Forms.frmItemsInStock.dgrdItems, "PANDOL")
                 listed = Forms.frmItemsInStock.dgrdItems.Item(8, 0).Value
             End Sub)
         Assert.Equal("PANDOL|Tablet|PANADOL|2030/01/01", shown)
@@ -147,7 +147,7 @@ Public Class InventoryTests
         Run(Sub()
                 Dim list = Forms.frmItemsInStock
                 Open(list)
-                list.dgrdItems.CurrentCell = list.dgrdItems.Rows(1).Cells(0)
+                Pick(list.dgrdItems, "ASPRIN")
                 Ui.Click(list.dgrdItems)
                 Answer("Yes")
                 list.btnDelete.PerformClick()
@@ -171,7 +171,7 @@ Public Class InventoryTests
                                                 Answer("Yes")
                                                 Ui.Click(a.btnSave)
                                             End Sub),
-                OnForm("frmDamageStockAddSelectItem", Sub(f) DoubleClick(Forms.frmDamageStockAddSelectItem.dgrdItems, 0)))
+                OnForm("frmDamageStockAddSelectItem", Sub(f) DoubleClick(Forms.frmDamageStockAddSelectItem.dgrdItems, "PANDOL")))
         Run(Sub()
                 Open(Forms.frmDamageStock)
                 Forms.frmDamageStock.btnAddNew.PerformClick()
@@ -214,7 +214,7 @@ Public Class InventoryTests
                                              End Sub))
         Run(Sub()
                 Open(Forms.frmDamageStock)
-                DoubleClick(Forms.frmDamageStock.dgrdDamageStock, 0)
+                DoubleClick(Forms.frmDamageStock.dgrdDamageStock, "10001")
             End Sub)
         Assert.Equal("10001|2024/05/01|Shelf fell|1|PANDOL", shown)
     End Sub
@@ -240,7 +240,7 @@ Public Class InventoryTests
                                                        Answer("Yes")
                                                        Ui.Click(ed.btnSave)
                                                    End Sub),
-                OnForm("frmDamageStockEdit_AdminSelectItem", Sub(f) DoubleClick(Forms.frmDamageStockEdit_AdminSelectItem.dgrdItems, 1)))
+                OnForm("frmDamageStockEdit_AdminSelectItem", Sub(f) DoubleClick(Forms.frmDamageStockEdit_AdminSelectItem.dgrdItems, "ASPRIN")))
         Run(Sub()
                 Open(Forms.frmQuickLaunch)
                 Ui.Click(Forms.frmQuickLaunch.Button8)
@@ -270,8 +270,8 @@ Public Class InventoryTests
                                                   Answer("Yes")
                                                   Ui.Click(a.btnSave)
                                               End Sub),
-                OnForm("frmPurchaseOrderAddSelectVendor", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectVendor.dgrdItems, 0)),
-                OnForm("frmPurchaseOrderAddSelectItem", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectItem.dgrdItems, 0)))
+                OnForm("frmPurchaseOrderAddSelectVendor", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectVendor.dgrdItems, "10001")),
+                OnForm("frmPurchaseOrderAddSelectItem", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectItem.dgrdItems, "PANDOL")))
         Run(Sub()
                 Open(Forms.frmPurchaseOrder)
                 Forms.frmPurchaseOrder.btnAddNew.PerformClick()
@@ -294,7 +294,7 @@ Public Class InventoryTests
                                                End Sub))
         Run(Sub()
                 Open(Forms.frmPurchaseOrder)
-                DoubleClick(Forms.frmPurchaseOrder.dgrdPurchaseOrder, 0)
+                DoubleClick(Forms.frmPurchaseOrder.dgrdPurchaseOrder, "10001")
             End Sub)
         Assert.Equal("10001|2024/May|Acme|1", shown)
     End Sub
@@ -310,7 +310,7 @@ Public Class InventoryTests
                                                    Answer("Yes")
                                                    Ui.Click(a.btnSave)
                                                End Sub),
-                OnForm("frmVendorsPaymentAddSelectVendor", Sub(f) DoubleClick(Forms.frmVendorsPaymentAddSelectVendor.dgrdItems, 0)))
+                OnForm("frmVendorsPaymentAddSelectVendor", Sub(f) DoubleClick(Forms.frmVendorsPaymentAddSelectVendor.dgrdItems, "10001")))
         Run(Sub()
                 Open(Forms.frmVendorsPayment)
                 Forms.frmVendorsPayment.btnAddNew.PerformClick()
@@ -335,7 +335,7 @@ Public Class InventoryTests
                                                 End Sub))
         Run(Sub()
                 Open(Forms.frmVendorsPayment)
-                DoubleClick(Forms.frmVendorsPayment.dgrdVendorsPayment, 0)
+                DoubleClick(Forms.frmVendorsPayment.dgrdVendorsPayment, "10001")
             End Sub)
         Assert.Equal("10001|Acme|120|380|Cash", shown)
     End Sub
