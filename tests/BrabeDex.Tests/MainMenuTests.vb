@@ -99,6 +99,8 @@ Public Class MainMenuTests
         Dim accounts As New PharmacyPro12DataSetTableAdapters.AccountMasterTableAdapter
         Dim data As New PharmacyPro12DataSet
         OnDialog = Sub(f) PickFile(f, backup)
+        ' Mono's file dialogs open in the folder they last used, and show an error where it is gone.
+        GetType(Form).Assembly.GetType("System.Windows.Forms.MWFConfig").GetMethod("SetValue").Invoke(Nothing, New Object() {"FileDialog", "LastFolder", Environment.CurrentDirectory})
         Run(Sub()
                    LogIn()
                    Forms.frmMain.BackupToolStripMenuItem.PerformClick()

@@ -20,8 +20,9 @@ Public MustInherit Class Ui
     Private ReadOnly answers As New Queue(Of String)
     ''' <summary>The text of every message box answered, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
-    ''' <summary>What to do with a modal form other than a message box (its type name is given).</summary>
+    ''' <summary>What to do with a modal form other than a message box; run once per form, after the answering tick.</summary>
     Public OnDialog As Action(Of Form)
+    Private ReadOnly answered As New HashSet(Of Form)
 
     ''' <summary>The database file; the first connection makes it from the schema.</summary>
     Protected ReadOnly Database As String
@@ -44,7 +45,9 @@ Public MustInherit Class Ui
     ''' <summary>Runs the steps on a new UI thread and waits; an exception in them fails the test.</summary>
     Public Sub Run(ByVal steps As Action)
         Dim failure As Exception = Nothing
+        Dim caught As ThreadExceptionEventHandler = Sub(sender, e) If failure Is Nothing Then failure = e.Exception
         Dim t As New Thread(Sub()
+                                AddHandler Application.ThreadException, caught
                                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
                                 AddHandler timer.Tick, AddressOf AnswerModal
                                 timer.Start()
@@ -54,6 +57,7 @@ Public MustInherit Class Ui
                                     failure = ex
                                 Finally
                                     timer.Stop()
+                                    RemoveHandler Application.ThreadException, caught
                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                         f.Dispose()
                                     Next
@@ -61,27 +65,32 @@ Public MustInherit Class Ui
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
-        If Not t.Join(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("The UI steps did not finish.")
+        If Not t.Join(TimeSpan.FromSeconds(30)) Then
+            Dim hung As New TimeoutException("The UI steps did not finish. Open: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(f) f.GetType().Name)) & "; messages: " & String.Join(" | ", Messages), failure)
+            t.Abort()
+            t.Join(TimeSpan.FromSeconds(5))
+            Throw hung
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
     Private Sub AnswerModal(ByVal sender As Object, ByVal e As EventArgs)
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Modal OrElse Not f.Visible Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                Dim wanted As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
-                Dim buttons = f.Controls.OfType(Of Button)().ToList()
-                Dim pick = buttons.FirstOrDefault(Function(b) wanted IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted)
-                If pick Is Nothing Then pick = buttons.FirstOrDefault()
-                pick.PerformClick()
-            ElseIf OnDialog IsNot Nothing Then
-                OnDialog(f)
-            Else
-                f.Close()
-            End If
-        Next
+        Dim f As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(m) m.Modal AndAlso m.Visible)
+        If f Is Nothing Then Return
+        If f.GetType().Name = "MessageBoxForm" Then
+            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
+            Dim wanted As String = If(answers.Count > 0, answers.Dequeue(), Nothing)
+            Dim buttons = f.Controls.OfType(Of Button)().ToList()
+            Dim pick = buttons.FirstOrDefault(Function(b) wanted IsNot Nothing AndAlso b.Text.Replace("&", "") = wanted)
+            If pick Is Nothing Then pick = buttons.FirstOrDefault()
+            pick.PerformClick()
+        ElseIf OnDialog IsNot Nothing Then
+            ' Once per form, after this tick: a message box that its steps raise is answered too.
+            If answered.Add(f) Then f.BeginInvoke(OnDialog, f)
+        Else
+            f.Close()
+        End If
     End Sub
 
     ''' <summary>Raises an event of a control through its On... method, as the mouse or keyboard does.</summary>
