@@ -13,19 +13,14 @@ Public Class InventoryTests
     End Sub
 
     ''' <summary>
-    ''' Handles each modal form once, by its name. The steps run after the answering timer's tick
-    ''' returns, so the message boxes they raise are answered too; a form still open after them,
-    ''' or one no handler names, is closed.
+    ''' Handles each modal form by its name; a form still open after its steps, or one no handler
+    ''' names, is closed.
     ''' </summary>
     Private Sub Dialogs(ByVal ParamArray handlers() As KeyValuePair(Of String, Action(Of Form)))
-        Dim seen As New HashSet(Of Form)
         OnDialog = Sub(f)
-                       If Not seen.Add(f) Then Return
                        Dim steps = handlers.FirstOrDefault(Function(h) h.Key = f.Name).Value
-                       f.BeginInvoke(Sub()
-                                         If steps IsNot Nothing Then steps.Invoke(f)
-                                         If f.Visible Then f.Close()
-                                     End Sub)
+                       If steps IsNot Nothing Then steps.Invoke(f)
+                       If f.Visible Then f.Close()
                    End Sub
     End Sub
 

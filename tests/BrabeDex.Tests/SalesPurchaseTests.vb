@@ -129,21 +129,15 @@ Public Class SalesPurchaseTests
     ''' </summary>
     <Fact>
     Public Sub SalesReturnOfASaleRestoresStock()
-        Dim handled As New HashSet(Of Form)
         OnDialog = Sub(f)
-                       If Not handled.Add(f) Then Return
                        Select Case f.Name
                            Case "frmSalesReturnAdd"
-                               ' Its steps open dialogs of their own, so they run once this
-                               ' answer has returned.
-                               f.BeginInvoke(New Action(Sub()
-                                                            Dim add = Forms.frmSalesReturnAdd
-                                                            Ui.Click(add.CloudStartMenuButton1)
-                                                            Ui.Click(add.btnSelect)
-                                                            Answer("Yes", "Yes", "OK")
-                                                            Ui.Click(add.btnAdd)
-                                                            Ui.Click(add.btnSave)
-                                                        End Sub))
+                               Dim add = Forms.frmSalesReturnAdd
+                               Ui.Click(add.CloudStartMenuButton1)
+                               Ui.Click(add.btnSelect)
+                               Answer("Yes", "Yes", "OK")
+                               Ui.Click(add.btnAdd)
+                               Ui.Click(add.btnSave)
                            Case Else
                                Dim grid = CType(f.Controls.Find("dgrdItems", True)(0), DataGridView)
                                grid.CurrentCell = grid.Rows(0).Cells(0)

@@ -148,17 +148,10 @@ Public MustInherit Class Ui
         Return If(t.Rows.Count = 0, Nothing, CStr(t.Rows(0)(0)))
     End Function
 
-    ''' <summary>
-    ''' Fills the next modal dialog of type T once, then leaves it to close itself. The steps run
-    ''' from the dialog's own message loop, outside the harness timer's tick, so the message boxes
-    ''' they raise are answered too.
-    ''' </summary>
+    ''' <summary>Fills the modal dialog of type T, then leaves it to close itself.</summary>
     Protected Sub Dialog(Of T As Form)(ByVal steps As Action(Of T))
-        Dim done As Boolean = False
         OnDialog = Sub(f)
-                       If done OrElse Not TypeOf f Is T Then Return
-                       done = True
-                       f.BeginInvoke(Sub() steps(DirectCast(f, T)))
+                       If TypeOf f Is T Then steps(DirectCast(f, T))
                    End Sub
     End Sub
 
