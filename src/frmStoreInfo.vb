@@ -137,6 +137,10 @@ Public Class frmStoreInfo
                     ' so the store can be renamed. Every value, rates included, is sent as text.
                     cmd.Parameters.AddWithValue("@OldStoreName", frmMain.lblCompanyName.Text)
                     cmd.ExecuteReader()
+                    ' The header follows the saved row, so this form and the screens that find the
+                    ' store by it still match after a rename.
+                    frmMain.lblCompanyName.Text = txtCompanyName.Text
+                    frmMain.lblAddress.Text = txtAddress.Text & ", " & txtCity.Text
                     MsgBox("Company Information Updated Successfully!", MsgBoxStyle.Information)
                     Me.Close()
                 Else

@@ -16,6 +16,26 @@ Public Class StoreInfoTests
     End Sub
 
     <Fact>
+    Public Sub RenamedStoreIsStillFoundInTheSameSession()
+        Run(Sub()
+                   Open(Forms.frmStoreInfo)
+                   Forms.frmStoreInfo.txtCompanyName.Text = "Riverside Health Pharmacy"
+                   Forms.frmStoreInfo.txtTaxRate.Text = "7"
+                   Answer("Yes")
+                   Ui.Click(Forms.frmStoreInfo.btnSave)
+                   Assert.Equal("Riverside Health Pharmacy", Forms.frmMain.lblCompanyName.Text)
+                   Forms.frmMain.CompanyInformationToolStripMenuItem.PerformClick()
+                   Forms.frmStoreInfo.txtPhone.Text = "541-555-0199"
+                   Answer("Yes")
+                   Ui.Click(Forms.frmStoreInfo.btnSave)
+                   Ui.Click(Forms.frmQuickLaunch.btnSalesInvoice)
+                   Assert.Equal("7", Forms.frmSalesInvoice.txtTaxRate.Text)
+               End Sub)
+        Assert.Equal("Company Information Updated Successfully!", Messages.Last())
+        Assert.Equal("541-555-0199", Scalar("Select PhoneNo From StoreInfo Where StoreName='Riverside Health Pharmacy'"))
+    End Sub
+
+    <Fact>
     Public Sub EmptyRequiredFieldIsRefusedAndHighlighted()
         Run(Sub()
                    Open(Forms.frmStoreInfo)
