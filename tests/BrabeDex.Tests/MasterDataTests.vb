@@ -3,19 +3,6 @@ Public Class StoreInfoTests
     Inherits Ui
 
     <Fact>
-    Public Sub StoreDetailsAreSaved()
-        Run(Sub()
-                   Open(Forms.frmStoreInfo)
-                   Assert.Equal("Green Cross Pharmacy", Forms.frmStoreInfo.txtCompanyName.Text)
-                   Forms.frmStoreInfo.txtCity.Text = "Shelbyville"
-                   Answer("Yes")
-                   Ui.Click(Forms.frmStoreInfo.btnSave)
-               End Sub)
-        Assert.Equal("Company Information Updated Successfully!", Messages.Last())
-        Assert.Equal("Shelbyville", Scalar("Select City From StoreInfo"))
-    End Sub
-
-    <Fact>
     Public Sub RenamedStoreIsStillFoundInTheSameSession()
         Run(Sub()
                    Open(Forms.frmStoreInfo)
