@@ -80,9 +80,7 @@ Public Class InventoryTests
                                           Forms.frmActivate.txtSerialKey.Text = "ABCD-1234-EFGH-5678"
                                           Ui.Click(Forms.frmActivate.btnActivate)
                                           keyRefused = f.Visible
-                                          f.Close()
-                                      End Sub),
-                OnForm("frmItemsInStockAdd", Sub(f) f.Close()))
+                                      End Sub))
         Run(Sub()
                 Open(Forms.frmItemsInStock)
                 Forms.frmItemsInStock.btnAddNew.PerformClick()
@@ -205,7 +203,6 @@ Public Class InventoryTests
         Dialogs(OnForm("frmDamageStockEdit", Sub(f)
                                                  Dim v = Forms.frmDamageStockEdit
                                                  shown = v.txtAdjustmentId.Text & "|" & v.dtpDate.Text & "|" & v.txtDescription.Text & "|" & v.dgrdItems.Rows.Count & "|" & v.dgrdItems.Item(1, 0).Value
-                                                 f.Close()
                                              End Sub))
         Run(Sub()
                 Open(Forms.frmDamageStock)

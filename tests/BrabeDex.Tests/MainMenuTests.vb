@@ -3,7 +3,6 @@
 Public Class MainMenuTests
     Inherits Ui
 
-
     ''' <summary>Clicks the menu item and checks that the screen it names is showing inside the main window.</summary>
     Private Shared Sub Opens(ByVal item As ToolStripMenuItem, ByVal screen As Func(Of Form))
         item.PerformClick()

@@ -21,7 +21,6 @@ Public Class ReportsTests
         End Using
     End Sub
 
-
     ''' <summary>The first cell of each row that the viewer's grid for this table shows.</summary>
     Private Shared Function Shown(ByVal table As String) As String()
         Assert.True(Forms.frmReportsViewer.Visible)

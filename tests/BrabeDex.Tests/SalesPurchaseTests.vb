@@ -6,17 +6,15 @@ Public Class SalesPurchaseTests
     Inherits Ui
 
     Public Sub New()
-        Query("Insert Into Items Values ('10001','Tablet','Acme','Paracetamol','B1','A1','2.5','3','40','2030/01/01',100,NULL,'--')")
-        Query("Insert Into Customer Values ('10001','John Smith','5 Elm Street','Springfield','555-0101')")
-        Query("Insert Into Vendor Values ('10001','MedSupply','1 Dock Road','Springfield','555-0102',100)")
+        Exec("Insert Into Items Values ('10001','Tablet','Acme','Paracetamol','B1','A1','2.5','3','40','2030/01/01',100,NULL,'--')")
+        Exec("Insert Into Customer Values ('10001','John Smith','5 Elm Street','Springfield','555-0101')")
+        Exec("Insert Into Vendor Values ('10001','MedSupply','1 Dock Road','Springfield','555-0102',100)")
     End Sub
-
 
     Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String)
         box.Text = text
         Raise(box, "OnKeyPress", New KeyPressEventArgs(Chr(13)))
     End Sub
-
 
     ''' <summary>Sells 5 of item 10001 (stock 40, price 3) to customer 10001 and saves.</summary>
     Private Sub SellFive()
@@ -62,7 +60,7 @@ Public Class SalesPurchaseTests
             End Sub)
         Assert.Equal({"Sales Qty Cannot Be More Than Qty Available!", "Sales Qty Cannot Be Zero!"}, Messages)
         Assert.Equal(0, Query("Select * From SalesItem").Rows.Count)
-        Assert.Equal("40", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal("40", Scalar("Select QtyAvailable From Items"))
     End Sub
 
     <Fact>
@@ -95,14 +93,14 @@ Public Class SalesPurchaseTests
         Assert.Equal({"10001", "10001", "MedSupply"}, row.ItemArray.Take(3).Select(Function(v) CStr(v)))
         Assert.Equal({25D, 26D}, {CDec(row(3)), CDec(row(4))})
         Assert.Equal({"10001", "10001", "10", "2.5"}, Query("Select ItemPurchaseNo, ItemNo, Qty, Price From PurchaseItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("50", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
-        Assert.Equal(126D, CDec(Query("Select Amount From Vendor").Rows(0)(0)))
+        Assert.Equal("50", Scalar("Select QtyAvailable From Items"))
+        Assert.Equal(126D, CDec(Scalar("Select Amount From Vendor")))
     End Sub
 
     <Fact>
     Public Sub PurchaseReturnLeavesStockAndComesOffVendorBalance()
-        Query("Insert Into Purchase Values ('10001','2024/05/02','2024/May','10001','MedSupply','1 Dock Road, Springfield',25,1.25,0,0,26)")
-        Query("Insert Into PurchaseItem Values ('10001','10001','Paracetamol','10','2.5',25)")
+        Exec("Insert Into Purchase Values ('10001','2024/05/02','2024/May','10001','MedSupply','1 Dock Road, Springfield',25,1.25,0,0,26)")
+        Exec("Insert Into PurchaseItem Values ('10001','10001','Paracetamol','10','2.5',25)")
         Run(Sub()
                 LogIn()
                 Dim ret = Forms.frmPurchaseReturn
@@ -119,8 +117,8 @@ Public Class SalesPurchaseTests
         Dim row = Query("Select PurchaseReturnNo, PurchaseNo, PurchaseDate, VendorNo, AmountReturn, TotalAmountReturn, Notes From PurchaseReturn").Rows(0)
         Assert.Equal({"10001", "10001", "2024/05/02", "10001", "10", "10", "--"}, row.ItemArray.Select(Function(v) CStr(v)))
         Assert.Equal({"10001", "10001", "4", "10"}, Query("Select PurchaseReturnItemNo, ItemNo, Qty, ItemAmount From PurchaseReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("36", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
-        Assert.Equal(90D, CDec(Query("Select Amount From Vendor").Rows(0)(0)))
+        Assert.Equal("36", Scalar("Select QtyAvailable From Items"))
+        Assert.Equal(90D, CDec(Scalar("Select Amount From Vendor")))
     End Sub
 
     ''' <summary>
@@ -157,13 +155,13 @@ Public Class SalesPurchaseTests
         Dim row = Query("Select SalesReturnNo, SalesNo, CustomerNo, CustomerName, AmountReturn, TotalAmountReturn From SalesReturn").Rows(0)
         Assert.Equal({"10001", "10001", "10001", "John Smith", "15", "16"}, row.ItemArray.Select(Function(v) CStr(v)))
         Assert.Equal({"10001", "10001", "5", "15"}, Query("Select ItemReturnNo, ItemNo, Qty, Amount From SalesReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
-        Assert.Equal("40", CStr(Query("Select QtyAvailable From Items").Rows(0)(0)))
+        Assert.Equal("40", Scalar("Select QtyAvailable From Items"))
     End Sub
 
     <Fact>
     Public Sub SalesReturnListOpensReturnWithItsItems()
-        Query("Insert Into SalesReturn Values ('10001','2024/05/03','10001','2024/05/02','2024/May','10001','John Smith','5 Elm Street, Springfield','--',15,0.75,0,16,'Damaged box')")
-        Query("Insert Into SalesReturnItem Values ('10001','10001','Acme','Paracetamol','5','3','15')")
+        Exec("Insert Into SalesReturn Values ('10001','2024/05/03','10001','2024/05/02','2024/May','10001','John Smith','5 Elm Street, Springfield','--',15,0.75,0,16,'Damaged box')")
+        Exec("Insert Into SalesReturnItem Values ('10001','10001','Acme','Paracetamol','5','3','15')")
         Dim shown As String() = Nothing
         OnDialog = Sub(f)
                        Dim edit = Forms.frmSalesReturnEdit
