@@ -58,10 +58,6 @@ Public Class PerPixelAlphaForm
                 Win32.DeleteObject(hBitmap)
             End If
             Win32.DeleteDC(memDc)
-            Win32.DeleteDC(screenDc)
-            Win32.DeleteObject(oldBitmap)
-            Win32.DeleteObject(screenDc)
-            Win32.DeleteObject(memDc)
             GC.Collect()
             GC.WaitForPendingFinalizers()
         End Try
@@ -111,5 +107,10 @@ Public Class PerPixelAlphaForm
         Me.Top = Screen.PrimaryScreen.WorkingArea.Height - 200
         Me.Left = 0
 
+    End Sub
+
+    Private Sub PerPixelAlphaForm_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        tim.Stop()
+        tim.Dispose()
     End Sub
 End Class
