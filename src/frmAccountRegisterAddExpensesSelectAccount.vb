@@ -13,18 +13,21 @@ Public Class frmAccountRegisterAddExpensesSelectAccount
         Flag = True
     End Sub
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
-        ' With no current row, the exception is swallowed and the dialog stays open.
+        ' With no current row, a message is shown and the dialog stays open.
         Try
             Dim a As Integer
             a = dgrdItems.CurrentRow.Index
 
             ' Columns 0 and 1 are AccountNo and AccountName in designer order; reordering the grid
             ' columns changes what gets copied.
-            frmAccountRegisterAddExpenses.txtAccountNo.Text = dgrdItems.Item(0, a).Value
-            frmAccountRegisterAddExpenses.txtAccountName.Text = dgrdItems.Item(1, a).Value
+            Dim accNo As String = dgrdItems.Item(0, a).Value
+            Dim accName As String = dgrdItems.Item(1, a).Value
+            frmAccountRegisterAddExpenses.txtAccountNo.Text = accNo
+            frmAccountRegisterAddExpenses.txtAccountName.Text = accName
 
             Me.Close()
         Catch ex As Exception
+            MsgBox("Could not select the account: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -35,11 +38,14 @@ Public Class frmAccountRegisterAddExpensesSelectAccount
                 Dim a As Integer
                 a = dgrdItems.CurrentRow.Index
 
-                frmAccountRegisterAddExpenses.txtAccountNo.Text = dgrdItems.Item(0, a).Value
-                frmAccountRegisterAddExpenses.txtAccountName.Text = dgrdItems.Item(1, a).Value
+                Dim accNo As String = dgrdItems.Item(0, a).Value
+                Dim accName As String = dgrdItems.Item(1, a).Value
+                frmAccountRegisterAddExpenses.txtAccountNo.Text = accNo
+                frmAccountRegisterAddExpenses.txtAccountName.Text = accName
 
                 Me.Close()
             Catch ex As Exception
+                MsgBox("Could not select the account: " & ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             MsgBox("No Record Selected!", MsgBoxStyle.Critical)
