@@ -24,17 +24,19 @@ Public Class frmAccountRegisterAddIncomeSelectAccount
     ''' Double-click selects without checking Flag.
     ''' </summary>
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
-        ' On an empty grid CurrentRow is Nothing; the error is caught and the window stays open.
+        ' On an empty grid CurrentRow is Nothing; the error is shown and the window stays open.
         Try
             Dim rownumber As Integer
             rownumber = dgrdItems.CurrentRow.Index
             ' Columns 0 and 1 are AccountNo and AccountName in designer order; reordering columns
             ' changes what is copied.
-            frmAccountRegisterAddIncome.txtAccountNo.Text = dgrdItems.Item(0, rownumber).Value
-            frmAccountRegisterAddIncome.txtAccountName.Text = dgrdItems.Item(1, rownumber).Value
+            Dim accountNo As String = dgrdItems.Item(0, rownumber).Value
+            Dim accountName As String = dgrdItems.Item(1, rownumber).Value
+            frmAccountRegisterAddIncome.txtAccountNo.Text = accountNo
+            frmAccountRegisterAddIncome.txtAccountName.Text = accountName
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -43,10 +45,13 @@ Public Class frmAccountRegisterAddIncomeSelectAccount
             Try
                 Dim rownumber As Integer
                 rownumber = dgrdItems.CurrentRow.Index
-                frmAccountRegisterAddIncome.txtAccountNo.Text = dgrdItems.Item(0, rownumber).Value
-                frmAccountRegisterAddIncome.txtAccountName.Text = dgrdItems.Item(1, rownumber).Value
+                Dim accountNo As String = dgrdItems.Item(0, rownumber).Value
+                Dim accountName As String = dgrdItems.Item(1, rownumber).Value
+                frmAccountRegisterAddIncome.txtAccountNo.Text = accountNo
+                frmAccountRegisterAddIncome.txtAccountName.Text = accountName
                 Me.Close()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             MsgBox("No Record Selected!", MsgBoxStyle.Critical)
