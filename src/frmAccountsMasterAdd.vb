@@ -23,6 +23,7 @@ Public Class frmAccountsMasterAdd
         ' the key. Modifiers must be exactly Control, so Ctrl+Shift+S does nothing.
         If e.KeyCode = Keys.S And e.Modifiers = Keys.Control Then
             Try
+                If txtAccountName.Text = "" Then MsgBox("Account Name Cannot Be Empty!", MsgBoxStyle.Critical) : Exit Sub
                 If txtDescription.Text = "" Then txtDescription.Text = "--"
                 If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     ' OLE DB binds "?" placeholders by position, not by name, so the three
@@ -49,6 +50,7 @@ Public Class frmAccountsMasterAdd
                 End If
 
             Catch ex As Exception
+                conn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -61,6 +63,10 @@ Public Class frmAccountsMasterAdd
 
     Private Sub frmAccountsMasterAdd_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+    End Sub
+
+    Private Sub frmAccountsMasterAdd_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        conn.Dispose()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -99,6 +105,7 @@ Public Class frmAccountsMasterAdd
 
         Catch ex As Exception
             ' On any failure the dialog stays open with the entered values kept for another try.
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
