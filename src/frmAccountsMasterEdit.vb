@@ -31,12 +31,16 @@ Public Class frmAccountsMasterEdit
                     ' account number.
                     cmdclinic.Parameters.AddWithValue("@AccountName", Me.txtAccountName.Text)
                     cmdclinic.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
-                    ' An account number that matches no row raises no error, so the success
-                    ' message still shows.
+                    ' An account number that matches no row raises no error, so the affected
+                    ' row count is checked below.
                     cmdclinic.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
                     conn.Open()
-                    cmdclinic.ExecuteReader()
+                    Dim rowsAffected As Integer = cmdclinic.ExecuteNonQuery()
                     conn.Close()
+                    If rowsAffected = 0 Then
+                        MsgBox("No Record Found For This Account No!", MsgBoxStyle.Exclamation)
+                        Exit Try
+                    End If
                     MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                     ' This reloads the account list on the shared frmAccountsMaster instance so it
                     ' shows the new values once this form closes.
@@ -48,6 +52,7 @@ Public Class frmAccountsMasterEdit
                     Exit Try
                 End If
             Catch ex As Exception
+                conn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -81,8 +86,12 @@ Public Class frmAccountsMasterEdit
                 cmdclinic.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
                 cmdclinic.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
                 conn.Open()
-                cmdclinic.ExecuteReader()
+                Dim rowsAffected As Integer = cmdclinic.ExecuteNonQuery()
                 conn.Close()
+                If rowsAffected = 0 Then
+                    MsgBox("No Record Found For This Account No!", MsgBoxStyle.Exclamation)
+                    Exit Try
+                End If
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                 frmAccountsMaster.AccountMasterTableAdapter.Fill(frmAccountsMaster.PharmacyPro12DataSet.AccountMaster)
                 Call clearAllFields()
@@ -92,6 +101,7 @@ Public Class frmAccountsMasterEdit
                 Exit Try
             End If
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
