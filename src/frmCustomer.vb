@@ -181,16 +181,16 @@ Public Class frmCustomer
             Dim a As Integer
             a = dgrdVendors.CurrentRow.Index
             ' Indexes 0 to 4 follow the designer column order, so reordering the columns sends
-            ' values into the wrong fields. Any exception here ends silently, and the edit dialog
+            ' values into the wrong fields. Any exception here is reported, and the edit dialog
             ' does not open.
             frmCustomersEdit.txtCustomerNo.Text = dgrdVendors.Item(0, a).Value
             frmCustomersEdit.txtCustomerName.Text = dgrdVendors.Item(1, a).Value
-            frmCustomersEdit.txtAddress.Text = dgrdVendors.Item(2, a).Value
-            frmCustomersEdit.txtCity.Text = dgrdVendors.Item(3, a).Value
-            frmCustomersEdit.txtPhoneNo.Text = dgrdVendors.Item(4, a).Value
+            frmCustomersEdit.txtAddress.Text = Convert.ToString(dgrdVendors.Item(2, a).Value)
+            frmCustomersEdit.txtCity.Text = Convert.ToString(dgrdVendors.Item(3, a).Value)
+            frmCustomersEdit.txtPhoneNo.Text = Convert.ToString(dgrdVendors.Item(4, a).Value)
             frmCustomersEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -209,8 +209,8 @@ Public Class frmCustomer
                     Dim cmd As New OleDbCommand(str, conn)
                     cmd.Parameters.AddWithValue("@CustomerNo", Convert.ToString(dgrdVendors.Item(0, a).Value))
                     cmd.ExecuteNonQuery()
-                    ' Only delete closes the connection. The other handlers reopen it if it is
-                    ' closed and leave it open.
+                    ' Only delete and closing the form close the connection. The other handlers
+                    ' reopen it if it is closed and leave it open.
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     ' ClearBeforeFill is True, so refilling replaces the rows rather than
@@ -227,5 +227,9 @@ Public Class frmCustomer
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub frmCustomer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class
