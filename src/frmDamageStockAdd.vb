@@ -92,7 +92,12 @@ Public Class frmDamageStockAdd
                     txtDamageQty.Select()
                 End If
             Catch ex As Exception
-
+                txtMEdicineName.Clear()
+                txtCOstPrice.Clear()
+                txtQtyAvailable.Clear()
+                txtStockValue.Clear()
+                txtDamageQty.Clear()
+                MsgBox(ex.Message, vbCritical)
             End Try
         End If
     End Sub
@@ -104,7 +109,7 @@ Public Class frmDamageStockAdd
         Try
             ' Val of an empty box is 0. Clearing the box re-fires this handler with 0, which
             ' passes the check and shows the full quantity as left.
-            If Val(txtDamageQty.Text) > Val(txtQtyAvailable.Text) Then
+            If Not Flag AndAlso Val(txtDamageQty.Text) > Val(txtQtyAvailable.Text) Then
                 MsgBox("Damage Qty Cannot BE More Than Qty Available!", vbCritical)
                 txtDamageQty.Clear()
                 Exit Sub
@@ -112,10 +117,10 @@ Public Class frmDamageStockAdd
             ' For example, 50 available minus 5 damaged at a cost of 2.5 gives 45 left, a stock
             ' value of 112.5 and an amount of 12.5.
             txtQtyLeft.Text = Val(txtQtyAvailable.Text) - Val(txtDamageQty.Text)
-            ' The text boxes are multiplied as strings, which VB converts to numbers. An empty
-            ' cost price throws here, and the empty catch leaves the previous values.
-            txtStockValue.Text = Val(txtQtyLeft.Text * txtCOstPrice.Text)
-            txtAmount.Text = Val(txtDamageQty.Text * txtCOstPrice.Text)
+            ' Each text box is converted with Val before multiplying, so an empty cost price
+            ' counts as 0.
+            txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCOstPrice.Text)
+            txtAmount.Text = Val(txtDamageQty.Text) * Val(txtCOstPrice.Text)
         Catch ex As Exception
 
         End Try
@@ -124,6 +129,7 @@ Public Class frmDamageStockAdd
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        Dim tran As OleDbTransaction = Nothing
         Try
             If txtItemNo.Text = "" Then
                 MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
@@ -136,6 +142,7 @@ Public Class frmDamageStockAdd
             If txtReason.Text = "" Then txtReason.Text = "--"
             If MsgBox("Are You Sure To Add Items ? " & vbCr & "You Cannot Restore the Items Once You Add", vbYesNo + vbQuestion) = MsgBoxResult.Yes Then
                 If conn.State = ConnectionState.Closed Then conn.Open()
+                tran = conn.BeginTransaction()
                 ' This writes the qty left and stock value already worked out by
                 ' txtDamageQty_TextChanged, so stock drops as soon as an item is added, before
                 ' Save.
@@ -144,7 +151,8 @@ Public Class frmDamageStockAdd
                 cmd.Parameters.AddWithValue("?", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("?", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.Transaction = tran
+                cmd.ExecuteNonQuery()
                 ' OLE DB binds "?" parameters by position, so the seven values below must follow
                 ' the column order of DamageStockItem.
                 str = "Insert into DamageStockItem values(?,?,?,?,?,?,?)"
@@ -156,7 +164,10 @@ Public Class frmDamageStockAdd
                 cmd1.Parameters.AddWithValue("?", txtDamageQty.Text)
                 cmd1.Parameters.AddWithValue("?", txtAmount.Text)
                 cmd1.Parameters.AddWithValue("?", txtReason.Text)
+                cmd1.Transaction = tran
                 cmd1.ExecuteNonQuery()
+                tran.Commit()
+                tran = Nothing
                 ' This is the running total of the adjustment. Removing an item subtracts its
                 ' amount again.
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
@@ -192,6 +203,7 @@ Public Class frmDamageStockAdd
                 txtReason.Clear()
             End If
         Catch ex As Exception
+            If tran IsNot Nothing Then tran.Rollback()
             MsgBox(ex.Message, vbCritical)
         End Try
     End Sub
@@ -214,21 +226,40 @@ Public Class frmDamageStockAdd
             If txtReason.Text = "" Then txtReason.Text = "--"
             If MsgBox("Are You Sure To Remove Item ? " & vbCr & "You Cannot Restore the Items Once You Removed", vbYesNo + vbQuestion) = MsgBoxResult.Yes Then
                 If conn.State = ConnectionState.Closed Then conn.Open()
+                ' Every row of this item in this adjustment is deleted below, so the stock and the
+                ' total are restored by the summed quantity and amount of those rows.
+                str = "Select Sum(DamageQty), Sum(Amount) From DamageStockItem Where ItemAdjustmentId=? and ItemNo=?"
+                Dim daSum As New OleDbDataAdapter(str, conn)
+                daSum.SelectCommand.Parameters.AddWithValue("?", txtAdjustmentId.Text)
+                daSum.SelectCommand.Parameters.AddWithValue("?", txtItemNo.Text)
+                Dim dtSum As New DataTable
+                daSum.Fill(dtSum)
+                If Not IsDBNull(dtSum.Rows(0).Item(0)) Then
+                    Flag = True
+                    txtDamageQty.Text = dtSum.Rows(0).Item(0)
+                    Flag = False
+                    txtAmount.Text = dtSum.Rows(0).Item(1)
+                    txtQtyLeft.Text = Val(txtQtyAvailable.Text) + Val(txtDamageQty.Text)
+                    txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCOstPrice.Text)
+                End If
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
                 Dim cmd As New OleDbCommand(str, conn)
                 cmd.Parameters.AddWithValue("?", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("?", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 str = "Delete * from DamageStockItem Where ItemAdjustmentId=?  and ItemNo=?"
                 Dim cmd1 As New OleDbCommand(str, conn)
                 cmd1.Parameters.AddWithValue("?", txtAdjustmentId.Text)
                 cmd1.Parameters.AddWithValue("?", txtItemNo.Text)
                 cmd1.ExecuteNonQuery()
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) - Val(txtAmount.Text)
-                ' This removes the row picked in dgrdItems_Click, which is the row whose values
-                ' fill the text boxes.
-                dgrdItems.Rows.Remove(dgrdItems.CurrentRow)
+                ' Removes every row of this item, as the database rows were all deleted above.
+                For i As Integer = dgrdItems.Rows.Count - 1 To 0 Step -1
+                    If Not dgrdItems.Rows(i).IsNewRow AndAlso Convert.ToString(dgrdItems.Item(0, i).Value) = txtItemNo.Text Then
+                        dgrdItems.Rows.RemoveAt(i)
+                    End If
+                Next
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtDamageQty.Clear()
@@ -262,8 +293,8 @@ Public Class frmDamageStockAdd
 
     ''' <summary>
     ''' Clicking a row switches the form to remove mode. The stock quantity is read fresh from Items
-    ''' because the grid row holds only the damaged quantity. Quantity is filled before the damaged
-    ''' quantity, so the TextChanged check compares against the current stock.
+    ''' because the grid row holds only the damaged quantity. The TextChanged check is skipped while
+    ''' the row's damaged quantity is filled, as that quantity was already taken from the stock.
     ''' </summary>
     Private Sub dgrdItems_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.Click
         btnRemove.Enabled = True
@@ -278,17 +309,22 @@ Public Class frmDamageStockAdd
             adpt.SelectCommand.Parameters.AddWithValue("?", CStr(dgrdItems.Item(0, idx).Value))
             Dim dt As New DataTable
             adpt.Fill(dt)
-            ' If the item no longer exists, Rows(0) throws and the empty catch leaves the
-            ' remaining fields as they were.
+            ' If the item no longer exists, Rows(0) throws and the catch leaves the remaining
+            ' fields as they were and turns remove mode off.
             txtQtyAvailable.Text = dt.Rows(0).Item(0)
             txtMEdicineName.Text = dgrdItems.Item(1, idx).Value
             txtCOstPrice.Text = dgrdItems.Item(2, idx).Value
             ' Setting this fires txtDamageQty_TextChanged, which recomputes qty left and amount as
             ' a deduction. btnRemove_Click then overwrites them with the restored values.
+            Flag = True
             txtDamageQty.Text = dgrdItems.Item(3, idx).Value
+            Flag = False
             txtAmount.Text = dgrdItems.Item(4, idx).Value
         Catch ex As Exception
-
+            Flag = False
+            btnRemove.Enabled = False
+            btnAdd.Enabled = True
+            MsgBox(ex.Message, vbCritical)
         End Try
     End Sub
 
@@ -333,5 +369,9 @@ Public Class frmDamageStockAdd
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         frmDamageStockAddSelectItem.ShowDialog()
+    End Sub
+
+    Private Sub frmDamageStockAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
     End Sub
 End Class
