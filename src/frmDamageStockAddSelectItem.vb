@@ -10,6 +10,10 @@ Public Class frmDamageStockAddSelectItem
 
     End Sub
 
+    Private Sub frmDamageStockAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub txtItemType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         txtItemType.Click
 
@@ -108,7 +112,7 @@ Public Class frmDamageStockAddSelectItem
     End Sub
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' If no row is current or a copied cell holds DBNull, the exception is caught silently
+            ' If no row is current or a copied cell holds DBNull, the error is shown to the user
             ' and this form stays open.
             Dim r As Integer = dgrdItems.CurrentRow.Index
             ' Column indexes follow the designer column order: 0 ItemNo, 3 MedicineName, 6
@@ -121,6 +125,7 @@ Public Class frmDamageStockAddSelectItem
             frmDamageStockAdd.txtStockValue.Text = dgrdItems.Item(10, r).Value
             Me.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, vbCritical)
         End Try
 
     End Sub
@@ -139,6 +144,7 @@ Public Class frmDamageStockAddSelectItem
                 frmDamageStockAdd.txtStockValue.Text = dgrdItems.Item(10, r).Value
                 Me.Close()
             Catch ex As Exception
+                MsgBox(ex.Message, vbCritical)
             End Try
 
         Else
