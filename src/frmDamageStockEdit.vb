@@ -21,6 +21,8 @@ Public Class frmDamageStockEdit
             dgrdItems.DataSource = ds1.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
