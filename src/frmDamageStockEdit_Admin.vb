@@ -2,7 +2,7 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' One connection serves every handler. Each handler opens it only when closed, and it is closed
-''' again only after a save.
+''' again after a save and when the form closes.
 ''' </summary>
 Public Class frmDamageStockEdit_Admin
     Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
@@ -116,6 +116,10 @@ Public Class frmDamageStockEdit_Admin
         txtQtyLeft.Clear()
     End Sub
 
+    Private Sub frmDamageStockEdit_Admin_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     ''' <summary>
     ''' Item numbers are picked through the selection dialog; btnSelect is hidden, so clicking this
     ''' box is the way in.
@@ -135,8 +139,7 @@ Public Class frmDamageStockEdit_Admin
     ''' <summary>
     ''' Recomputes the figures for adding damage, which takes stock away. Example: 40 in stock, 5
     ''' damaged, cost 2.50 gives 35 left, stock value 87.50 and amount 12.50. If a box is empty or
-    ''' not numeric, CDbl throws and the exception is swallowed, so the last two boxes keep their
-    ''' earlier values.
+    ''' not numeric, CDbl throws and the last two boxes are cleared.
     ''' </summary>
     Private Sub txtDamageQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDamageQty.TextChanged
         Try
@@ -144,6 +147,8 @@ Public Class frmDamageStockEdit_Admin
             txtStockValue.Text = Val(CDbl(txtQtyLeft.Text) * CDbl(Me.txtCOstPrice.Text))
             txtAmount.Text = Val(CDbl(txtDamageQty.Text) * CDbl(Me.txtCOstPrice.Text))
         Catch ex As Exception
+            txtStockValue.Clear()
+            txtAmount.Clear()
 
         End Try
 
@@ -179,7 +184,10 @@ Public Class frmDamageStockEdit_Admin
                 comm.Parameters.AddWithValue("@QtyAvailable", Me.txtQtyLeft.Text)
                 comm.Parameters.AddWithValue("@StockValue", Me.txtStockValue.Text)
                 comm.Parameters.AddWithValue("@ItemNo", Me.txtItemNo.Text)
-                comm.ExecuteReader()
+                Dim trans As OleDbTransaction = conn.BeginTransaction()
+                Try
+                comm.Transaction = trans
+                comm.ExecuteNonQuery()
                 ' There is no column list, so the values must follow the table's column order:
                 ' ItemAdjustmentId, ItemNo, MedicineName, CostPrice, DamageQty, Amount, Reason.
                 str = "Insert into DamageStockItem values(?,?,?,?,?,?,?)"
@@ -191,18 +199,18 @@ Public Class frmDamageStockEdit_Admin
                 comm1.Parameters.AddWithValue("@DamageQty", txtDamageQty.Text)
                 comm1.Parameters.AddWithValue("@Amount", txtAmount.Text)
                 comm1.Parameters.AddWithValue("@Reason", txtReason.Text)
+                comm1.Transaction = trans
                 comm1.ExecuteNonQuery()
+                trans.Commit()
+                Catch
+                    trans.Rollback()
+                    Throw
+                End Try
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
 
-                Dim rowpocket As Integer
-                rowpocket = dgrdItems.Rows.Add()
-                Dim rowpocket1 As Integer
-                rowpocket1 = rowpocket.ToString()
-                dgrdItems(0, rowpocket1).Value = txtItemNo.Text
-                dgrdItems(1, rowpocket1).Value = txtMEdicineName.Text
-                dgrdItems(2, rowpocket1).Value = txtCOstPrice.Text
-                dgrdItems(3, rowpocket1).Value = txtDamageQty.Text
-                dgrdItems(4, rowpocket1).Value = txtAmount.Text
+                ' The grid is bound to the DamageStockItem table loaded at start, so the new row is
+                ' added to that table in the same column order as the insert above.
+                CType(dgrdItems.DataSource, DataTable).Rows.Add(txtAdjustmentId.Text, txtItemNo.Text, txtMEdicineName.Text, txtCOstPrice.Text, txtDamageQty.Text, txtAmount.Text, txtReason.Text)
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtDamageQty.Clear()
@@ -262,6 +270,21 @@ Public Class frmDamageStockEdit_Admin
                     conn.Open()
                 End If
 
+                ' Every row of this item in this adjustment is deleted below, so the stock and the
+                ' total are restored by the summed quantity and amount of those rows.
+                str = "Select Sum(DamageQty), Sum(Amount) From DamageStockItem Where ItemAdjustmentId=? and ItemNo=?"
+                Dim daSum As OleDbDataAdapter = New OleDbDataAdapter(str, conn)
+                daSum.SelectCommand.Parameters.AddWithValue("@ItemAdjustmentId", txtAdjustmentId.Text)
+                daSum.SelectCommand.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                Dim dtSum As DataTable = New DataTable
+                daSum.Fill(dtSum)
+                If Not IsDBNull(dtSum.Rows(0).Item(0)) Then
+                    txtDamageQty.Text = dtSum.Rows(0).Item(0)
+                    txtAmount.Text = dtSum.Rows(0).Item(1)
+                    txtQtyLeft.Text = Val(txtQtyAvailable.Text) + Val(txtDamageQty.Text)
+                    txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCOstPrice.Text)
+                End If
+
                 str = "Update Items set QtyAvailable=?,StockValue=? where ItemNo=(?)"
                 Dim comm As New OleDbCommand(str, conn)
                 comm.Parameters.AddWithValue("@QtyAvailable", Me.txtQtyLeft.Text)
@@ -279,9 +302,13 @@ Public Class frmDamageStockEdit_Admin
                 ' the total is then unchanged.
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) - Val(txtAmount.Text)
 
-                ' Removes the selected row from the grid's bound table; the database row was
-                ' already deleted above.
-                dgrdItems.Rows.Remove(Me.dgrdItems.CurrentRow)
+                ' Removes every row of this item from the grid's bound table; the database rows
+                ' were already deleted above.
+                For i As Integer = dgrdItems.Rows.Count - 1 To 0 Step -1
+                    If Not dgrdItems.Rows(i).IsNewRow AndAlso Convert.ToString(dgrdItems.Item(1, i).Value) = txtItemNo.Text Then
+                        dgrdItems.Rows.RemoveAt(i)
+                    End If
+                Next
                 Me.txtItemNo.Text = ""
                 Me.txtMEdicineName.Clear()
                 Me.txtDamageQty.Clear()
