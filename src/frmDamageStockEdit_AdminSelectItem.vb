@@ -10,6 +10,10 @@ Public Class frmDamageStockEdit_AdminSelectItem
 
     End Sub
 
+    Private Sub frmDamageStockEdit_AdminSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub txtItemType_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemType.Click
 
     End Sub
@@ -96,21 +100,26 @@ Public Class frmDamageStockEdit_AdminSelectItem
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' On an empty grid CurrentRow is Nothing, and the catch leaves this form open with
-            ' nothing copied.
+            ' On an empty grid CurrentRow is Nothing, so the user is told and this form stays open
+            ' with nothing copied.
+            If dgrdItems.CurrentRow Is Nothing Then
+                MsgBox("Please Select Record First!", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
             Dim i As Integer = dgrdItems.CurrentRow.Index
             ' The indexes 0, 3, 6, 8 and 10 follow the Designer column order (ItemNo,
             ' MedicineName, CostPrice, QtyAvailable, StockValue). Search results keep these
             ' columns because AutoGenerateColumns is False, so reordering the columns changes what
             ' gets copied.
-            frmDamageStockEdit_Admin.txtItemNo.Text = dgrdItems.Item(0, i).Value
-            frmDamageStockEdit_Admin.txtMEdicineName.Text = dgrdItems.Item(3, i).Value
-            frmDamageStockEdit_Admin.txtCOstPrice.Text = dgrdItems.Item(6, i).Value
-            frmDamageStockEdit_Admin.txtQtyAvailable.Text = dgrdItems.Item(8, i).Value
-            frmDamageStockEdit_Admin.txtStockValue.Text = dgrdItems.Item(10, i).Value
+            frmDamageStockEdit_Admin.txtItemNo.Text = Convert.ToString(dgrdItems.Item(0, i).Value)
+            frmDamageStockEdit_Admin.txtMEdicineName.Text = Convert.ToString(dgrdItems.Item(3, i).Value)
+            frmDamageStockEdit_Admin.txtCOstPrice.Text = Convert.ToString(dgrdItems.Item(6, i).Value)
+            frmDamageStockEdit_Admin.txtQtyAvailable.Text = Convert.ToString(dgrdItems.Item(8, i).Value)
+            frmDamageStockEdit_Admin.txtStockValue.Text = Convert.ToString(dgrdItems.Item(10, i).Value)
             Me.Close()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -119,14 +128,19 @@ Public Class frmDamageStockEdit_AdminSelectItem
         ' row copied is whatever CurrentRow is.
         If Flag = True Then
             Try
+                If dgrdItems.CurrentRow Is Nothing Then
+                    MsgBox("Please Select Record First!", MsgBoxStyle.Critical)
+                    Exit Sub
+                End If
                 Dim i As Integer = dgrdItems.CurrentRow.Index
-                frmDamageStockEdit_Admin.txtItemNo.Text = dgrdItems.Item(0, i).Value
-                frmDamageStockEdit_Admin.txtMEdicineName.Text = dgrdItems.Item(3, i).Value
-                frmDamageStockEdit_Admin.txtCOstPrice.Text = dgrdItems.Item(6, i).Value
-                frmDamageStockEdit_Admin.txtQtyAvailable.Text = dgrdItems.Item(8, i).Value
-                frmDamageStockEdit_Admin.txtStockValue.Text = dgrdItems.Item(10, i).Value
+                frmDamageStockEdit_Admin.txtItemNo.Text = Convert.ToString(dgrdItems.Item(0, i).Value)
+                frmDamageStockEdit_Admin.txtMEdicineName.Text = Convert.ToString(dgrdItems.Item(3, i).Value)
+                frmDamageStockEdit_Admin.txtCOstPrice.Text = Convert.ToString(dgrdItems.Item(6, i).Value)
+                frmDamageStockEdit_Admin.txtQtyAvailable.Text = Convert.ToString(dgrdItems.Item(8, i).Value)
+                frmDamageStockEdit_Admin.txtStockValue.Text = Convert.ToString(dgrdItems.Item(10, i).Value)
                 Me.Close()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
 
 
