@@ -115,9 +115,10 @@ Public Class frmItemTypes
             ' Columns 0, 1 and 2 are Id, Name and Notes in the grid's column order.
             frmItemTypesEdit.txtItemTypeId.Text = dgrdItemTypes.Item(0, indexId).Value
             frmItemTypesEdit.txtName.Text = dgrdItemTypes.Item(1, indexId).Value
-            frmItemTypesEdit.txtAdditionalNotes.Text = dgrdItemTypes.Item(2, indexId).Value
+            frmItemTypesEdit.txtAdditionalNotes.Text = Convert.ToString(dgrdItemTypes.Item(2, indexId).Value)
             frmItemTypesEdit.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
@@ -157,6 +158,7 @@ Public Class frmItemTypes
                 MsgBox("No Record Selected!", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
