@@ -73,6 +73,7 @@ Public Class frmItemTypesAdd
                     End If
                 End If
             Catch ex As Exception
+                conn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -110,6 +111,7 @@ Public Class frmItemTypesAdd
                 End If
             End If
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
