@@ -94,6 +94,7 @@ Public Class frmItemTypesEdit
                     End If
                 End If
             Catch ex As Exception
+                conn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
@@ -152,6 +153,7 @@ Public Class frmItemTypesEdit
                 End If
             End If
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
