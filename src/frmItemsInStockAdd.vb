@@ -129,7 +129,7 @@ Public Class frmItemsInStockAdd
 
                     If MsgBox(frmQuickLaunch.lblUserName.Text + ", Are You Sure To Save The Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                        Dim cnn As New OleDbConnection
+                        Using cnn As New OleDbConnection
                         cnn.ConnectionString = mstrConnection
                         cnn.Open()
 
@@ -146,12 +146,14 @@ Public Class frmItemsInStockAdd
                             ' The barcode is stored as JPEG bytes copied from the current barcode
                             ' image. If this fails, only the exception text is shown and the
                             ' insert still runs.
-                            Dim b As MemoryStream = New MemoryStream()
+                            Using b As MemoryStream = New MemoryStream()
                             Dim exportImage As Image = BarCodeControl1.BarCodeImage
-                            Dim temp As Bitmap = New Bitmap(exportImage)
+                            Using temp As Bitmap = New Bitmap(exportImage)
                             temp.Save(b, Imaging.ImageFormat.Jpeg)
+                            End Using
                             bimg = b.ToArray()
                             b.Close()
+                            End Using
                         Catch ex As Exception
                             MsgBox(ex.ToString)
                         End Try
@@ -195,7 +197,7 @@ Public Class frmItemsInStockAdd
                             MsgBox("Records Added Successfully", MsgBoxStyle.Information)
                         End If
                         cmd.Dispose()
-                        cnn.Dispose()
+                        End Using
 
                         clearAllFields()
 
@@ -393,7 +395,7 @@ Public Class frmItemsInStockAdd
 
                 If MsgBox(frmQuickLaunch.lblUserName.Text + ", Are You Sure To Save The Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 
-                    Dim cnn As New OleDbConnection
+                    Using cnn As New OleDbConnection
                     cnn.ConnectionString = mstrConnection
                     cnn.Open()
 
@@ -407,12 +409,14 @@ Public Class frmItemsInStockAdd
                     Dim bimg As Byte()
 
                     Try
-                        Dim b As MemoryStream = New MemoryStream()
+                        Using b As MemoryStream = New MemoryStream()
                         Dim exportImage As Image = BarCodeControl1.BarCodeImage
-                        Dim temp As Bitmap = New Bitmap(exportImage)
+                        Using temp As Bitmap = New Bitmap(exportImage)
                         temp.Save(b, Imaging.ImageFormat.Jpeg)
+                        End Using
                         bimg = b.ToArray()
                         b.Close()
+                        End Using
                     Catch ex As Exception
                         MsgBox(ex.ToString)
                     End Try
@@ -451,7 +455,7 @@ Public Class frmItemsInStockAdd
                         MsgBox("Records Added Successfully", MsgBoxStyle.Information)
                     End If
                     cmd.Dispose()
-                    cnn.Dispose()
+                    End Using
 
                     clearAllFields()
 
