@@ -107,8 +107,7 @@ Public Class frmItemsInStockEdit
                         ' last for the Where clause.
                         str = "Update Items Set ItemTypes=?,ManufacturerName=?,MedicineName=?,BatchNo=?,MedicineLocation=?,CostPrice=?,SellPrice=?,QtyAvailable=?," & _
                             "ExpiryDate=?,StockValue=?,AdditionalNotes=? Where ItemNo=?"
-                        ' The state check lets a later save reuse a connection that was left open
-                        ' when an earlier attempt threw before Close.
+                        ' The state check opens the connection only when it is closed.
                         If conn.State = ConnectionState.Closed Then
                             conn.Open()
                         End If
@@ -131,7 +130,10 @@ Public Class frmItemsInStockEdit
                         cmd.Parameters.AddWithValue("?", txtStockValue.Text)
                         cmd.Parameters.AddWithValue("?", txtAdditionalNotes.Text)
                         cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                        cmd.ExecuteReader()
+                        If cmd.ExecuteNonQuery() = 0 Then
+                            MsgBox("No Record Was Updated! The Item Number Was Not Found.", MsgBoxStyle.Critical)
+                            Return
+                        End If
                         conn.Close()
                         clearAllFields()
                         MsgBox("Records Updated Successfully!", MsgBoxStyle.Information)
@@ -147,6 +149,8 @@ Public Class frmItemsInStockEdit
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
         End If
         If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then
@@ -290,8 +294,7 @@ Public Class frmItemsInStockEdit
                 If (MsgBox(frmQuickLaunch.lblUserName.Text & ", Are You Sure To Save The Record", MsgBoxStyle.Question Or MsgBoxStyle.YesNo)) = MsgBoxResult.Yes Then
                     str = "Update Items Set ItemTypes=?,ManufacturerName=?,MedicineName=?,BatchNo=?,MedicineLocation=?,CostPrice=?,SellPrice=?,QtyAvailable=?," & _
                         "ExpiryDate=?,StockValue=?,AdditionalNotes=? Where ItemNo=?"
-                    ' The state check lets a later save reuse a connection that was left open when
-                    ' an earlier attempt threw before Close.
+                    ' The state check opens the connection only when it is closed.
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
@@ -310,7 +313,10 @@ Public Class frmItemsInStockEdit
                     cmd.Parameters.AddWithValue("?", txtStockValue.Text)
                     cmd.Parameters.AddWithValue("?", txtAdditionalNotes.Text)
                     cmd.Parameters.AddWithValue("?", txtItemNo.Text)
-                    cmd.ExecuteReader()
+                    If cmd.ExecuteNonQuery() = 0 Then
+                        MsgBox("No Record Was Updated! The Item Number Was Not Found.", MsgBoxStyle.Critical)
+                        Return
+                    End If
                     conn.Close()
                     clearAllFields()
                     MsgBox("Records Updated Successfully!", MsgBoxStyle.Information)
@@ -323,6 +329,8 @@ Public Class frmItemsInStockEdit
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
