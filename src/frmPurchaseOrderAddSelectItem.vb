@@ -7,8 +7,8 @@ Imports System.Data
 ''' </summary>
 Public Class frmPurchaseOrderAddSelectItem
     ''' <summary>
-    ''' All four filters share this one connection. It is opened on first use and then left open;
-    ''' each handler opens it only if it is closed.
+    ''' All four filters share this one connection. It is opened on first use and then left open
+    ''' until the form closes; each handler opens it only if it is closed.
     ''' </summary>
     Dim conn As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>")
     Dim str As String
@@ -129,8 +129,8 @@ Public Class frmPurchaseOrderAddSelectItem
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
 
-            ' If the grid is empty, CurrentRow is Nothing. The error is caught silently and the
-            ' dialog stays open.
+            ' If the grid is empty, CurrentRow is Nothing. The error is shown and the dialog stays
+            ' open.
             Dim i As Integer = dgrdItems.CurrentRow.Index
             ' Indexes 0 and 3 follow the designer column order (ItemNo, MedicineName), not the
             ' table's field order.
@@ -141,12 +141,12 @@ Public Class frmPurchaseOrderAddSelectItem
             Me.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
-        If Flag = True Then
+        If Flag = True AndAlso dgrdItems.CurrentRow IsNot Nothing Then
             Try
 
                 Dim i As Integer = dgrdItems.CurrentRow.Index
@@ -157,7 +157,7 @@ Public Class frmPurchaseOrderAddSelectItem
                 Me.Close()
 
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             MsgBox("Please Select Record First!", MsgBoxStyle.Critical)
@@ -200,6 +200,10 @@ Public Class frmPurchaseOrderAddSelectItem
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub frmPurchaseOrderAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     
