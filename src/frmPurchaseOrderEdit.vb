@@ -38,6 +38,8 @@ Public Class frmPurchaseOrderEdit
             dgrdItems.DataSource = ds.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
