@@ -51,6 +51,8 @@ Public Class frmQuickLaunch
 
         Catch exp As System.Exception
             MsgBox(exp.Message)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
