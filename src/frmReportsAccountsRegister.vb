@@ -41,6 +41,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -69,6 +71,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -98,6 +102,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -126,6 +132,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -134,14 +142,21 @@ Public Class frmReportsAccountsRegister
         Dim Con As New OleDbConnection(ConString)
         Try
             Con.Open()
-            Dim SearchString As String = "SELECT * FROM AccountRegister Where Period BETWEEN ? AND ?"
+            Dim SearchString As String = "SELECT * FROM AccountRegister"
             Dim DA As New OleDbDataAdapter(SearchString, Con)
-            ' Both bounds are the pickers' text in their "yyyy/MMMM" form, bound in From-then-To
-            ' order to the two ? markers.
-            DA.SelectCommand.Parameters.AddWithValue("@FromMonth", dtpFromMOnth.Text)
-            DA.SelectCommand.Parameters.AddWithValue("@ToMonth", dtpToMonth.Text)
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             Dim DS As New DataSet
             DA.Fill(DS, "AccountRegister")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In DS.Tables("AccountRegister").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            DS.AcceptChanges()
             SearchString = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim DA1 As New OleDbDataAdapter(SearchString, Con)
             DA1.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
@@ -154,6 +169,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -181,6 +198,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
@@ -208,6 +227,8 @@ Public Class frmReportsAccountsRegister
             Con.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            Con.Close()
         End Try
     End Sub
 
