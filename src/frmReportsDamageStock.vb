@@ -7,8 +7,8 @@ Imports System.Data.OleDb
 Public Class frmReportsDamageStock
 
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
+        Dim constring As OleDbConnection = Nothing
         Try
-            Dim constring As OleDbConnection
             constring = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
             constring.Open()
             Dim sql As String
@@ -35,13 +35,15 @@ Public Class frmReportsDamageStock
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If constring IsNot Nothing Then constring.Close()
         End Try
     End Sub
 
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim constring As OleDbConnection = Nothing
         Try
-            Dim constring As OleDbConnection
             constring = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
             constring.Open()
             Dim sql As String
@@ -66,14 +68,16 @@ Public Class frmReportsDamageStock
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If constring IsNot Nothing Then constring.Close()
         End Try
 
 
     End Sub
 
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click
+        Dim constring As OleDbConnection = Nothing
         Try
-            Dim constring As OleDbConnection
             Dim sql As String
             constring = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
             constring.Open()
@@ -102,12 +106,14 @@ Public Class frmReportsDamageStock
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If constring IsNot Nothing Then constring.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
+        Dim constring As OleDbConnection = Nothing
         Try
-            Dim constring As OleDbConnection
             constring = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<database-password>")
             constring.Open()
             Dim sql As String
@@ -134,6 +140,8 @@ Public Class frmReportsDamageStock
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If constring IsNot Nothing Then constring.Close()
         End Try
 
 
