@@ -23,8 +23,7 @@ Public Class frmReportsItemsInStock
             dboDataSource = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim oleCon As OleDbConnection
-            oleCon = New OleDbConnection(dboDataSource)
+            Using oleCon As New OleDbConnection(dboDataSource)
             oleCon.Open()
 
             Dim sql As String
@@ -54,6 +53,7 @@ Public Class frmReportsItemsInStock
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             oleCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -66,8 +66,7 @@ Public Class frmReportsItemsInStock
             dboDataSource = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim oleCon As OleDbConnection
-            oleCon = New OleDbConnection(dboDataSource)
+            Using oleCon As New OleDbConnection(dboDataSource)
             oleCon.Open()
 
             Dim sql As String
@@ -88,6 +87,7 @@ Public Class frmReportsItemsInStock
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             oleCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -100,8 +100,7 @@ Public Class frmReportsItemsInStock
             dboDataSource = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim oleCon As OleDbConnection
-            oleCon = New OleDbConnection(dboDataSource)
+            Using oleCon As New OleDbConnection(dboDataSource)
             oleCon.Open()
 
             Dim sql As String
@@ -122,6 +121,7 @@ Public Class frmReportsItemsInStock
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             oleCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -134,8 +134,7 @@ Public Class frmReportsItemsInStock
             dboDataSource = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim oleCon As OleDbConnection
-            oleCon = New OleDbConnection(dboDataSource)
+            Using oleCon As New OleDbConnection(dboDataSource)
             oleCon.Open()
 
             Dim sql As String
@@ -157,6 +156,7 @@ Public Class frmReportsItemsInStock
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             oleCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -169,8 +169,7 @@ Public Class frmReportsItemsInStock
             dboDataSource = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;" & _
      "Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
 
-            Dim oleCon As OleDbConnection
-            oleCon = New OleDbConnection(dboDataSource)
+            Using oleCon As New OleDbConnection(dboDataSource)
             oleCon.Open()
 
             Dim sql As String
@@ -190,6 +189,7 @@ Public Class frmReportsItemsInStock
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             oleCon.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
