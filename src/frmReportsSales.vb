@@ -8,8 +8,8 @@ Public Class frmReportsSales
     ''' the report in the shared viewer.
     ''' </summary>
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -49,12 +49,14 @@ Public Class frmReportsSales
             ' Any failure (opening the database, a query, or loading the report) ends up here.
             ' Only the message is shown, and the viewer is not updated.
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -85,12 +87,14 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -122,12 +126,14 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -158,12 +164,14 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -196,12 +204,14 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -232,12 +242,14 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
+        Dim Connection As OleDb.OleDbConnection = Nothing
         Try
-            Dim Connection As OleDb.OleDbConnection
             Dim adapter As OleDb.OleDbDataAdapter
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
@@ -268,6 +280,8 @@ Public Class frmReportsSales
             Connection.Close()
         Catch exp As Exception
             MsgBox(exp.Message)
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Sub
 
