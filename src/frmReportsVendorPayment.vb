@@ -7,7 +7,7 @@ Public Class frmReportsVendorPayment
             ' |DataDirectory| resolves to the application's data directory, so the database file
             ' must sit there.
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -31,9 +31,10 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
 
-            ' Close is only reached when every step above succeeds; the Catch shows the message
-            ' and does not close the connection.
+            ' Close is reached when every step above succeeds; otherwise leaving the Using
+            ' block closes the connection before the Catch shows the message.
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -42,7 +43,7 @@ Public Class frmReportsVendorPayment
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -66,6 +67,7 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.Show()
 
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -75,7 +77,7 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click
         Try
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -99,6 +101,7 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.Show()
 
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -108,7 +111,7 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -132,6 +135,7 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.Show()
 
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -140,7 +144,7 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -165,6 +169,7 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.Show()
 
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -173,7 +178,7 @@ Public Class frmReportsVendorPayment
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         Try
             Dim CnnString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim CN As New OleDbConnection(CnnString)
+            Using CN As New OleDbConnection(CnnString)
             CN.Open()
             Dim SQL As String
 
@@ -196,6 +201,7 @@ Public Class frmReportsVendorPayment
             frmReportsViewer.Show()
 
             CN.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
