@@ -5,7 +5,7 @@ Public Class frmSalesReturnAddSelectItem
     Dim Flag As Boolean
     Private Sub frmSalesReturnAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ' One connection serves every handler and stays open after the first query.
+            ' One connection serves every handler and stays open until the dialog closes.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
@@ -23,6 +23,10 @@ Public Class frmSalesReturnAddSelectItem
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub frmSalesReturnAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub dgrdItems_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdItems.CellContentClick
@@ -75,8 +79,8 @@ Public Class frmSalesReturnAddSelectItem
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
             Dim idx As Integer
-            ' CurrentRow is Nothing on an empty grid. The exception is swallowed, so the
-            ' double-click does nothing.
+            ' CurrentRow is Nothing on an empty grid. The exception is reported, and the
+            ' double-click does nothing else.
             idx = dgrdItems.CurrentRow.Index
             ' Indexes 1 to 6 follow the designer column order: ItemNo, ManufacturerName,
             ' MedicineName, Qty, Price, ItemAmount. Reordering the grid columns changes which
@@ -96,13 +100,14 @@ Public Class frmSalesReturnAddSelectItem
             da.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(1, idx).Value)
             Dim dt As New DataTable
             da.Fill(dt)
-            ' Rows(0) throws when the ItemNo has no row in Items. The empty Catch then keeps the
-            ' dialog open, and the line details already copied stay in the return form.
+            ' Rows(0) throws when the ItemNo has no row in Items. The Catch then reports it and keeps
+            ' the dialog open, and the line details already copied stay in the return form.
             frmSalesReturnAdd.txtQtyInStock.Text = dt.Rows(0).Item(0)
             frmSalesReturnAdd.txtCP.Text = dt.Rows(0).Item(1)
 
             Me.Close()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -136,6 +141,7 @@ Public Class frmSalesReturnAddSelectItem
 
                 Me.Close()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         Else
             MsgBox("No Record Selected!", MsgBoxStyle.Critical)
