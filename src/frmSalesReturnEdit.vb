@@ -29,6 +29,8 @@ Public Class frmSalesReturnEdit
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
