@@ -136,7 +136,7 @@ Public Class frmStoreInfo
                     ' The row is matched by the name shown on the main form, not the edited box,
                     ' so the store can be renamed. Every value, rates included, is sent as text.
                     cmd.Parameters.AddWithValue("@OldStoreName", frmMain.lblCompanyName.Text)
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
                     ' The header follows the saved row, so this form and the screens that find the
                     ' store by it still match after a rename.
                     frmMain.lblCompanyName.Text = txtCompanyName.Text
@@ -229,11 +229,11 @@ Public Class frmStoreInfo
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            ' KeyPress fires before the key reaches the box, so the lookup uses the earlier text.
-            ' When the last letter of "VAT" is typed, the search is for "VA". The match is exact,
+            ' KeyPress fires before the key reaches the box, so the typed key is put into the
+            ' earlier text for the lookup. The match is exact,
             ' not a prefix.
             Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-            da.SelectCommand.Parameters.AddWithValue("@TaxName", txtTax.Text)
+            da.SelectCommand.Parameters.AddWithValue("@TaxName", IIf(Char.IsControl(e.KeyChar), txtTax.Text, txtTax.Text.Remove(txtTax.SelectionStart, txtTax.SelectionLength).Insert(txtTax.SelectionStart, e.KeyChar.ToString())))
             Dim ds As New DataSet
             da.Fill(ds, "TaxGroup")
             ' After this the grid shows only the rows from the last lookup and no longer shows the
@@ -283,9 +283,9 @@ Public Class frmStoreInfo
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            ' Same lookup as for the main tax, with the same one-key lag and exact match.
+            ' Same lookup as for the main tax, with the same exact match.
             Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-            da.SelectCommand.Parameters.AddWithValue("@TaxName", txtAdditionalTax.Text)
+            da.SelectCommand.Parameters.AddWithValue("@TaxName", IIf(Char.IsControl(e.KeyChar), txtAdditionalTax.Text, txtAdditionalTax.Text.Remove(txtAdditionalTax.SelectionStart, txtAdditionalTax.SelectionLength).Insert(txtAdditionalTax.SelectionStart, e.KeyChar.ToString())))
             Dim ds As New DataSet
             da.Fill(ds, "TaxGroup")
             dgrdAdditionalTax.DataSource = ds.Tables(0)
@@ -317,5 +317,11 @@ Public Class frmStoreInfo
 
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
+    End Sub
+
+    Private Sub frmStoreInfo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If conn.State <> ConnectionState.Closed Then
+            conn.Close()
+        End If
     End Sub
 End Class

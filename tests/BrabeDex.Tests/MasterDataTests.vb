@@ -42,7 +42,8 @@ Public Class StoreInfoTests
         Run(Sub()
                    Open(Forms.frmStoreInfo)
                    Dim f = Forms.frmStoreInfo
-                   f.txtTax.Text = "GST"
+                   f.txtTax.Text = "GS"
+                   f.txtTax.SelectionStart = 2
                    Press(f.txtTax, "T"c)
                    Assert.True(f.dgrdTax.Visible)
                    Assert.Equal(1, f.dgrdTax.Rows.Count)
