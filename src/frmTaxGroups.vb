@@ -104,13 +104,13 @@ Public Class frmTaxGroups
             ' Columns 0 to 3 are TaxId, TaxName, TaxRate and Description, in the order the grid
             ' defines them.
             Dim i As Integer = dgrdTaxGroup.CurrentRow.Index
-            frmTaxGroupsEdit.txtTaxId.Text = dgrdTaxGroup.Item(0, i).Value
-            frmTaxGroupsEdit.txtName.Text = dgrdTaxGroup.Item(1, i).Value
-            frmTaxGroupsEdit.txtRate.Text = dgrdTaxGroup.Item(2, i).Value
-            frmTaxGroupsEdit.txtAdditionalNotes.Text = dgrdTaxGroup.Item(3, i).Value
+            frmTaxGroupsEdit.txtTaxId.Text = Convert.ToString(dgrdTaxGroup.Item(0, i).Value)
+            frmTaxGroupsEdit.txtName.Text = Convert.ToString(dgrdTaxGroup.Item(1, i).Value)
+            frmTaxGroupsEdit.txtRate.Text = Convert.ToString(dgrdTaxGroup.Item(2, i).Value)
+            frmTaxGroupsEdit.txtAdditionalNotes.Text = Convert.ToString(dgrdTaxGroup.Item(3, i).Value)
             frmTaxGroupsEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -151,5 +151,9 @@ Public Class frmTaxGroups
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
+    End Sub
+
+    Private Sub frmTaxGroups_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class
