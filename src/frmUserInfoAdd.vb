@@ -81,12 +81,14 @@ Public Class frmUserInfoAdd
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message)
+            Finally
+                conn.Close()
             End Try
         End If
     End Sub
 
     Private Sub txtUserName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUserName.TextChanged
-
+        btnSave.Enabled = False
     End Sub
     Private Sub txtFirstName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtFirstName.KeyPress
         If Asc(e.KeyChar) = 13 Then
@@ -115,6 +117,10 @@ Public Class frmUserInfoAdd
     Private Sub txtConfirmPassword_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtConfirmPassword.KeyPress
          If Asc(e.KeyChar) = 13 Then
             Try
+                If btnSave.Enabled = False Then
+                    MsgBox("Please Check User Name Availability First", MsgBoxStyle.Critical)
+                    Exit Sub
+                End If
                 If txtPassword.Text <> txtConfirmPassword.Text Then
                     MsgBox("Error! The Passwords You Provided Do Not Match", MsgBoxStyle.Critical, "Password Mismatch!")
                     Exit Sub
@@ -140,6 +146,8 @@ Public Class frmUserInfoAdd
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
         End If
     End Sub
@@ -157,6 +165,10 @@ Public Class frmUserInfoAdd
     Private Sub frmUserInfoAdd_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.S And e.Modifiers = Keys.Control Then
             Try
+                If btnSave.Enabled = False Then
+                    MsgBox("Please Check User Name Availability First", MsgBoxStyle.Critical)
+                    Exit Sub
+                End If
                 If txtPassword.Text <> txtConfirmPassword.Text Then
                     MsgBox("Error! The Passwords You Provided Do Not Match", MsgBoxStyle.Critical, "Password Mismatch!")
                     Exit Sub
@@ -182,6 +194,8 @@ Public Class frmUserInfoAdd
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
         End If
         If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then
@@ -220,6 +234,8 @@ Public Class frmUserInfoAdd
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -233,12 +249,13 @@ Public Class frmUserInfoAdd
                 If MsgBox("Are You Sure To Save Record ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     str = "Insert Into UserAccount Values (?,?,?,?)"
-                    Dim cmd As New OleDbCommand(str, conn)
+                    Using cmd As New OleDbCommand(str, conn)
                     cmd.Parameters.AddWithValue("?", txtUserName.Text)
                     cmd.Parameters.AddWithValue("?", txtFirstName.Text)
                     cmd.Parameters.AddWithValue("?", cboDesignation.Text)
                     cmd.Parameters.AddWithValue("?", txtPassword.Text)
                     cmd.ExecuteNonQuery()
+                    End Using
                     MsgBox("Records Saved Successfully", MsgBoxStyle.Information)
                     conn.Close()
                     clearAllFields()
@@ -250,6 +267,8 @@ Public Class frmUserInfoAdd
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class
