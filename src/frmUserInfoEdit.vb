@@ -152,6 +152,11 @@ Public Class frmUserInfoEdit
 
     End Sub
 
+    Private Sub frmUserInfoEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' A failed save leaves the shared connection open, so it is closed when the dialog closes.
+        conn.Close()
+    End Sub
+
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             If MsgBox("Are You Sure To Save Record ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
