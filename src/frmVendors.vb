@@ -2,13 +2,14 @@ Imports System.Data.OleDb
 Public Class frmVendors
     ''' <summary>
     ''' One connection serves every handler here. Each handler opens it only if it is closed; only
-    ''' the delete path closes it again, so it usually stays open between events.
+    ''' the delete path and closing the form close it again, so it usually stays open between events.
     ''' </summary>
     Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER")
     Dim str As String
 
     ''' <summary>
-    ''' Set when a vendor row is clicked and cleared after any delete attempt. Delete refuses to run
+    ''' Set when a vendor row is clicked and cleared after any delete attempt or when the grid's data
+    ''' is replaced. Delete refuses to run
     ''' unless it is set.
     ''' </summary>
     Dim Flag As Boolean
@@ -70,6 +71,10 @@ Public Class frmVendors
         Me.Label1.Visible = False
         Me.Label2.Visible = False
 
+    End Sub
+
+    Private Sub frmVendors_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
     End Sub
 
     ''' <summary>
@@ -196,7 +201,7 @@ Public Class frmVendors
 
     ''' <summary>
     ''' Grid columns are read by position in designer order: VendorNo, VendorName, Address, City,
-    ''' PhoneNo, Amount. An error, such as a DBNull cell, ends the handler with no message and the
+    ''' PhoneNo, Amount. An error, such as a DBNull cell, ends the handler with a message and the
     ''' edit dialog does not open.
     ''' </summary>
     Private Sub dgrdVendors_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdVendors.DoubleClick
@@ -214,7 +219,7 @@ Public Class frmVendors
             frmVendorsEdit.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -247,7 +252,10 @@ Public Class frmVendors
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     ' This refills the bound dataset. If a filter or Show All has replaced the
-                    ' grid's DataSource, the grid keeps showing that other table.
+                    ' grid's DataSource, the deleted row is removed from that table as well.
+                    If TypeOf dgrdVendors.DataSource Is DataTable Then
+                        CType(dgrdVendors.CurrentRow.DataBoundItem, DataRowView).Delete()
+                    End If
                     Me.VendorTableAdapter.Fill(Me.PharmacyPro12DataSet.Vendor)
                     Flag = False
                 Else
@@ -283,6 +291,7 @@ Public Class frmVendors
             ' The grid columns bind by DataPropertyName, so the new table must still expose
             ' VendorNo, VendorName, Address, City, PhoneNo and Amount.
             dgrdVendors.DataSource = ds.Tables(0)
+            Flag = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -306,6 +315,7 @@ Public Class frmVendors
             Dim ds As New DataSet
             adp.Fill(ds, "Vendor")
             dgrdVendors.DataSource = ds.Tables(0)
+            Flag = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -320,6 +330,7 @@ Public Class frmVendors
             Dim ds As New DataSet
             adp.Fill(ds, "Vendor")
             dgrdVendors.DataSource = ds.Tables(0)
+            Flag = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -339,7 +350,7 @@ Public Class frmVendors
 
             ' The report uses its own local connection, separate from the form's shared one.
             Dim str As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER"
-            Dim conn As OleDbConnection = New OleDbConnection(str)
+            Using conn As OleDbConnection = New OleDbConnection(str)
             Dim da, da1 As OleDbDataAdapter
             Dim ds As New DataSet
             Dim sqlQuery As String
@@ -363,6 +374,7 @@ Public Class frmVendors
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
