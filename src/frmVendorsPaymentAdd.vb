@@ -49,7 +49,7 @@ Public Class frmVendorsPaymentAdd
                 If txtAmountPaid.Text = "" Then
                     MsgBox("Enter Amount Paid!", MsgBoxStyle.Critical)
                     Exit Sub
-                ElseIf txtAmountPaid.Text < 0 Then
+                ElseIf txtAmountPaid.Text <= 0 Then
                     MsgBox("Amount Paid Cannot Be Zero Or Less Than Zero!", MsgBoxStyle.Critical)
                     Exit Sub
                 End If
@@ -169,9 +169,11 @@ Public Class frmVendorsPaymentAdd
 
     End Sub
     Private Sub cmbPaymentMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPaymentMode.SelectedIndexChanged
-        ' Only Cash fills the number box. Switching back to another mode leaves "N/A" in place.
+        ' Only Cash fills the number box. Switching back to another mode clears "N/A".
         If cmbPaymentMode.Text = "Cash" Then
             txtChequeNo.Text = "N/A"
+        ElseIf txtChequeNo.Text = "N/A" Then
+            txtChequeNo.Text = ""
         End If
     End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
@@ -197,7 +199,7 @@ Public Class frmVendorsPaymentAdd
             If txtAmountPaid.Text = "" Then
                 MsgBox("Enter Amount Paid!", MsgBoxStyle.Critical)
                 Exit Sub
-            ElseIf txtAmountPaid.Text < 0 Then
+            ElseIf txtAmountPaid.Text <= 0 Then
                 MsgBox("Amount Paid Cannot Be Zero Or Less Than Zero!", MsgBoxStyle.Critical)
                 Exit Sub
             End If
