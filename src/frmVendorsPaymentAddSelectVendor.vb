@@ -13,6 +13,10 @@ Public Class frmVendorsPaymentAddSelectVendor
 
     End Sub
 
+    Private Sub frmVendorsPaymentAddSelectVendor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If conn.State <> ConnectionState.Closed Then conn.Close()
+    End Sub
+
     Private Sub txtItemNo_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtItemNo.Click
 
     End Sub
