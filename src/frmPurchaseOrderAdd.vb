@@ -3,7 +3,7 @@ Public Class frmPurchaseOrderAdd
 
     ''' <summary>
     ''' One connection is shared by every handler. Each handler opens it only when it is closed, and
-    ''' only a save closes it, so it stays open after lookups, adds and removes.
+    ''' only a save or closing the form closes it, so it stays open after lookups, adds and removes.
     ''' </summary>
     Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD")
     Dim str As String
@@ -446,5 +446,9 @@ Public Class frmPurchaseOrderAdd
 
     Private Sub txtOrderQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtOrderQty.TextChanged
 
+    End Sub
+
+    Private Sub frmPurchaseOrderAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class

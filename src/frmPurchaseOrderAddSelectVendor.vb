@@ -188,4 +188,8 @@ Public Class frmPurchaseOrderAddSelectVendor
         End Try
     End Sub
 
+    Private Sub frmPurchaseOrderAddSelectVendor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
+
 End Class

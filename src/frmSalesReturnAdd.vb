@@ -597,4 +597,8 @@ Public Class frmSalesReturnAdd
         End Try
 
     End Sub
+
+    Private Sub frmSalesReturnAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
+    End Sub
 End Class
