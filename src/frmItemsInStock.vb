@@ -88,6 +88,10 @@ Public Class frmItemsInStock
                     cmd.ExecuteNonQuery()
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
+                    ' A search result bound to the grid loses the deleted row as well.
+                    If TypeOf dgrdItems.DataSource Is DataTable Then
+                        CType(dgrdItems.CurrentRow.DataBoundItem, DataRowView).Delete()
+                    End If
                     Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -115,6 +119,7 @@ Public Class frmItemsInStock
             Dim ds As New DataSet
             adp.Fill(ds, "Items")
             dgrdItems.DataSource = ds.Tables(0)
+            Flag = False
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -130,6 +135,11 @@ Public Class frmItemsInStock
 
     Private Sub btnShowAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShowAll.Click
         dgrdItems.DataSource = ItemsBindingSource
+        Flag = False
         Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
+    End Sub
+
+    Private Sub frmItemsInStock_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 End Class
