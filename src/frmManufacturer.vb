@@ -40,6 +40,7 @@ Public Class frmManufacturer
             txtManufacturerName.Text = ""
             txtManufacturerCity.Text = ""
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -61,6 +62,7 @@ Public Class frmManufacturer
                 MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
             End If
         Catch ex As Exception
+            conn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
