@@ -14,7 +14,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton5.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
             Dim strQuery As String = "SELECT * FROM Purchase"
             Dim DataAdapter As New OleDbDataAdapter(strQuery, ConnectionObject)
@@ -41,6 +41,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             ' Any exception is shown as a message box and the handler stops at that point.
             MsgBox(ex.Message)
@@ -53,7 +54,7 @@ Public Class frmReportsPurchase
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM Purchase Where PurchaseDate=?"
@@ -76,6 +77,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -87,7 +89,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton6.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM Purchase Where PurchaseDate BETWEEN ? AND ?"
@@ -110,6 +112,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -121,7 +124,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM Purchase Where Period LIKE ?"
@@ -143,6 +146,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -154,7 +158,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM Purchase Where Period BETWEEN ? AND ?"
@@ -177,6 +181,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -185,7 +190,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM Purchase Where VendorName LIKE ?"
@@ -207,6 +212,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -219,7 +225,7 @@ Public Class frmReportsPurchase
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\" & "PharmacyPro12.mdb" & ";Persist Security Info=True;Jet OLEDB:Database Password=" & "YOUR_DB_PASSWORD"
-            Dim ConnectionObject As New OleDbConnection(ConnectionString)
+            Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
             Dim strQuery As String = "SELECT * FROM PurchaseItem Where MedicineName LIKE ?"
@@ -241,6 +247,7 @@ Public Class frmReportsPurchase
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             ConnectionObject.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

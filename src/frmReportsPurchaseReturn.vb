@@ -14,7 +14,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             Dim sql As String = "SELECT * FROM PurchaseReturn"
@@ -43,6 +43,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -53,7 +54,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             Dim sql As String = "SELECT * FROM PurchaseReturn Where ReturnDate=?"
@@ -76,6 +77,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -86,7 +88,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             ' BETWEEN includes both ends. The two AddWithValue calls below must stay in From, To
@@ -111,6 +113,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -121,7 +124,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             Dim sql As String = "SELECT * FROM PurchaseReturn Where Period LIKE ?"
@@ -146,6 +149,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -156,7 +160,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             Dim sql As String = "SELECT * FROM PurchaseReturn Where Period BETWEEN ? AND ?"
@@ -180,6 +184,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -190,7 +195,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             Dim sql As String = "SELECT * FROM PurchaseReturn Where VendorName LIKE ?"
@@ -212,6 +217,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -222,7 +228,7 @@ Public Class frmReportsPurchaseReturn
             ' calling query and connection strings
             Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=<db-password>"
             ' define the connection to database
-            Dim con As New OleDbConnection(conString)
+            Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
             ' This search reads line items from PurchaseReturnItem rather than PurchaseReturn. It
@@ -246,6 +252,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close() ' close connectio
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

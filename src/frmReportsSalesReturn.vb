@@ -10,7 +10,7 @@ Public Class frmReportsSalesReturn
             ' |DataDirectory| is replaced at run time by the application's data directory, so the
             ' .mdb is found relative to the install.
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
 
             Dim sqlstr As String
@@ -34,6 +34,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             ' Any failure, such as a missing file, a wrong password or a bad parameter, ends here.
             ' The viewer is then left unchanged.
@@ -45,7 +46,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
 
             Dim sqlstr As String
@@ -66,6 +67,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -75,7 +77,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
 
             Dim sqlstr As String
@@ -100,6 +102,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -109,7 +112,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
 
             Dim sqlstr As String
@@ -132,6 +135,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -141,7 +145,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
 
             Dim sqlstr As String
@@ -168,6 +172,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -177,7 +182,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
             Dim sqlstr As String
             sqlstr = "SELECT * FROM SalesReturn Where CustomerName LIKE ?"
@@ -196,6 +201,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -205,7 +211,7 @@ Public Class frmReportsSalesReturn
         Try
             Dim connStr As String
             connStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-            Dim conn As New OleDbConnection(connStr)
+            Using conn As New OleDbConnection(connStr)
             conn.Open()
             Dim sqlstr As String
             ' Item search reads SalesReturnItem instead of SalesReturn and uses the item report
@@ -225,6 +231,7 @@ Public Class frmReportsSalesReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
