@@ -161,14 +161,21 @@ Public Class frmReportsPurchase
             Using ConnectionObject As New OleDbConnection(ConnectionString)
             ConnectionObject.Open()
 
-            Dim strQuery As String = "SELECT * FROM Purchase Where Period BETWEEN ? AND ?"
+            Dim strQuery As String = "SELECT * FROM Purchase"
             Dim DataAdapter As New OleDbDataAdapter(strQuery, ConnectionObject)
-            ' Both bounds are the pickers' display text in their "yyyy/MMMM" custom format, a year
-            ' followed by the full month name, and are sent to Period as strings.
-            DataAdapter.SelectCommand.Parameters.AddWithValue("@FromMonth", dtpFromMOnth.Text)
-            DataAdapter.SelectCommand.Parameters.AddWithValue("@ToMonth", dtpToMonth.Text)
             Dim datasetPurchase As New DataSet
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             DataAdapter.Fill(datasetPurchase, "Purchase")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In datasetPurchase.Tables("Purchase").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            datasetPurchase.AcceptChanges()
             Dim DataAdapetrStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"

@@ -163,16 +163,23 @@ Public Class frmReportsPurchaseReturn
             Using con As New OleDbConnection(conString)
             ' open connection
             con.Open()
-            Dim sql As String = "SELECT * FROM PurchaseReturn Where Period BETWEEN ? AND ?"
+            Dim sql As String = "SELECT * FROM PurchaseReturn"
             ' define the adapter ADO.NET datasource data area
             Dim da As New OleDb.OleDbDataAdapter(sql, con)
-            ' Both bounds are the pickers' text in their yyyy/MMMM format, year then full month
-            ' name. The From, To order must match the placeholders.
-            da.SelectCommand.Parameters.AddWithValue("@FromMonth", dtpFromMOnth.Text)
-            da.SelectCommand.Parameters.AddWithValue("@ToMonth", dtpToMonth.Text)
             ' define the dataset to show data
             Dim ds As New DataSet
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             da.Fill(ds, "PurchaseReturn")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In ds.Tables("PurchaseReturn").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            ds.AcceptChanges()
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)

@@ -181,15 +181,21 @@ Public Class frmReportsSales
             Connection = New OleDbConnection(strr)
             Connection.Open()
 
-            strr = "SELECT * FROM Sales Where Period BETWEEN ? AND ?"
+            strr = "SELECT * FROM Sales"
             adapter = New OleDb.OleDbDataAdapter(strr, Connection)
-            ' Both values are the pickers' text in yyyy/MMMM form, a year followed by the full
-            ' month name. As with the date range, the order of the two AddWithValue calls must
-            ' follow the order of the ? markers.
-            adapter.SelectCommand.Parameters.AddWithValue("@FromMonth", dtpFromMOnth.Text)
-            adapter.SelectCommand.Parameters.AddWithValue("@ToMonth", dtpToMonth.Text)
             ds = New DataSet
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             adapter.Fill(ds, "Sales")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In ds.Tables("Sales").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            ds.AcceptChanges()
 
             strr = "SELECT * FROM StoreInfo where StoreName= ?"
             adapter1 = New OleDb.OleDbDataAdapter(strr, Connection)

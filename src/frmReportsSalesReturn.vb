@@ -150,18 +150,23 @@ Public Class frmReportsSalesReturn
 
             Dim sqlstr As String
 
-            ' Both bounds are the pickers' yyyy/MMMM text. BETWEEN on text compares the strings
-            ' character by character, not as dates.
-            sqlstr = "SELECT * FROM SalesReturn Where Period BETWEEN ? AND ?"
+            sqlstr = "SELECT * FROM SalesReturn"
 
 
             Dim da As New OleDbDataAdapter(sqlstr, conn)
-            ' The order matters here too: the From month fills the first ?, the To month the
-            ' second.
-            da.SelectCommand.Parameters.AddWithValue("?", dtpFromMOnth.Text)
-            da.SelectCommand.Parameters.AddWithValue("?", dtpToMonth.Text)
             Dim ds As New DataSet
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             da.Fill(ds, "SalesReturn")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In ds.Tables("SalesReturn").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            ds.AcceptChanges()
             sqlstr = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim da2 As New OleDbDataAdapter(sqlstr, conn)
             da2.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)

@@ -148,15 +148,21 @@ Public Class frmReportsVendorPayment
             CN.Open()
             Dim SQL As String
 
-            SQL = "SELECT * FROM VendorPayment Where Period BETWEEN ? AND ?"
+            SQL = "SELECT * FROM VendorPayment"
             Dim vendorsDAP As New OleDb.OleDbDataAdapter(SQL, CN)
-            ' The bounds are the pickers' display text in the designer's "yyyy/MMMM" format, so
-            ' that format decides what Period is compared against; changing CustomFormat changes
-            ' the filter.
-            vendorsDAP.SelectCommand.Parameters.AddWithValue("?", dtpFromMOnth.Text)
-            vendorsDAP.SelectCommand.Parameters.AddWithValue("?", dtpToMonth.Text)
             Dim vendorsDS As New DataSet
+            ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
+            ' from the From month to the To month, both included.
             vendorsDAP.Fill(vendorsDS, "VendorPayment")
+            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
+            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
+            For Each Row As DataRow In vendorsDS.Tables("VendorPayment").Select()
+                Dim RowMonth As Date
+                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
+                    Row.Delete()
+                End If
+            Next
+            vendorsDS.AcceptChanges()
 
             SQL = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim storeDAP As New OleDb.OleDbDataAdapter(SQL, CN)
