@@ -196,6 +196,32 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub DamageAddedTwiceIsTakenBackWhole()
+        AddItem("PANDOL", "PANADOL", 50, 2)
+        Run(Sub()
+                Dim a = Forms.frmDamageStockAdd
+                a.txtAdjustmentId.Text = "10001"
+                For Each qty In {"5", "30"}
+                    a.txtItemNo.Text = "PANDOL"
+                    Press(a.txtItemNo, ChrW(13))
+                    a.txtDamageQty.Text = qty
+                    Answer("Yes")
+                    Ui.Click(a.btnAdd)
+                Next
+                ' The row's 30 is more than the 15 left, and both rows of the item go back.
+                a.dgrdItems.CurrentCell = a.dgrdItems.Rows(1).Cells(0)
+                Ui.Click(a.dgrdItems)
+                Answer("Yes")
+                Ui.Click(a.btnRemove)
+                Assert.Equal(0, a.dgrdItems.Rows.Count)
+                Assert.Equal("0", a.txtTotalAmount.Text)
+            End Sub)
+        Assert.Equal("50", Scalar("Select QtyAvailable From Items"))
+        Assert.Empty(Query("Select * From DamageStockItem").Rows)
+        Assert.True(Messages.All(Function(m) m.StartsWith("Are You Sure")), String.Join(" | ", Messages))
+    End Sub
+
+    <Fact>
     Public Sub DamageIsViewedWithItsItems()
         Exec("Insert Into DamageStock Values ('10001','2024/05/01','Shelf fell','Clerk',5)")
         Exec("Insert Into DamageStockItem Values ('10001','PANDOL','PANADOL',2.5,'2',5,'Broken')")
@@ -223,6 +249,10 @@ Public Class InventoryTests
                                                        ' Its own item picker fills this form.
                                                        Ui.Click(ed.txtItemNo)
                                                        picked = ed.txtMEdicineName.Text
+                                                       ' The picked item joins the loaded adjustment's grid.
+                                                       ed.txtDamageQty.Text = "3"
+                                                       Answer("Yes")
+                                                       Ui.Click(ed.btnAdd)
                                                        ed.dgrdItems.CurrentCell = ed.dgrdItems.Rows(0).Cells(1)
                                                        Ui.Click(ed.dgrdItems)
                                                        Answer("Yes")
@@ -240,11 +270,12 @@ Public Class InventoryTests
                 Forms.frmDamageStock.btnEdit.PerformClick()
             End Sub)
         Assert.Equal("ASPIRIN", picked)
-        Assert.Equal(0, rows)
-        Assert.Empty(Query("Select * From DamageStockItem").Rows)
+        Assert.Equal(1, rows)
+        Assert.Equal("ASPRIN", Scalar("Select ItemNo From DamageStockItem"))
         Assert.Equal("50", Scalar("Select QtyAvailable From Items Where ItemNo='PANDOL'"))
+        Assert.Equal("17", Scalar("Select QtyAvailable From Items Where ItemNo='ASPRIN'"))
         Dim head = Query("Select * From DamageStock").Rows(0)
-        Assert.Equal({"Counted again", "0"}, {head("Description"), CDec(head("TotalAmount")).ToString()})
+        Assert.Equal({"Counted again", "3"}, {head("Description"), CDec(head("TotalAmount")).ToString()})
         Assert.Equal({"Records Saved Successfully!"}, Messages.Where(Function(m) Not m.StartsWith("Are You Sure")).ToArray())
     End Sub
 

@@ -153,14 +153,19 @@ Public Class VendorsTests
         Exec("Insert Into Vendor Values ('10001', 'Acme Drugs', '--', 'Pune', '--', 0), ('10002', 'Zen Pharma', '--', 'Goa', '--', 0)")
         Run(Sub()
                    Open(Forms.frmVendors)
-                   Assert.True(Forms.frmVendors.btnDelete.Available)
-                   Pick(Forms.frmVendors.dgrdVendors, "10001")
-                   Ui.Click(Forms.frmVendors.dgrdVendors)
+                   Dim f = Forms.frmVendors
+                   Assert.True(f.btnDelete.Available)
+                   Pick(f.dgrdVendors, "10002")
+                   Ui.Click(f.dgrdVendors)
+                   ' A search after the click leaves no vendor chosen, so nothing is deleted.
+                   f.txtUSerName.Text = "acme"
+                   f.btnDelete.PerformClick()
+                   Ui.Click(f.dgrdVendors)
                    Answer("Yes")
-                   Forms.frmVendors.btnDelete.PerformClick()
-                   Assert.Equal(1, Forms.frmVendors.dgrdVendors.Rows.Count)
+                   f.btnDelete.PerformClick()
+                   Assert.Equal(0, f.dgrdVendors.Rows.Count)
                End Sub)
-        Assert.Equal("Selected Record Deleted Successfully!", Messages.Last())
+        Assert.Equal({"No Record Selected", "Are You Sure To Delete Selected Record?", "Selected Record Deleted Successfully!"}, Messages)
         Assert.Equal("10002", Scalar("Select VendorNo From Vendor"))
     End Sub
 
@@ -391,12 +396,17 @@ Public Class UsersTests
                                        d.txtUserName.Text = "Admin"
                                        Ui.Click(d.btnSelect)
                                        d.Tag = d.lblError.Text & "|" & d.btnSave.Enabled
+                                       ' A free name checked, then changed to a taken one, cannot be saved.
+                                       d.txtUserName.Text = "meera"
+                                       Ui.Click(d.btnSelect)
+                                       d.txtUserName.Text = "Admin"
+                                       d.Tag &= "|" & d.btnSave.Enabled
                                        d.Close()
                                    End Sub)
         Run(Sub()
                    Open(Forms.frmUserInfo)
                    Forms.frmUserInfo.ToolStripButton3.PerformClick()
-                   Assert.Equal("Admin is Not Available.. Please Try Another|False", Forms.frmUserInfoAdd.Tag)
+                   Assert.Equal("Admin is Not Available.. Please Try Another|False|False", Forms.frmUserInfoAdd.Tag)
                End Sub)
         Assert.Equal(1, Query("Select * From UserAccount").Rows.Count)
     End Sub

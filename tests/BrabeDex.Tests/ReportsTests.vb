@@ -65,6 +65,10 @@ Public Class ReportsTests
                 Assert.Equal({"S2", "S3"}, Report(f.CloudStartMenuButton6, "Sales"))
                 f.txtMonth.Text = "2024/April"
                 Assert.Equal({"S4"}, Report(f.CloudStartMenuButton2, "Sales"))
+                ' March to April keeps both months, though "April" sorts before "March" by name.
+                f.dtpFromMOnth.Value = New Date(2024, 3, 1)
+                f.dtpToMonth.Value = New Date(2024, 4, 1)
+                Assert.Equal({"S2", "S3", "S4"}, Report(f.CloudStartMenuButton1, "Sales"))
             End Sub)
         Assert.Empty(Messages)
     End Sub
