@@ -25,17 +25,17 @@ Public Class frmAccountsMasterEdit
                 If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
                     str = "Update AccountMaster Set AccountName=?,Description=? " & _
                                                         "Where AccountNo=?"
-                    Dim cmdclinic As New OleDbCommand(str, conn)
+                    Dim cmdAccount As New OleDbCommand(str, conn)
                     ' OleDb binds "?" placeholders by position, not by name, so these three values
                     ' must stay in the same order as the placeholders: name, description, then
                     ' account number.
-                    cmdclinic.Parameters.AddWithValue("@AccountName", Me.txtAccountName.Text)
-                    cmdclinic.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
+                    cmdAccount.Parameters.AddWithValue("@AccountName", Me.txtAccountName.Text)
+                    cmdAccount.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
                     ' An account number that matches no row raises no error, so the affected
                     ' row count is checked below.
-                    cmdclinic.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
+                    cmdAccount.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
                     conn.Open()
-                    Dim rowsAffected As Integer = cmdclinic.ExecuteNonQuery()
+                    Dim rowsAffected As Integer = cmdAccount.ExecuteNonQuery()
                     conn.Close()
                     If rowsAffected = 0 Then
                         MsgBox("No Record Found For This Account No!", MsgBoxStyle.Exclamation)
@@ -81,12 +81,12 @@ Public Class frmAccountsMasterEdit
             If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
                 str = "Update AccountMaster Set AccountName=?,Description=? " & _
                                                     "Where AccountNo=?"
-                Dim cmdclinic As New OleDbCommand(str, conn)
-                cmdclinic.Parameters.AddWithValue("@AccountName", Me.txtAccountName.Text)
-                cmdclinic.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
-                cmdclinic.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
+                Dim cmdAccount As New OleDbCommand(str, conn)
+                cmdAccount.Parameters.AddWithValue("@AccountName", Me.txtAccountName.Text)
+                cmdAccount.Parameters.AddWithValue("@Description", Me.txtDescription.Text)
+                cmdAccount.Parameters.AddWithValue("@AccountNo", Me.txtAccountNo.Text)
                 conn.Open()
-                Dim rowsAffected As Integer = cmdclinic.ExecuteNonQuery()
+                Dim rowsAffected As Integer = cmdAccount.ExecuteNonQuery()
                 conn.Close()
                 If rowsAffected = 0 Then
                     MsgBox("No Record Found For This Account No!", MsgBoxStyle.Exclamation)

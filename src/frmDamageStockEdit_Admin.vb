@@ -355,12 +355,12 @@ Public Class frmDamageStockEdit_Admin
         btnAdd.Enabled = False
         Try
 
-            Dim roww As Integer
+            Dim rowIndex As Integer
             ' The grid's column indices follow the designer order, with hidden ItemAdjustmentId at
             ' 0. So 1 is ItemNo, 2 MedicineName, 3 CostPrice, 4 DamageQty and 5 Amount.
-            roww = dgrdItems.CurrentRow.Index
+            rowIndex = dgrdItems.CurrentRow.Index
 
-            txtItemNo.Text = dgrdItems.Item(1, roww).Value
+            txtItemNo.Text = dgrdItems.Item(1, rowIndex).Value
 
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
@@ -368,17 +368,17 @@ Public Class frmDamageStockEdit_Admin
 
             str = "Select QtyAvailable From Items Where ItemNo=?"
             Dim da As OleDbDataAdapter = New OleDbDataAdapter(str, conn)
-            da.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(1, roww).Value)
+            da.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(1, rowIndex).Value)
             Dim dt As DataTable = New DataTable
             da.Fill(dt)
             ' The current stock is read from Items, not from the grid. If the item no longer
             ' exists, Rows(0) throws and only the message box appears.
             txtQtyAvailable.Text = dt.Rows(0).Item(0)
 
-            txtMEdicineName.Text = dgrdItems.Item(2, roww).Value
-            txtCOstPrice.Text = dgrdItems.Item(3, roww).Value
-            txtDamageQty.Text = dgrdItems.Item(4, roww).Value
-            txtAmount.Text = dgrdItems.Item(5, roww).Value
+            txtMEdicineName.Text = dgrdItems.Item(2, rowIndex).Value
+            txtCOstPrice.Text = dgrdItems.Item(3, rowIndex).Value
+            txtDamageQty.Text = dgrdItems.Item(4, rowIndex).Value
+            txtAmount.Text = dgrdItems.Item(5, rowIndex).Value
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)

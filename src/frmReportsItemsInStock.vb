@@ -40,11 +40,11 @@ Public Class frmReportsItemsInStock
             adapter.Fill(data, "Items")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim adapterUserProfiles As New OleDbDataAdapter(sql, oleCon)
+            Dim adapterStoreInfo As New OleDbDataAdapter(sql, oleCon)
             ' The store row is picked by the company name shown on the main window. If no row
             ' matches, the report prints without store details.
-            adapterUserProfiles.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
-            adapterUserProfiles.Fill(data, "StoreInfo")
+            adapterStoreInfo.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
+            adapterStoreInfo.Fill(data, "StoreInfo")
             Dim rep As New rptItemsInStock
             rep.SetDataSource(data)
             frmReportsViewer.CrystalReportViewer1.ReportSource = rep
@@ -78,9 +78,9 @@ Public Class frmReportsItemsInStock
             adapter.Fill(data, "Items")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim adapterUserProfiles As New OleDbDataAdapter(sql, oleCon)
-            adapterUserProfiles.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
-            adapterUserProfiles.Fill(data, "StoreInfo")
+            Dim adapterStoreInfo As New OleDbDataAdapter(sql, oleCon)
+            adapterStoreInfo.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
+            adapterStoreInfo.Fill(data, "StoreInfo")
             Dim rep As New rptItemsInStock
             rep.SetDataSource(data)
             frmReportsViewer.CrystalReportViewer1.ReportSource = rep
@@ -112,9 +112,9 @@ Public Class frmReportsItemsInStock
             adapter.Fill(data, "Items")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim adapterUserProfiles As New OleDbDataAdapter(sql, oleCon)
-            adapterUserProfiles.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
-            adapterUserProfiles.Fill(data, "StoreInfo")
+            Dim adapterStoreInfo As New OleDbDataAdapter(sql, oleCon)
+            adapterStoreInfo.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
+            adapterStoreInfo.Fill(data, "StoreInfo")
             Dim rep As New rptItemsInStock
             rep.SetDataSource(data)
             frmReportsViewer.CrystalReportViewer1.ReportSource = rep
@@ -147,9 +147,9 @@ Public Class frmReportsItemsInStock
             adapter.Fill(data, "Items")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim adapterUserProfiles As New OleDbDataAdapter(sql, oleCon)
-            adapterUserProfiles.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
-            adapterUserProfiles.Fill(data, "StoreInfo")
+            Dim adapterStoreInfo As New OleDbDataAdapter(sql, oleCon)
+            adapterStoreInfo.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
+            adapterStoreInfo.Fill(data, "StoreInfo")
             Dim rep As New rptItemsInStock
             rep.SetDataSource(data)
             frmReportsViewer.CrystalReportViewer1.ReportSource = rep
@@ -180,9 +180,9 @@ Public Class frmReportsItemsInStock
             adapter.Fill(data, "Items")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim adapterUserProfiles As New OleDbDataAdapter(sql, oleCon)
-            adapterUserProfiles.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
-            adapterUserProfiles.Fill(data, "StoreInfo")
+            Dim adapterStoreInfo As New OleDbDataAdapter(sql, oleCon)
+            adapterStoreInfo.SelectCommand.Parameters.AddWithValue("?", frmMain.lblCompanyName.Text)
+            adapterStoreInfo.Fill(data, "StoreInfo")
             Dim rep As New rptItemsInStock
             rep.SetDataSource(data)
             frmReportsViewer.CrystalReportViewer1.ReportSource = rep

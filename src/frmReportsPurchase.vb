@@ -22,16 +22,16 @@ Public Class frmReportsPurchase
             ' The table name given to Fill becomes the DataTable name inside the DataSet handed to
             ' the report, so it has to stay "Purchase".
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             ' Only the store whose name equals the main form's company label is loaded. If no name
             ' matches, StoreInfo is filled with no rows and the report header has nothing to show.
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
             ' Filling the same DataSet puts both tables into the one source passed to
             ' SetDataSource.
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             ' frmReportsViewer is the default form instance. Each Show click therefore replaces
@@ -65,12 +65,12 @@ Public Class frmReportsPurchase
             DataAdapter.SelectCommand.Parameters.AddWithValue("@PurchaseDate", dtpSales.Text)
             Dim datasetPurchase As New DataSet
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport
@@ -100,12 +100,12 @@ Public Class frmReportsPurchase
             DataAdapter.SelectCommand.Parameters.AddWithValue("@ToDate", dtpSalesTo.Text)
             Dim datasetPurchase As New DataSet
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport
@@ -134,12 +134,12 @@ Public Class frmReportsPurchase
             DataAdapter.SelectCommand.Parameters.AddWithValue("@Period", "%" & txtMonth.Text & "%")
             Dim datasetPurchase As New DataSet
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport
@@ -176,12 +176,12 @@ Public Class frmReportsPurchase
                 End If
             Next
             datasetPurchase.AcceptChanges()
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport
@@ -207,12 +207,12 @@ Public Class frmReportsPurchase
             DataAdapter.SelectCommand.Parameters.AddWithValue("@VendorName", "%" & txtCustomerName.Text & "%")
             Dim datasetPurchase As New DataSet
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchase, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchase, "StoreInfo")
             Dim objreport As New rptPurchaseInvoice
             objreport.SetDataSource(datasetPurchase)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport
@@ -242,12 +242,12 @@ Public Class frmReportsPurchase
             DataAdapter.SelectCommand.Parameters.AddWithValue("@MedicineName", "%" & txtItemName.Text & "%")
             Dim datasetPurchaseItem As New DataSet
             DataAdapter.Fill(datasetPurchaseItem, "PurchaseItem")
-            Dim DataAdapetrStoreInfo As OleDbDataAdapter
+            Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"
-            DataAdapetrStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
-            DataAdapetrStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            DataAdapetrStoreInfo.Fill(datasetPurchaseItem, "StoreInfo")
+            DataAdapterStoreInfo = New OleDbDataAdapter(strQuery, ConnectionObject)
+            DataAdapterStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            DataAdapterStoreInfo.Fill(datasetPurchaseItem, "StoreInfo")
             Dim objreport As New rptPurchaseItems
             objreport.SetDataSource(datasetPurchaseItem)
             frmReportsViewer.CrystalReportViewer1.ReportSource = objreport

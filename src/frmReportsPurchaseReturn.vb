@@ -30,11 +30,11 @@ Public Class frmReportsPurchaseReturn
             ' frmMain. If no row matches, the report still opens with the returns but with an
             ' empty StoreInfo table.
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
             ' OleDb fills ? placeholders by position, not by parameter name, so the name here is
             ' only a label.
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
 
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
@@ -68,9 +68,9 @@ Public Class frmReportsPurchaseReturn
             da.Fill(ds, "PurchaseReturn")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
             frmReportsViewer.CrystalReportViewer1.ReportSource = CrystalReportpurchasereturn
@@ -103,9 +103,9 @@ Public Class frmReportsPurchaseReturn
             da.Fill(ds, "PurchaseReturn")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
 
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
@@ -139,9 +139,9 @@ Public Class frmReportsPurchaseReturn
             da.Fill(ds, "PurchaseReturn")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
 
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
@@ -182,9 +182,9 @@ Public Class frmReportsPurchaseReturn
             ds.AcceptChanges()
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
             frmReportsViewer.CrystalReportViewer1.ReportSource = CrystalReportpurchasereturn
@@ -215,9 +215,9 @@ Public Class frmReportsPurchaseReturn
             da.Fill(ds, "PurchaseReturn")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
             Dim CrystalReportpurchasereturn As New rptPurchaseReturn
             CrystalReportpurchasereturn.SetDataSource(ds)
             frmReportsViewer.CrystalReportViewer1.ReportSource = CrystalReportpurchasereturn
@@ -250,9 +250,9 @@ Public Class frmReportsPurchaseReturn
             da.Fill(ds, "PurchaseReturnItem")
 
             sql = "SELECT * FROM StoreInfo where StoreName= ?"
-            Dim daSalesInvoiceInfo As New OleDb.OleDbDataAdapter(sql, con)
-            daSalesInvoiceInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
-            daSalesInvoiceInfo.Fill(ds, "StoreInfo")
+            Dim daStoreInfo As New OleDb.OleDbDataAdapter(sql, con)
+            daStoreInfo.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            daStoreInfo.Fill(ds, "StoreInfo")
             Dim CrystalReportpurchasereturn As New rptPurchaseReturnItems
             CrystalReportpurchasereturn.SetDataSource(ds)
             frmReportsViewer.CrystalReportViewer1.ReportSource = CrystalReportpurchasereturn
