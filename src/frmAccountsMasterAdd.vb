@@ -56,7 +56,7 @@ Public Class frmAccountsMasterAdd
         End If
         If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then
 
-            If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", 4 + 32) = vbYes Then Me.Close()
+            If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbYes Then Me.Close()
 
         End If
     End Sub
@@ -111,8 +111,7 @@ Public Class frmAccountsMasterAdd
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
-        ' 4 + 32 is YesNo plus the Question icon.
-        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", 4 + 32) = vbYes Then Me.Close()
+        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = vbYes Then Me.Close()
     End Sub
 
     Private Sub txtAccountNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAccountNo.KeyPress

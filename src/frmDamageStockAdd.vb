@@ -171,11 +171,8 @@ Public Class frmDamageStockAdd
                 ' This is the running total of the adjustment. Removing an item subtracts its
                 ' amount again.
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
-                Dim getIndex As Integer
-                Dim index As Integer
                 ' Rows.Add returns the index of the new row, which addresses the cells below.
-                getIndex = dgrdItems.Rows.Add()
-                index = CInt(getIndex.ToString)
+                Dim index As Integer = dgrdItems.Rows.Add()
                 dgrdItems.Item(0, index).Value = txtItemNo.Text
                 dgrdItems.Item(1, index).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, index).Value = txtCOstPrice.Text

@@ -14,7 +14,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -61,7 +60,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -99,7 +97,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -138,7 +135,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -176,7 +172,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -222,7 +217,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
@@ -260,7 +254,6 @@ Public Class frmReportsSales
             Dim adapter1 As OleDb.OleDbDataAdapter
             Dim ds As DataSet
             Dim strr As String
-            Dim Ulkan As OleDb.OleDbDataAdapter
             strr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\PharmacyPro12.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
             Connection = New OleDbConnection(strr)
             Connection.Open()
