@@ -148,15 +148,7 @@ Public Class frmReportsAccountsRegister
             ' from the From month to the To month, both included.
             Dim DS As New DataSet
             DA.Fill(DS, "AccountRegister")
-            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
-            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
-            For Each Row As DataRow In DS.Tables("AccountRegister").Select()
-                Dim RowMonth As Date
-                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
-                    Row.Delete()
-                End If
-            Next
-            DS.AcceptChanges()
+            frmReportsViewer.KeepMonths(DS.Tables("AccountRegister"), dtpFromMOnth.Value, dtpToMonth.Value)
             SearchString = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim DA1 As New OleDbDataAdapter(SearchString, Con)
             DA1.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)

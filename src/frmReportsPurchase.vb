@@ -167,15 +167,7 @@ Public Class frmReportsPurchase
             ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
             ' from the From month to the To month, both included.
             DataAdapter.Fill(datasetPurchase, "Purchase")
-            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
-            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
-            For Each Row As DataRow In datasetPurchase.Tables("Purchase").Select()
-                Dim RowMonth As Date
-                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
-                    Row.Delete()
-                End If
-            Next
-            datasetPurchase.AcceptChanges()
+            frmReportsViewer.KeepMonths(datasetPurchase.Tables("Purchase"), dtpFromMOnth.Value, dtpToMonth.Value)
             Dim DataAdapterStoreInfo As OleDbDataAdapter
 
             strQuery = "SELECT * FROM StoreInfo where StoreName= ?"

@@ -182,15 +182,7 @@ Public Class frmReportsSales
             ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
             ' from the From month to the To month, both included.
             adapter.Fill(ds, "Sales")
-            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
-            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
-            For Each Row As DataRow In ds.Tables("Sales").Select()
-                Dim RowMonth As Date
-                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
-                    Row.Delete()
-                End If
-            Next
-            ds.AcceptChanges()
+            frmReportsViewer.KeepMonths(ds.Tables("Sales"), dtpFromMOnth.Value, dtpToMonth.Value)
 
             strr = "SELECT * FROM StoreInfo where StoreName= ?"
             adapter1 = New OleDb.OleDbDataAdapter(strr, Connection)

@@ -154,15 +154,7 @@ Public Class frmReportsVendorPayment
             ' Period is read in the pickers' "yyyy/MMMM" form and kept only when its month lies
             ' from the From month to the To month, both included.
             vendorsDAP.Fill(vendorsDS, "VendorPayment")
-            Dim FromMonth As New Date(dtpFromMOnth.Value.Year, dtpFromMOnth.Value.Month, 1)
-            Dim ToMonth As New Date(dtpToMonth.Value.Year, dtpToMonth.Value.Month, 1)
-            For Each Row As DataRow In vendorsDS.Tables("VendorPayment").Select()
-                Dim RowMonth As Date
-                If Not Date.TryParseExact(Convert.ToString(Row("Period")), "yyyy/MMMM", System.Globalization.CultureInfo.CurrentCulture, System.Globalization.DateTimeStyles.None, RowMonth) OrElse RowMonth < FromMonth OrElse RowMonth > ToMonth Then
-                    Row.Delete()
-                End If
-            Next
-            vendorsDS.AcceptChanges()
+            frmReportsViewer.KeepMonths(vendorsDS.Tables("VendorPayment"), dtpFromMOnth.Value, dtpToMonth.Value)
 
             SQL = "SELECT * FROM StoreInfo where StoreName= ?"
             Dim storeDAP As New OleDb.OleDbDataAdapter(SQL, CN)
