@@ -233,7 +233,7 @@ Public Class frmStoreInfo
             ' earlier text for the lookup. The match is exact,
             ' not a prefix.
             Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-            da.SelectCommand.Parameters.AddWithValue("@TaxName", IIf(Char.IsControl(e.KeyChar), txtTax.Text, txtTax.Text.Remove(txtTax.SelectionStart, txtTax.SelectionLength).Insert(txtTax.SelectionStart, e.KeyChar.ToString())))
+            da.SelectCommand.Parameters.AddWithValue("@TaxName", TextWithKey(txtTax, e.KeyChar))
             Dim ds As New DataSet
             da.Fill(ds, "TaxGroup")
             ' After this the grid shows only the rows from the last lookup and no longer shows the
@@ -285,7 +285,7 @@ Public Class frmStoreInfo
             End If
             ' Same lookup as for the main tax, with the same exact match.
             Dim da As New OleDbDataAdapter("Select * from TaxGroup where TaxName=?", conn)
-            da.SelectCommand.Parameters.AddWithValue("@TaxName", IIf(Char.IsControl(e.KeyChar), txtAdditionalTax.Text, txtAdditionalTax.Text.Remove(txtAdditionalTax.SelectionStart, txtAdditionalTax.SelectionLength).Insert(txtAdditionalTax.SelectionStart, e.KeyChar.ToString())))
+            da.SelectCommand.Parameters.AddWithValue("@TaxName", TextWithKey(txtAdditionalTax, e.KeyChar))
             Dim ds As New DataSet
             da.Fill(ds, "TaxGroup")
             dgrdAdditionalTax.DataSource = ds.Tables(0)
@@ -318,6 +318,15 @@ Public Class frmStoreInfo
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
 
     End Sub
+
+    ''' <summary>
+    ''' The box's text as it will be once the pressed key lands, since KeyPress fires before it
+    ''' does. A control key such as Enter or Backspace leaves the text as it is.
+    ''' </summary>
+    Private Function TextWithKey(ByVal box As TextBox, ByVal key As Char) As String
+        If Char.IsControl(key) Then Return box.Text
+        Return box.Text.Remove(box.SelectionStart, box.SelectionLength).Insert(box.SelectionStart, key)
+    End Function
 
     Private Sub frmStoreInfo_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         If conn.State <> ConnectionState.Closed Then
