@@ -369,6 +369,8 @@ Public Class frmDamageStockAdd
     End Sub
 
     Private Sub frmDamageStockAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Save clears the grid, so rows still in it were added but never saved: they are taken back.
+        If frmItemsInStock.TakeBackUnsaved(conn, dgrdItems, 3, 1, "Delete * from DamageStockItem Where ItemAdjustmentId=?", txtAdjustmentId.Text) Then clearAllFields()
         conn.Close()
     End Sub
 End Class

@@ -4,6 +4,41 @@ Public Class frmItemsInStock
     Dim str As String
     Dim Flag As Boolean
 
+    ''' <summary>
+    ''' Takes back an entry closed without saving. The entry screens clear their grid when they
+    ''' save, so rows still in grid were added and never saved: each row's quantity, in column
+    ''' qtyColumn, goes back to the stock it came from (sign 1 adds it, -1 takes it off, 0 leaves
+    ''' the stock), valued again at the item's cost price, and the rows that deleteSql finds by id
+    ''' are deleted. Returns True when there were rows to take back.
+    ''' </summary>
+    Friend Shared Function TakeBackUnsaved(ByVal conn As OleDbConnection, ByVal grid As DataGridView, ByVal qtyColumn As Integer, ByVal sign As Integer, ByVal deleteSql As String, ByVal id As String) As Boolean
+        If grid.Rows.Count = 0 Then Return False
+        Try
+            If conn.State = ConnectionState.Closed Then conn.Open()
+            For Each row As DataGridViewRow In grid.Rows
+                If sign = 0 Then Exit For
+                Dim da As New OleDbDataAdapter("Select QtyAvailable, CostPrice From Items Where ItemNo=?", conn)
+                da.SelectCommand.Parameters.AddWithValue("?", CStr(row.Cells(0).Value))
+                Dim dt As New DataTable
+                da.Fill(dt)
+                Dim qty As Double = Val(dt.Rows(0).Item(0)) + sign * Val(row.Cells(qtyColumn).Value)
+                Dim cmd As New OleDbCommand("Update Items set QtyAvailable=?,StockValue=? where ItemNo=?", conn)
+                cmd.Parameters.AddWithValue("?", CStr(qty))
+                cmd.Parameters.AddWithValue("?", CStr(qty * Val(dt.Rows(0).Item(1))))
+                cmd.Parameters.AddWithValue("?", CStr(row.Cells(0).Value))
+                cmd.ExecuteNonQuery()
+            Next
+            Dim cmd1 As New OleDbCommand(deleteSql, conn)
+            cmd1.Parameters.AddWithValue("?", id)
+            cmd1.ExecuteNonQuery()
+            grid.Rows.Clear()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+        conn.Close()
+        Return True
+    End Function
+
     Private Sub frmItemsInStock_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview is on: Ctrl+N repeats Add New and Ctrl+C repeats Close.
         If e.KeyCode = Keys.N And e.Modifiers = Keys.Control Then btnAddNew_Click(sender, e)

@@ -179,6 +179,29 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub DamageClosedUnsavedGoesBackToStock()
+        AddItem("PANDOL", "PANADOL", 50, 2.5D)
+        Dialogs(OnForm("frmDamageStockAdd", Sub(f)
+                                                Dim a = Forms.frmDamageStockAdd
+                                                Ui.Click(a.txtItemNo)
+                                                a.txtDamageQty.Text = "5"
+                                                Answer("Yes")
+                                                Ui.Click(a.btnAdd)
+                                                Answer("Yes")
+                                                Ui.Click(a.btnClose)
+                                            End Sub),
+                OnForm("frmDamageStockAddSelectItem", Sub(f) DoubleClick(Forms.frmDamageStockAddSelectItem.dgrdItems, "PANDOL")))
+        Run(Sub()
+                Open(Forms.frmDamageStock)
+                Forms.frmDamageStock.btnAddNew.PerformClick()
+                Assert.Equal(0, Forms.frmDamageStockAdd.dgrdItems.Rows.Count)
+            End Sub)
+        Assert.Equal("50", Scalar("Select QtyAvailable From Items"))
+        Assert.Equal(125D, CDec(Scalar("Select StockValue From Items")))
+        Assert.Empty(Query("Select * From DamageStockItem").Rows)
+    End Sub
+
+    <Fact>
     Public Sub DamageOverTheStockIsRefused()
         AddItem("PANDOL", "PANADOL", 10, 2)
         Run(Sub()
