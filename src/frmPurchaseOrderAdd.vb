@@ -449,6 +449,8 @@ Public Class frmPurchaseOrderAdd
     End Sub
 
     Private Sub frmPurchaseOrderAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Save clears the grid, so rows still in it were added but never saved: they are taken back.
+        If frmItemsInStock.TakeBackUnsaved(conn, dgrdItems, 2, 0, "Delete * from PurchaseOrderItem Where ItemOrderNo=?", txtPurchaseOrderNo.Text) Then clearAllFields()
         conn.Close()
     End Sub
 End Class

@@ -221,6 +221,7 @@ Public Class frmPurchaseReturn
                 cmd.ExecuteNonQuery()
                 conn.Close()
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
+                dgrdItems.Rows.Clear()
                 Me.Close()
             Else
                 MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -234,5 +235,10 @@ Public Class frmPurchaseReturn
         If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
             Me.Close()
         End If
+    End Sub
+
+    Private Sub frmPurchaseReturn_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Save clears the grid, so rows still in it were added but never saved: they are taken back.
+        frmItemsInStock.TakeBackUnsaved(conn, dgrdItems, 2, 1, "Delete * From PurchaseReturnItem Where PurchaseReturnItemNo=?", txtPurchaseReturnNo.Text)
     End Sub
 End Class

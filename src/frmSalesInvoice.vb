@@ -190,6 +190,7 @@ Public Class frmSalesInvoice
                 cmd.ExecuteNonQuery()
                 conn.Close()
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
+                dgrdItems.Rows.Clear()
                 Me.Close()
             Else
                 MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -203,5 +204,10 @@ Public Class frmSalesInvoice
         If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = vbYes Then
             Me.Close()
         End If
+    End Sub
+
+    Private Sub frmSalesInvoice_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Save clears the grid, so rows still in it were added but never saved: they are taken back.
+        frmItemsInStock.TakeBackUnsaved(conn, dgrdItems, 2, 1, "Delete * From SalesItem Where ItemSalesNo=?", txtSalesNo.Text)
     End Sub
 End Class

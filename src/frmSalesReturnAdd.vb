@@ -599,6 +599,8 @@ Public Class frmSalesReturnAdd
     End Sub
 
     Private Sub frmSalesReturnAdd_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Save clears the grid, so rows still in it were added but never saved: they are taken back.
+        If frmItemsInStock.TakeBackUnsaved(conn, dgrdItems, 2, -1, "Delete * From SalesReturnItem Where ItemReturnNo=?", txtPurchaseReturnNo.Text) Then clearAllFields()
         conn.Close()
     End Sub
 End Class

@@ -303,6 +303,27 @@ Public Class InventoryTests
     End Sub
 
     <Fact>
+    Public Sub OrderClosedUnsavedLeavesNoItems()
+        AddItem("PANDOL", "PANADOL", 10, 2)
+        Dialogs(OnForm("frmPurchaseOrderAdd", Sub(f)
+                                                  Dim a = Forms.frmPurchaseOrderAdd
+                                                  Ui.Click(a.txtItemNo)
+                                                  a.txtOrderQty.Text = "20"
+                                                  Answer("Yes")
+                                                  Ui.Click(a.btnAdd)
+                                                  Answer("Yes")
+                                                  Ui.Click(a.btnClose)
+                                              End Sub),
+                OnForm("frmPurchaseOrderAddSelectItem", Sub(f) DoubleClick(Forms.frmPurchaseOrderAddSelectItem.dgrdItems, "PANDOL")))
+        Run(Sub()
+                Open(Forms.frmPurchaseOrder)
+                Forms.frmPurchaseOrder.btnAddNew.PerformClick()
+            End Sub)
+        Assert.Empty(Query("Select * From PurchaseOrderItem").Rows)
+        Assert.Equal("10", Scalar("Select QtyAvailable From Items"))
+    End Sub
+
+    <Fact>
     Public Sub OrderIsAddedForPickedVendorAndItem()
         Exec("Insert Into Vendor Values ('10001','Acme','1 Road','Town','555',0)")
         AddItem("PANDOL", "PANADOL", 10, 2)

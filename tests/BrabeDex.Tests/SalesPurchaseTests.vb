@@ -122,26 +122,34 @@ Public Class SalesPurchaseTests
     End Sub
 
     ''' <summary>
-    ''' Sells 5, then returns the whole sale from the list of sales returns: Add New, the sale and
-    ''' its item picked in the select dialogs, added and saved.
+    ''' Answers the sales return's dialogs: the first sale and its first item are picked and added,
+    ''' then finish is clicked, the messages taking the answers in turn.
     ''' </summary>
-    <Fact>
-    Public Sub SalesReturnOfASaleRestoresStock()
+    Private Sub ReturnFirstItem(ByVal finish As Func(Of Control), ByVal ParamArray answers() As String)
         OnDialog = Sub(f)
                        Select Case f.Name
                            Case "frmSalesReturnAdd"
                                Dim add = Forms.frmSalesReturnAdd
                                Ui.Click(add.CloudStartMenuButton1)
                                Ui.Click(add.btnSelect)
-                               Answer("Yes", "Yes", "OK")
+                               Answer(answers)
                                Ui.Click(add.btnAdd)
-                               Ui.Click(add.btnSave)
+                               Ui.Click(finish())
                            Case Else
                                Dim grid = CType(f.Controls.Find("dgrdItems", True)(0), DataGridView)
                                grid.CurrentCell = grid.Rows(0).Cells(0)
                                Raise(grid, "OnDoubleClick", EventArgs.Empty)
                        End Select
                    End Sub
+    End Sub
+
+    ''' <summary>
+    ''' Sells 5, then returns the whole sale from the list of sales returns: Add New, the sale and
+    ''' its item picked in the select dialogs, added and saved.
+    ''' </summary>
+    <Fact>
+    Public Sub SalesReturnOfASaleRestoresStock()
+        ReturnFirstItem(Function() Forms.frmSalesReturnAdd.btnSave, "Yes", "Yes", "OK")
         Run(Sub()
                 LogIn()
                 SellFive()
@@ -156,6 +164,49 @@ Public Class SalesPurchaseTests
         Assert.Equal({"10001", "10001", "10001", "John Smith", "15", "16"}, row.ItemArray.Select(Function(v) CStr(v)))
         Assert.Equal({"10001", "10001", "5", "15"}, Query("Select ItemReturnNo, ItemNo, Qty, Amount From SalesReturnItem").Rows(0).ItemArray.Select(Function(v) CStr(v)))
         Assert.Equal("40", Scalar("Select QtyAvailable From Items"))
+    End Sub
+
+    ''' <summary>
+    ''' A sale, a purchase, a purchase return and a sales return, each with an item added and closed
+    ''' without saving, leave the stock at 40 and no item rows.
+    ''' </summary>
+    <Fact>
+    Public Sub EntriesClosedUnsavedTakeTheirItemsBack()
+        Exec("Insert Into Purchase Values ('10001','2024/05/02','2024/May','10001','MedSupply','1 Dock Road, Springfield',25,1.25,0,0,26)")
+        Exec("Insert Into PurchaseItem Values ('10001','10001','Paracetamol','10','2.5',25)")
+        Exec("Insert Into Sales Values ('10001','2024/05/02','2024/May','10001','John Smith','5 Elm Street, Springfield','admin','15','0.75','0','0',16)")
+        Exec("Insert Into SalesItem Values ('10001','10001','Acme','Paracetamol','5','3',15)")
+        ReturnFirstItem(Function() Forms.frmSalesReturnAdd.btnClose, "Yes", "Yes")
+        Run(Sub()
+                LogIn()
+                Ui.Click(Forms.frmQuickLaunch.btnSalesInvoice)
+                Dim sale = Forms.frmSalesInvoice
+                Enter(sale.txtItemNo, "10001")
+                sale.txtQty.Text = "5"
+                Answer("Yes", "Yes")
+                Ui.Click(sale.btnAdd)
+                Ui.Click(sale.btnClose)
+                Ui.Click(Forms.frmQuickLaunch.Button4)
+                Dim purchase = Forms.frmPurchaseInvoice
+                Enter(purchase.txtItemNo, "10001")
+                purchase.txtQty.Text = "10"
+                Answer("Yes", "Yes")
+                Ui.Click(purchase.btnAdd)
+                Ui.Click(purchase.btnClose)
+                Ui.Click(Forms.frmQuickLaunch.Button5)
+                Dim ret = Forms.frmPurchaseReturn
+                Enter(ret.txtPurchaseInvoiceNo, "10001")
+                Enter(ret.txtItemNo, "10001")
+                Answer("Yes", "Yes")
+                Ui.Click(ret.btnAdd)
+                Ui.Click(ret.btnClose)
+                Forms.frmSalesReturn.Show()
+                Forms.frmSalesReturn.btnAddNew.PerformClick()
+            End Sub)
+        Assert.Equal({"40", "100"}, Query("Select QtyAvailable, StockValue From Items").Rows(0).ItemArray.Select(Function(v) CStr(v)))
+        For Each table In {"SalesItem Where ItemSalesNo='10002'", "PurchaseItem Where ItemPurchaseNo='10002'", "PurchaseReturnItem", "SalesReturnItem"}
+            Assert.Empty(Query("Select * From " & table).Rows)
+        Next
     End Sub
 
     <Fact>
